@@ -1,0 +1,61 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox156 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox157 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox158 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox159 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox177 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox178 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox179 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox180 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox184 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox185 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox186 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox190 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox191 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox192 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox193 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox194 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox210 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox211 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox212 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox213 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox217 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox218 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox219 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox220 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox221 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox222 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox223 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox224 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox240 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox241 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox242 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox243 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+
+End Class
