@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' is unbounded by the sequence itself. For example, with a 500 ms ReadTimeout and a relay that
     ''' stops answering, the handler blocks for at least 44 × 0.5 s = 22 s.
     ''' </summary>
-    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
     Try
         Try
             ' Timer1 stays off for the whole exchange. It is turned back on when opening fails and

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' groups 14 to 21. Everything runs on the calling thread, and each drain blocks until its Read
     ''' throws. Any exception after the port opens lands in the outer handler.
     ''' </summary>
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim toplam8aa1 As String
         Dim data2k As Integer
         Dim toplam10aa1 As String

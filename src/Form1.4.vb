@@ -37,7 +37,7 @@ Partial Public Class Form1
     Friend WithEvents Panel34 As System.Windows.Forms.Panel
     Friend WithEvents Panel33 As System.Windows.Forms.Panel
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' GetProcessesByName also returns this process, so an upper bound above 0 means another
         ' copy with the same process name is already running. End then stops this copy at once,
         ' before the timer starts.
@@ -47,7 +47,7 @@ Partial Public Class Form1
         End If
         Timer1.Enabled = True
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             ' Opening and closing the port again is only a probe. If it succeeds, the label shows
             ' the relay as connected. Any exception, such as a missing or busy port, shows it as
@@ -94,7 +94,7 @@ Partial Public Class Form1
     ''' At most one LED group box stays visible: the one whose label equals the combo text. Text
     ''' that matches none of them hides them all.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         If ComboBox1.Text = "Led 5 Kırmızı" Then
             GroupBox29.Visible = True
         Else

@@ -126,7 +126,7 @@ Partial Public Class Form1
     ''' off/on cycle. The handlers below follow the same pattern, each with its own panel and three
     ''' boxes.
     ''' </summary>
-    Private Sub CheckBox162_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox162_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox162.CheckedChanged
         If CheckBox162.Checked Then Panel1.Visible = True Else Panel1.Visible = False
         ' Control.Visible reads False while any parent control is hidden, so these clears can run
         ' even when CheckBox162 is checked. The three lines after them then check the boxes again.
@@ -145,7 +145,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox160 drives Panel3 and boxes 304, 305 and 306.
     ''' </summary>
-    Private Sub CheckBox160_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox160_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox160.CheckedChanged
         If CheckBox160.Checked Then Panel3.Visible = True Else Panel3.Visible = False
         If Panel3.Visible = False Then CheckBox304.Checked = False
         If Panel3.Visible = False Then CheckBox305.Checked = False
@@ -172,7 +172,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox119 drives Panel6 and boxes 14, 15 and 16.
     ''' </summary>
-    Private Sub CheckBox119_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox119_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox119.CheckedChanged
         If CheckBox119.Checked Then Panel6.Visible = True Else Panel6.Visible = False
         If Panel6.Visible = False Then CheckBox16.Checked = False
         If Panel6.Visible = False Then CheckBox15.Checked = False
@@ -186,7 +186,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox118 drives Panel5 and boxes 5, 12 and 13.
     ''' </summary>
-    Private Sub CheckBox118_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox118_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox118.CheckedChanged
         If CheckBox118.Checked Then Panel5.Visible = True Else Panel5.Visible = False
         If Panel5.Visible = False Then CheckBox13.Checked = False
         If Panel5.Visible = False Then CheckBox12.Checked = False
@@ -214,7 +214,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox122 drives Panel9 and boxes 89, 90 and 91.
     ''' </summary>
-    Private Sub CheckBox122_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox122_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox122.CheckedChanged
         If CheckBox122.Checked Then Panel9.Visible = True Else Panel9.Visible = False
         If Panel9.Visible = False Then CheckBox91.Checked = False
         If Panel9.Visible = False Then CheckBox90.Checked = False
@@ -228,7 +228,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox121 drives Panel8 and boxes 86, 87 and 88.
     ''' </summary>
-    Private Sub CheckBox121_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox121_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox121.CheckedChanged
         If CheckBox121.Checked Then Panel8.Visible = True Else Panel8.Visible = False
         If Panel8.Visible = False Then CheckBox88.Checked = False
         If Panel8.Visible = False Then CheckBox87.Checked = False
@@ -242,7 +242,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox92 drives Panel7 and boxes 17, 18 and 85.
     ''' </summary>
-    Private Sub CheckBox92_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox92_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox92.CheckedChanged
         If CheckBox92.Checked Then Panel7.Visible = True Else Panel7.Visible = False
         If Panel7.Visible = False Then CheckBox85.Checked = False
         If Panel7.Visible = False Then CheckBox18.Checked = False
@@ -256,7 +256,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox125 drives Panel12 and boxes 64, 81 and 108.
     ''' </summary>
-    Private Sub CheckBox125_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox125_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox125.CheckedChanged
         If CheckBox125.Checked Then Panel12.Visible = True Else Panel12.Visible = False
         If Panel12.Visible = False Then CheckBox64.Checked = False
         If Panel12.Visible = False Then CheckBox108.Checked = False
@@ -270,7 +270,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox124 drives Panel11 and boxes 61, 62 and 63.
     ''' </summary>
-    Private Sub CheckBox124_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox124_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox124.CheckedChanged
         If CheckBox124.Checked Then Panel11.Visible = True Else Panel11.Visible = False
         If Panel11.Visible = False Then CheckBox63.Checked = False
         If Panel11.Visible = False Then CheckBox62.Checked = False
@@ -284,7 +284,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox65 drives Panel10 and boxes 58, 59 and 60.
     ''' </summary>
-    Private Sub CheckBox65_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox65_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox65.CheckedChanged
         If CheckBox65.Checked Then Panel10.Visible = True Else Panel10.Visible = False
         If Panel10.Visible = False Then CheckBox60.Checked = False
         If Panel10.Visible = False Then CheckBox59.Checked = False
@@ -298,7 +298,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox128 drives Panel15 and boxes 37, 54 and 116.
     ''' </summary>
-    Private Sub CheckBox128_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox128_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox128.CheckedChanged
         If CheckBox128.Checked Then Panel15.Visible = True Else Panel15.Visible = False
         If Panel15.Visible = False Then CheckBox37.Checked = False
         If Panel15.Visible = False Then CheckBox116.Checked = False
@@ -312,7 +312,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox127 drives Panel14 and boxes 34, 35 and 36.
     ''' </summary>
-    Private Sub CheckBox127_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox127_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox127.CheckedChanged
         If CheckBox127.Checked Then Panel14.Visible = True Else Panel14.Visible = False
         If Panel14.Visible = False Then CheckBox36.Checked = False
         If Panel14.Visible = False Then CheckBox35.Checked = False
@@ -326,7 +326,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' CheckBox38 drives Panel13 and boxes 31, 32 and 33.
     ''' </summary>
-    Private Sub CheckBox38_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox38_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox38.CheckedChanged
         If CheckBox38.Checked Then Panel13.Visible = True Else Panel13.Visible = False
         If Panel13.Visible = False Then CheckBox33.Checked = False
         If Panel13.Visible = False Then CheckBox32.Checked = False

@@ -566,7 +566,7 @@ Partial Public Class Form1
     ''' is repeated in PictureBox1_Click and PictureBox2_Click, so any change must be made in all
     ''' three places.
     ''' </summary>
-    Private Sub Label21_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label21_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label21.Click
         ' Lines are separated with vbLf, and an empty pair gives a blank line between blocks. The
         ' last argument is the window title.
         MsgBox("Tüm soru, öneri ve isteklerin için:" & vbLf & vbLf & "Örnek Teknik Hizmetler" & vbLf & "Röle ve SCADA Sistemleri Bölümü" & vbLf & vbLf & "Merkez" & vbLf & "Telefon: +90 000 000 00 01" & vbLf & "Faks: +90 000 000 00 02" & vbLf & "Cep: +90 000 000 00 03" & vbLf & vbLf & "destek@ornek-teknik.example" & vbLf & "iletisim@ornek-teknik.example", vbOKOnly, "Örnek Teknik")
@@ -605,13 +605,13 @@ geri:
     ''' their own cursor show the form's cursor, so the hand remains until the matching leave
     ''' handler restores the default.
     ''' </summary>
-    Private Sub PictureBox2_mousehover(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PictureBox2_mousehover(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox2.MouseHover
         Me.Cursor = Cursors.Hand
     End Sub
     ''' <summary>
     ''' Restores the default form cursor that the hover handler replaced.
     ''' </summary>
-    Private Sub PictureBox2_mouseleave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PictureBox2_mouseleave(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox2.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -619,10 +619,10 @@ geri:
     ''' Like the handler for PictureBox2, this sets the cursor for the whole form. Hover and leave
     ''' must stay paired, or the hand cursor remains after the pointer moves away.
     ''' </summary>
-    Private Sub PictureBox1_mousehover(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PictureBox1_mousehover(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox1.MouseHover
         Me.Cursor = Cursors.Hand
     End Sub
-    Private Sub PictureBox1_mouseleave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub PictureBox1_mouseleave(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox1.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -630,10 +630,10 @@ geri:
     ''' Gives the link label a hand cursor while the pointer is over it, using the same form-wide
     ''' cursor as the picture boxes.
     ''' </summary>
-    Private Sub Label187_mousehover(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Label187_mousehover(ByVal sender As Object, ByVal e As EventArgs) Handles Label187.MouseHover
         Me.Cursor = Cursors.Hand
     End Sub
-    Private Sub Label187_mouseleave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Label187_mouseleave(ByVal sender As Object, ByVal e As EventArgs) Handles Label187.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 

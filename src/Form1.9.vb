@@ -16,7 +16,7 @@ Partial Public Class Form1
     ''' order they were sent, and each block ends in "SON". Any failure after the port opens,
     ''' outside the inner Catch blocks, lands in the outer Catch.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
             TextBox1.Text = ""
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -1036,5 +1037,1241 @@ Partial Class Form1
         Me.InitializeComponentPart9()
         Me.InitializeComponentPart10()
     End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart10()
+        '
+        'ProgressBar1
+        '
+        Me.ProgressBar1.Location = New System.Drawing.Point(15, 95)
+        Me.ProgressBar1.Maximum = 8
+        Me.ProgressBar1.Name = "ProgressBar1"
+        Me.ProgressBar1.Size = New System.Drawing.Size(204, 41)
+        Me.ProgressBar1.Step = 1
+        Me.ProgressBar1.TabIndex = 43
+        Me.ProgressBar1.Visible = False
+        '
+        'Button8
+        '
+        Me.Button8.BackColor = System.Drawing.Color.Transparent
+        Me.Button8.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button8.Location = New System.Drawing.Point(15, 39)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(204, 41)
+        Me.Button8.TabIndex = 44
+        Me.Button8.Text = "1) Bağlantıyı Hazırla"
+        Me.Button8.UseVisualStyleBackColor = False
+        '
+        'Button4
+        '
+        Me.Button4.BackColor = System.Drawing.Color.Transparent
+        Me.Button4.Enabled = False
+        Me.Button4.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button4.Location = New System.Drawing.Point(15, 95)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(204, 41)
+        Me.Button4.TabIndex = 45
+        Me.Button4.Text = "2) Ayarları Oku"
+        Me.Button4.UseVisualStyleBackColor = False
+        '
+        'toplam2aaa
+        '
+        Me.toplam2aaa.Location = New System.Drawing.Point(13, 355)
+        Me.toplam2aaa.Name = "toplam2aaa"
+        Me.toplam2aaa.Size = New System.Drawing.Size(10, 24)
+        Me.toplam2aaa.TabIndex = 50
+        Me.toplam2aaa.Visible = False
+        '
+        'toplam10aa
+        '
+        Me.toplam10aa.Location = New System.Drawing.Point(29, 355)
+        Me.toplam10aa.Name = "toplam10aa"
+        Me.toplam10aa.Size = New System.Drawing.Size(10, 24)
+        Me.toplam10aa.TabIndex = 51
+        Me.toplam10aa.Visible = False
+        '
+        'toplam8aa
+        '
+        Me.toplam8aa.Location = New System.Drawing.Point(45, 355)
+        Me.toplam8aa.Name = "toplam8aa"
+        Me.toplam8aa.Size = New System.Drawing.Size(10, 24)
+        Me.toplam8aa.TabIndex = 52
+        Me.toplam8aa.Visible = False
+        '
+        'toplam6aa
+        '
+        Me.toplam6aa.Location = New System.Drawing.Point(61, 355)
+        Me.toplam6aa.Name = "toplam6aa"
+        Me.toplam6aa.Size = New System.Drawing.Size(10, 24)
+        Me.toplam6aa.TabIndex = 53
+        Me.toplam6aa.Visible = False
+        '
+        'toplam4aa
+        '
+        Me.toplam4aa.Location = New System.Drawing.Point(77, 355)
+        Me.toplam4aa.Name = "toplam4aa"
+        Me.toplam4aa.Size = New System.Drawing.Size(10, 24)
+        Me.toplam4aa.TabIndex = 54
+        Me.toplam4aa.Visible = False
+        '
+        'toplam2aa
+        '
+        Me.toplam2aa.Location = New System.Drawing.Point(93, 355)
+        Me.toplam2aa.Name = "toplam2aa"
+        Me.toplam2aa.Size = New System.Drawing.Size(10, 24)
+        Me.toplam2aa.TabIndex = 55
+        Me.toplam2aa.Visible = False
+        '
+        'toplam10a
+        '
+        Me.toplam10a.Location = New System.Drawing.Point(13, 385)
+        Me.toplam10a.Name = "toplam10a"
+        Me.toplam10a.Size = New System.Drawing.Size(10, 24)
+        Me.toplam10a.TabIndex = 56
+        Me.toplam10a.Visible = False
+        '
+        'toplam8a
+        '
+        Me.toplam8a.Location = New System.Drawing.Point(29, 385)
+        Me.toplam8a.Name = "toplam8a"
+        Me.toplam8a.Size = New System.Drawing.Size(10, 24)
+        Me.toplam8a.TabIndex = 57
+        Me.toplam8a.Visible = False
+        '
+        'toplam6a
+        '
+        Me.toplam6a.Location = New System.Drawing.Point(45, 385)
+        Me.toplam6a.Name = "toplam6a"
+        Me.toplam6a.Size = New System.Drawing.Size(10, 24)
+        Me.toplam6a.TabIndex = 58
+        Me.toplam6a.Visible = False
+        '
+        'toplam4a
+        '
+        Me.toplam4a.Location = New System.Drawing.Point(61, 385)
+        Me.toplam4a.Name = "toplam4a"
+        Me.toplam4a.Size = New System.Drawing.Size(10, 24)
+        Me.toplam4a.TabIndex = 59
+        Me.toplam4a.Visible = False
+        '
+        'toplam2a
+        '
+        Me.toplam2a.Location = New System.Drawing.Point(77, 385)
+        Me.toplam2a.Name = "toplam2a"
+        Me.toplam2a.Size = New System.Drawing.Size(10, 24)
+        Me.toplam2a.TabIndex = 60
+        Me.toplam2a.Visible = False
+        '
+        'toplam10
+        '
+        Me.toplam10.Location = New System.Drawing.Point(93, 385)
+        Me.toplam10.Name = "toplam10"
+        Me.toplam10.Size = New System.Drawing.Size(10, 24)
+        Me.toplam10.TabIndex = 61
+        Me.toplam10.Visible = False
+        '
+        'toplam9
+        '
+        Me.toplam9.Location = New System.Drawing.Point(13, 415)
+        Me.toplam9.Name = "toplam9"
+        Me.toplam9.Size = New System.Drawing.Size(10, 24)
+        Me.toplam9.TabIndex = 62
+        Me.toplam9.Visible = False
+        '
+        'toplam8
+        '
+        Me.toplam8.Location = New System.Drawing.Point(29, 415)
+        Me.toplam8.Name = "toplam8"
+        Me.toplam8.Size = New System.Drawing.Size(10, 24)
+        Me.toplam8.TabIndex = 63
+        Me.toplam8.Visible = False
+        '
+        'toplam7
+        '
+        Me.toplam7.Location = New System.Drawing.Point(45, 415)
+        Me.toplam7.Name = "toplam7"
+        Me.toplam7.Size = New System.Drawing.Size(10, 24)
+        Me.toplam7.TabIndex = 64
+        Me.toplam7.Visible = False
+        '
+        'toplam6
+        '
+        Me.toplam6.Location = New System.Drawing.Point(61, 415)
+        Me.toplam6.Name = "toplam6"
+        Me.toplam6.Size = New System.Drawing.Size(10, 24)
+        Me.toplam6.TabIndex = 65
+        Me.toplam6.Visible = False
+        '
+        'toplam5
+        '
+        Me.toplam5.Location = New System.Drawing.Point(77, 415)
+        Me.toplam5.Name = "toplam5"
+        Me.toplam5.Size = New System.Drawing.Size(10, 24)
+        Me.toplam5.TabIndex = 66
+        Me.toplam5.Visible = False
+        '
+        'toplam4
+        '
+        Me.toplam4.Location = New System.Drawing.Point(93, 415)
+        Me.toplam4.Name = "toplam4"
+        Me.toplam4.Size = New System.Drawing.Size(10, 24)
+        Me.toplam4.TabIndex = 67
+        Me.toplam4.Visible = False
+        '
+        'toplam3
+        '
+        Me.toplam3.Location = New System.Drawing.Point(13, 445)
+        Me.toplam3.Name = "toplam3"
+        Me.toplam3.Size = New System.Drawing.Size(10, 24)
+        Me.toplam3.TabIndex = 68
+        Me.toplam3.Visible = False
+        '
+        'toplam2
+        '
+        Me.toplam2.Location = New System.Drawing.Point(29, 445)
+        Me.toplam2.Name = "toplam2"
+        Me.toplam2.Size = New System.Drawing.Size(10, 24)
+        Me.toplam2.TabIndex = 69
+        Me.toplam2.Visible = False
+        '
+        'toplam
+        '
+        Me.toplam.Location = New System.Drawing.Point(45, 445)
+        Me.toplam.Name = "toplam"
+        Me.toplam.Size = New System.Drawing.Size(10, 24)
+        Me.toplam.TabIndex = 70
+        Me.toplam.Visible = False
+        '
+        'atemp5
+        '
+        Me.atemp5.Location = New System.Drawing.Point(61, 445)
+        Me.atemp5.Name = "atemp5"
+        Me.atemp5.Size = New System.Drawing.Size(10, 24)
+        Me.atemp5.TabIndex = 71
+        Me.atemp5.Visible = False
+        '
+        'atemp4
+        '
+        Me.atemp4.Location = New System.Drawing.Point(77, 445)
+        Me.atemp4.Name = "atemp4"
+        Me.atemp4.Size = New System.Drawing.Size(10, 24)
+        Me.atemp4.TabIndex = 72
+        Me.atemp4.Visible = False
+        '
+        'atemp3
+        '
+        Me.atemp3.Location = New System.Drawing.Point(93, 445)
+        Me.atemp3.Name = "atemp3"
+        Me.atemp3.Size = New System.Drawing.Size(10, 24)
+        Me.atemp3.TabIndex = 73
+        Me.atemp3.Visible = False
+        '
+        'atemp2
+        '
+        Me.atemp2.Location = New System.Drawing.Point(13, 475)
+        Me.atemp2.Name = "atemp2"
+        Me.atemp2.Size = New System.Drawing.Size(10, 24)
+        Me.atemp2.TabIndex = 74
+        Me.atemp2.Visible = False
+        '
+        'atemp1
+        '
+        Me.atemp1.Location = New System.Drawing.Point(29, 475)
+        Me.atemp1.Name = "atemp1"
+        Me.atemp1.Size = New System.Drawing.Size(10, 24)
+        Me.atemp1.TabIndex = 75
+        Me.atemp1.Visible = False
+        '
+        'atemp
+        '
+        Me.atemp.Location = New System.Drawing.Point(45, 475)
+        Me.atemp.Name = "atemp"
+        Me.atemp.Size = New System.Drawing.Size(10, 24)
+        Me.atemp.TabIndex = 76
+        Me.atemp.Visible = False
+        '
+        'Hincekontrol4
+        '
+        Me.Hincekontrol4.Location = New System.Drawing.Point(61, 475)
+        Me.Hincekontrol4.Name = "Hincekontrol4"
+        Me.Hincekontrol4.Size = New System.Drawing.Size(10, 24)
+        Me.Hincekontrol4.TabIndex = 77
+        Me.Hincekontrol4.Visible = False
+        '
+        'Hincekontrol3
+        '
+        Me.Hincekontrol3.Location = New System.Drawing.Point(77, 475)
+        Me.Hincekontrol3.Name = "Hincekontrol3"
+        Me.Hincekontrol3.Size = New System.Drawing.Size(10, 24)
+        Me.Hincekontrol3.TabIndex = 78
+        Me.Hincekontrol3.Visible = False
+        '
+        'Hincekontrol2
+        '
+        Me.Hincekontrol2.Location = New System.Drawing.Point(93, 475)
+        Me.Hincekontrol2.Name = "Hincekontrol2"
+        Me.Hincekontrol2.Size = New System.Drawing.Size(10, 24)
+        Me.Hincekontrol2.TabIndex = 79
+        Me.Hincekontrol2.Visible = False
+        '
+        'Hincekontrol1
+        '
+        Me.Hincekontrol1.Location = New System.Drawing.Point(13, 505)
+        Me.Hincekontrol1.Name = "Hincekontrol1"
+        Me.Hincekontrol1.Size = New System.Drawing.Size(10, 24)
+        Me.Hincekontrol1.TabIndex = 80
+        Me.Hincekontrol1.Visible = False
+        '
+        'Hincekontrol
+        '
+        Me.Hincekontrol.Location = New System.Drawing.Point(29, 505)
+        Me.Hincekontrol.Name = "Hincekontrol"
+        Me.Hincekontrol.Size = New System.Drawing.Size(10, 24)
+        Me.Hincekontrol.TabIndex = 81
+        Me.Hincekontrol.Visible = False
+        '
+        'incekontrol4
+        '
+        Me.incekontrol4.Location = New System.Drawing.Point(45, 505)
+        Me.incekontrol4.Name = "incekontrol4"
+        Me.incekontrol4.Size = New System.Drawing.Size(10, 24)
+        Me.incekontrol4.TabIndex = 82
+        Me.incekontrol4.Visible = False
+        '
+        'incekontrol3
+        '
+        Me.incekontrol3.Location = New System.Drawing.Point(61, 505)
+        Me.incekontrol3.Name = "incekontrol3"
+        Me.incekontrol3.Size = New System.Drawing.Size(10, 24)
+        Me.incekontrol3.TabIndex = 83
+        Me.incekontrol3.Visible = False
+        '
+        'incekontrol2
+        '
+        Me.incekontrol2.Location = New System.Drawing.Point(77, 505)
+        Me.incekontrol2.Name = "incekontrol2"
+        Me.incekontrol2.Size = New System.Drawing.Size(10, 24)
+        Me.incekontrol2.TabIndex = 84
+        Me.incekontrol2.Visible = False
+        '
+        'incekontrol1
+        '
+        Me.incekontrol1.Location = New System.Drawing.Point(93, 505)
+        Me.incekontrol1.Name = "incekontrol1"
+        Me.incekontrol1.Size = New System.Drawing.Size(10, 24)
+        Me.incekontrol1.TabIndex = 85
+        Me.incekontrol1.Visible = False
+        '
+        'temp5
+        '
+        Me.temp5.Location = New System.Drawing.Point(13, 535)
+        Me.temp5.Name = "temp5"
+        Me.temp5.Size = New System.Drawing.Size(10, 24)
+        Me.temp5.TabIndex = 86
+        Me.temp5.Visible = False
+        '
+        'temp4
+        '
+        Me.temp4.Location = New System.Drawing.Point(29, 535)
+        Me.temp4.Name = "temp4"
+        Me.temp4.Size = New System.Drawing.Size(10, 24)
+        Me.temp4.TabIndex = 87
+        Me.temp4.Visible = False
+        '
+        'temp3
+        '
+        Me.temp3.Location = New System.Drawing.Point(45, 535)
+        Me.temp3.Name = "temp3"
+        Me.temp3.Size = New System.Drawing.Size(10, 24)
+        Me.temp3.TabIndex = 88
+        Me.temp3.Visible = False
+        '
+        'temp
+        '
+        Me.temp.Location = New System.Drawing.Point(61, 535)
+        Me.temp.Name = "temp"
+        Me.temp.Size = New System.Drawing.Size(10, 24)
+        Me.temp.TabIndex = 89
+        Me.temp.Visible = False
+        '
+        'temp2
+        '
+        Me.temp2.Location = New System.Drawing.Point(77, 535)
+        Me.temp2.Name = "temp2"
+        Me.temp2.Size = New System.Drawing.Size(10, 24)
+        Me.temp2.TabIndex = 90
+        Me.temp2.Visible = False
+        '
+        'showbuyoksa2
+        '
+        Me.showbuyoksa2.AutoSize = True
+        Me.showbuyoksa2.Location = New System.Drawing.Point(13, 295)
+        Me.showbuyoksa2.Name = "showbuyoksa2"
+        Me.showbuyoksa2.Size = New System.Drawing.Size(10, 18)
+        Me.showbuyoksa2.TabIndex = 91
+        Me.showbuyoksa2.Visible = False
+        '
+        'showbuyoksa
+        '
+        Me.showbuyoksa.AutoSize = True
+        Me.showbuyoksa.Location = New System.Drawing.Point(29, 295)
+        Me.showbuyoksa.Name = "showbuyoksa"
+        Me.showbuyoksa.Size = New System.Drawing.Size(10, 18)
+        Me.showbuyoksa.TabIndex = 92
+        Me.showbuyoksa.Visible = False
+        '
+        'showmonth
+        '
+        Me.showmonth.AutoSize = True
+        Me.showmonth.Location = New System.Drawing.Point(45, 295)
+        Me.showmonth.Name = "showmonth"
+        Me.showmonth.Size = New System.Drawing.Size(10, 18)
+        Me.showmonth.TabIndex = 93
+        Me.showmonth.Visible = False
+        '
+        'showyear
+        '
+        Me.showyear.AutoSize = True
+        Me.showyear.Location = New System.Drawing.Point(61, 295)
+        Me.showyear.Name = "showyear"
+        Me.showyear.Size = New System.Drawing.Size(10, 18)
+        Me.showyear.TabIndex = 94
+        Me.showyear.Visible = False
+        '
+        'GroupBox46
+        '
+        Me.GroupBox46.BackColor = System.Drawing.Color.Lavender
+        Me.GroupBox46.Controls.Add(Me.ProgressBar5)
+        Me.GroupBox46.Controls.Add(Me.ProgressBar4)
+        Me.GroupBox46.Controls.Add(Me.Button9)
+        Me.GroupBox46.Controls.Add(Me.Button7)
+        Me.GroupBox46.Controls.Add(Me.ProgressBar3)
+        Me.GroupBox46.Controls.Add(Me.Button6)
+        Me.GroupBox46.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.GroupBox46.Location = New System.Drawing.Point(488, 4)
+        Me.GroupBox46.Name = "GroupBox46"
+        Me.GroupBox46.Size = New System.Drawing.Size(234, 215)
+        Me.GroupBox46.TabIndex = 101
+        Me.GroupBox46.TabStop = False
+        Me.GroupBox46.Text = "Röleye Ayarları Göndermek İçin:"
+        '
+        'ProgressBar5
+        '
+        Me.ProgressBar5.Location = New System.Drawing.Point(15, 151)
+        Me.ProgressBar5.Maximum = 22
+        Me.ProgressBar5.Name = "ProgressBar5"
+        Me.ProgressBar5.Size = New System.Drawing.Size(204, 41)
+        Me.ProgressBar5.Step = 1
+        Me.ProgressBar5.TabIndex = 5
+        Me.ProgressBar5.Visible = False
+        '
+        'ProgressBar4
+        '
+        Me.ProgressBar4.Location = New System.Drawing.Point(15, 95)
+        Me.ProgressBar4.Maximum = 13
+        Me.ProgressBar4.Name = "ProgressBar4"
+        Me.ProgressBar4.Size = New System.Drawing.Size(204, 41)
+        Me.ProgressBar4.Step = 1
+        Me.ProgressBar4.TabIndex = 3
+        Me.ProgressBar4.Visible = False
+        '
+        'Button9
+        '
+        Me.Button9.BackColor = System.Drawing.Color.Transparent
+        Me.Button9.Enabled = False
+        Me.Button9.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button9.Location = New System.Drawing.Point(15, 151)
+        Me.Button9.Name = "Button9"
+        Me.Button9.Size = New System.Drawing.Size(204, 41)
+        Me.Button9.TabIndex = 4
+        Me.Button9.Text = "3) Gönderimi Bitir"
+        Me.Button9.UseVisualStyleBackColor = False
+        '
+        'Button7
+        '
+        Me.Button7.BackColor = System.Drawing.Color.Transparent
+        Me.Button7.Enabled = False
+        Me.Button7.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button7.Location = New System.Drawing.Point(15, 95)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(204, 41)
+        Me.Button7.TabIndex = 2
+        Me.Button7.Text = "2) Gönderime Devam Et"
+        Me.Button7.UseVisualStyleBackColor = False
+        '
+        'ProgressBar3
+        '
+        Me.ProgressBar3.Location = New System.Drawing.Point(15, 39)
+        Me.ProgressBar3.Maximum = 21
+        Me.ProgressBar3.Name = "ProgressBar3"
+        Me.ProgressBar3.Size = New System.Drawing.Size(204, 41)
+        Me.ProgressBar3.Step = 1
+        Me.ProgressBar3.TabIndex = 1
+        Me.ProgressBar3.Visible = False
+        '
+        'Button6
+        '
+        Me.Button6.BackColor = System.Drawing.Color.Transparent
+        Me.Button6.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button6.Location = New System.Drawing.Point(15, 39)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(204, 41)
+        Me.Button6.TabIndex = 0
+        Me.Button6.Text = "1) Gönderime Başla"
+        Me.Button6.UseVisualStyleBackColor = False
+        '
+        'ekranyedek
+        '
+        Me.ekranyedek.Location = New System.Drawing.Point(13, 535)
+        Me.ekranyedek.Multiline = True
+        Me.ekranyedek.Name = "ekranyedek"
+        Me.ekranyedek.Size = New System.Drawing.Size(10, 24)
+        Me.ekranyedek.TabIndex = 102
+        Me.ekranyedek.Visible = False
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(260, 295)
+        Me.TextBox1.Multiline = True
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.TextBox1.Size = New System.Drawing.Size(215, 270)
+        Me.TextBox1.TabIndex = 103
+        Me.TextBox1.WordWrap = False
+        '
+        'GroupBox44
+        '
+        Me.GroupBox44.BackColor = System.Drawing.Color.Lavender
+        Me.GroupBox44.Controls.Add(Me.Button5)
+        Me.GroupBox44.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.GroupBox44.Location = New System.Drawing.Point(13, 380)
+        Me.GroupBox44.Name = "GroupBox44"
+        Me.GroupBox44.Size = New System.Drawing.Size(234, 103)
+        Me.GroupBox44.TabIndex = 104
+        Me.GroupBox44.TabStop = False
+        Me.GroupBox44.Text = "Röle Yazılımı:"
+        '
+        'Button5
+        '
+        Me.Button5.BackColor = System.Drawing.Color.Transparent
+        Me.Button5.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button5.Location = New System.Drawing.Point(15, 39)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(204, 41)
+        Me.Button5.TabIndex = 0
+        Me.Button5.Text = "Röle Yazılımını Başlat"
+        Me.Button5.UseVisualStyleBackColor = False
+        '
+        'GroupBox45
+        '
+        Me.GroupBox45.BackColor = System.Drawing.Color.Lavender
+        Me.GroupBox45.Controls.Add(Me.btnSaveTextFile)
+        Me.GroupBox45.Controls.Add(Me.Button2)
+        Me.GroupBox45.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.GroupBox45.Location = New System.Drawing.Point(13, 200)
+        Me.GroupBox45.Name = "GroupBox45"
+        Me.GroupBox45.Size = New System.Drawing.Size(234, 159)
+        Me.GroupBox45.TabIndex = 105
+        Me.GroupBox45.TabStop = False
+        Me.GroupBox45.Text = "Ayarları Dosyaya Yazmak İçin:"
+        '
+        'btnSaveTextFile
+        '
+        Me.btnSaveTextFile.BackColor = System.Drawing.Color.Transparent
+        Me.btnSaveTextFile.Enabled = False
+        Me.btnSaveTextFile.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.btnSaveTextFile.Location = New System.Drawing.Point(15, 95)
+        Me.btnSaveTextFile.Name = "btnSaveTextFile"
+        Me.btnSaveTextFile.Size = New System.Drawing.Size(204, 41)
+        Me.btnSaveTextFile.TabIndex = 1
+        Me.btnSaveTextFile.Text = "2) Dosyaya Kaydet"
+        Me.btnSaveTextFile.UseVisualStyleBackColor = False
+        '
+        'Button2
+        '
+        Me.Button2.BackColor = System.Drawing.Color.Transparent
+        Me.Button2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button2.Location = New System.Drawing.Point(15, 39)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(204, 41)
+        Me.Button2.TabIndex = 0
+        Me.Button2.Text = "1) Seçenekleri Yaz"
+        Me.Button2.UseVisualStyleBackColor = False
+        '
+        'GroupBox28
+        '
+        Me.GroupBox28.BackColor = System.Drawing.Color.Lavender
+        Me.GroupBox28.Controls.Add(Me.openTextFile)
+        Me.GroupBox28.Controls.Add(Me.Button3)
+        Me.GroupBox28.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.GroupBox28.Location = New System.Drawing.Point(13, 20)
+        Me.GroupBox28.Name = "GroupBox28"
+        Me.GroupBox28.Size = New System.Drawing.Size(234, 159)
+        Me.GroupBox28.TabIndex = 106
+        Me.GroupBox28.TabStop = False
+        Me.GroupBox28.Text = "Dosyadan Ayarları Almak İçin:"
+        '
+        'openTextFile
+        '
+        Me.openTextFile.BackColor = System.Drawing.Color.Transparent
+        Me.openTextFile.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.openTextFile.Location = New System.Drawing.Point(15, 39)
+        Me.openTextFile.Name = "openTextFile"
+        Me.openTextFile.Size = New System.Drawing.Size(204, 41)
+        Me.openTextFile.TabIndex = 0
+        Me.openTextFile.Text = "1) Dosya Aç"
+        Me.openTextFile.UseVisualStyleBackColor = False
+        '
+        'Button3
+        '
+        Me.Button3.BackColor = System.Drawing.Color.Transparent
+        Me.Button3.Enabled = False
+        Me.Button3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button3.Location = New System.Drawing.Point(15, 95)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(204, 41)
+        Me.Button3.TabIndex = 1
+        Me.Button3.Text = "2) Seçeneklere Yerleştir"
+        Me.Button3.UseVisualStyleBackColor = False
+        '
+        'ekran
+        '
+        Me.ekran.Location = New System.Drawing.Point(260, 13)
+        Me.ekran.Multiline = True
+        Me.ekran.Name = "ekran"
+        Me.ekran.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.ekran.Size = New System.Drawing.Size(215, 270)
+        Me.ekran.TabIndex = 107
+        Me.ekran.WordWrap = False
+        '
+        'SerialPort
+        '
+        Me.SerialPort.PortName = "COM1"
+        Me.SerialPort.ReadTimeout = 500
+        '
+        'Label196
+        '
+        Me.Label196.AutoSize = True
+        Me.Label196.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label196.Location = New System.Drawing.Point(16, 628)
+        Me.Label196.Name = "Label196"
+        Me.Label196.Size = New System.Drawing.Size(104, 18)
+        Me.Label196.TabIndex = 1
+        Me.Label196.Text = ""
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 1000
+        '
+        'Form1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(898, 652)
+        Me.Controls.Add(Me.Label196)
+        Me.Controls.Add(Me.TabControl1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "Form1"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Röle Ayarları"
+        Me.TabControl1.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.TabPage1.PerformLayout()
+        Me.Panel32.ResumeLayout(False)
+        Me.Panel32.PerformLayout()
+        Me.TabPage2.ResumeLayout(False)
+        Me.TabPage2.PerformLayout()
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox5.PerformLayout()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox4.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.TabPage3.ResumeLayout(False)
+        Me.TabPage3.PerformLayout()
+        Me.TabControl2.ResumeLayout(False)
+        Me.TabPage6.ResumeLayout(False)
+        Me.TabPage6.PerformLayout()
+        Me.GroupBox10.ResumeLayout(False)
+        Me.GroupBox10.PerformLayout()
+        Me.TabControl3.ResumeLayout(False)
+        Me.TabPage8.ResumeLayout(False)
+        Me.TabPage8.PerformLayout()
+        Me.GroupBox13.ResumeLayout(False)
+        Me.GroupBox13.PerformLayout()
+        Me.GroupBox12.ResumeLayout(False)
+        Me.GroupBox12.PerformLayout()
+        Me.GroupBox11.ResumeLayout(False)
+        Me.GroupBox11.PerformLayout()
+        Me.TabPage9.ResumeLayout(False)
+        Me.TabPage9.PerformLayout()
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox14.PerformLayout()
+        Me.GroupBox15.ResumeLayout(False)
+        Me.GroupBox15.PerformLayout()
+        Me.GroupBox16.ResumeLayout(False)
+        Me.GroupBox16.PerformLayout()
+        Me.GroupBox6.ResumeLayout(False)
+        Me.GroupBox6.PerformLayout()
+        Me.GroupBox9.ResumeLayout(False)
+        Me.GroupBox9.PerformLayout()
+        Me.GroupBox8.ResumeLayout(False)
+        Me.GroupBox8.PerformLayout()
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox7.PerformLayout()
+        Me.TabPage7.ResumeLayout(False)
+        Me.TabPage7.PerformLayout()
+        Me.GroupBox17.ResumeLayout(False)
+        Me.GroupBox17.PerformLayout()
+        Me.TabControl4.ResumeLayout(False)
+        Me.TabPage10.ResumeLayout(False)
+        Me.TabPage10.PerformLayout()
+        Me.GroupBox18.ResumeLayout(False)
+        Me.GroupBox18.PerformLayout()
+        Me.GroupBox19.ResumeLayout(False)
+        Me.GroupBox19.PerformLayout()
+        Me.GroupBox20.ResumeLayout(False)
+        Me.GroupBox20.PerformLayout()
+        Me.TabPage11.ResumeLayout(False)
+        Me.TabPage11.PerformLayout()
+        Me.GroupBox21.ResumeLayout(False)
+        Me.GroupBox21.PerformLayout()
+        Me.GroupBox22.ResumeLayout(False)
+        Me.GroupBox22.PerformLayout()
+        Me.GroupBox23.ResumeLayout(False)
+        Me.GroupBox23.PerformLayout()
+        Me.GroupBox24.ResumeLayout(False)
+        Me.GroupBox24.PerformLayout()
+        Me.GroupBox25.ResumeLayout(False)
+        Me.GroupBox25.PerformLayout()
+        Me.GroupBox26.ResumeLayout(False)
+        Me.GroupBox26.PerformLayout()
+        Me.GroupBox27.ResumeLayout(False)
+        Me.GroupBox27.PerformLayout()
+        Me.TabPage4.ResumeLayout(False)
+        Me.TabPage4.PerformLayout()
+        Me.TabControl5.ResumeLayout(False)
+        Me.TabPage12.ResumeLayout(False)
+        Me.TabPage12.PerformLayout()
+        Me.GroupBox33.ResumeLayout(False)
+        Me.GroupBox33.PerformLayout()
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel4.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.GroupBox32.ResumeLayout(False)
+        Me.GroupBox32.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel5.PerformLayout()
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel6.PerformLayout()
+        Me.GroupBox31.ResumeLayout(False)
+        Me.GroupBox31.PerformLayout()
+        Me.Panel7.ResumeLayout(False)
+        Me.Panel7.PerformLayout()
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel8.PerformLayout()
+        Me.Panel9.ResumeLayout(False)
+        Me.Panel9.PerformLayout()
+        Me.GroupBox30.ResumeLayout(False)
+        Me.GroupBox30.PerformLayout()
+        Me.Panel10.ResumeLayout(False)
+        Me.Panel10.PerformLayout()
+        Me.Panel11.ResumeLayout(False)
+        Me.Panel11.PerformLayout()
+        Me.Panel12.ResumeLayout(False)
+        Me.Panel12.PerformLayout()
+        Me.GroupBox29.ResumeLayout(False)
+        Me.GroupBox29.PerformLayout()
+        Me.Panel13.ResumeLayout(False)
+        Me.Panel13.PerformLayout()
+        Me.Panel14.ResumeLayout(False)
+        Me.Panel14.PerformLayout()
+        Me.Panel15.ResumeLayout(False)
+        Me.Panel15.PerformLayout()
+        Me.TabPage13.ResumeLayout(False)
+        Me.TabPage13.PerformLayout()
+        Me.GroupBox35.ResumeLayout(False)
+        Me.GroupBox35.PerformLayout()
+        Me.Panel16.ResumeLayout(False)
+        Me.Panel16.PerformLayout()
+        Me.Panel17.ResumeLayout(False)
+        Me.Panel17.PerformLayout()
+        Me.Panel18.ResumeLayout(False)
+        Me.Panel18.PerformLayout()
+        Me.GroupBox36.ResumeLayout(False)
+        Me.GroupBox36.PerformLayout()
+        Me.Panel19.ResumeLayout(False)
+        Me.Panel19.PerformLayout()
+        Me.Panel20.ResumeLayout(False)
+        Me.Panel20.PerformLayout()
+        Me.Panel21.ResumeLayout(False)
+        Me.Panel21.PerformLayout()
+        Me.GroupBox37.ResumeLayout(False)
+        Me.GroupBox37.PerformLayout()
+        Me.Panel22.ResumeLayout(False)
+        Me.Panel22.PerformLayout()
+        Me.Panel23.ResumeLayout(False)
+        Me.Panel23.PerformLayout()
+        Me.Panel24.ResumeLayout(False)
+        Me.Panel24.PerformLayout()
+        Me.GroupBox38.ResumeLayout(False)
+        Me.GroupBox38.PerformLayout()
+        Me.Panel25.ResumeLayout(False)
+        Me.Panel25.PerformLayout()
+        Me.Panel26.ResumeLayout(False)
+        Me.Panel26.PerformLayout()
+        Me.Panel27.ResumeLayout(False)
+        Me.Panel27.PerformLayout()
+        Me.GroupBox39.ResumeLayout(False)
+        Me.GroupBox39.PerformLayout()
+        Me.Panel28.ResumeLayout(False)
+        Me.Panel28.PerformLayout()
+        Me.Panel29.ResumeLayout(False)
+        Me.Panel29.PerformLayout()
+        Me.Panel30.ResumeLayout(False)
+        Me.Panel30.PerformLayout()
+        Me.TabPage14.ResumeLayout(False)
+        Me.TabPage14.PerformLayout()
+        Me.GroupBox34.ResumeLayout(False)
+        Me.GroupBox34.PerformLayout()
+        Me.GroupBox40.ResumeLayout(False)
+        Me.GroupBox40.PerformLayout()
+        Me.GroupBox41.ResumeLayout(False)
+        Me.GroupBox41.PerformLayout()
+        Me.GroupBox42.ResumeLayout(False)
+        Me.GroupBox42.PerformLayout()
+        Me.GroupBox43.ResumeLayout(False)
+        Me.GroupBox43.PerformLayout()
+        Me.TabPage5.ResumeLayout(False)
+        Me.TabPage5.PerformLayout()
+        Me.GroupBox47.ResumeLayout(False)
+        Me.GroupBox47.PerformLayout()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.GroupBox46.ResumeLayout(False)
+        Me.GroupBox46.PerformLayout()
+        Me.GroupBox44.ResumeLayout(False)
+        Me.GroupBox44.PerformLayout()
+        Me.GroupBox45.ResumeLayout(False)
+        Me.GroupBox45.PerformLayout()
+        Me.GroupBox28.ResumeLayout(False)
+        Me.GroupBox28.PerformLayout()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown59, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown28, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown29, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown31, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown34, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown35, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown36, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown37, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown38, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown39, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown40, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown41, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown42, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown43, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown44, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown45, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown46, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown47, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown48, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown49, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown50, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown51, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown52, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown53, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown54, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown55, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown56, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown57, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown58, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents Label187 As System.Windows.Forms.Label
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDown10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label197 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown15 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown49 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown50 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton35 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton36 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown51 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown52 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton37 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton38 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDown53 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown54 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown55 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton39 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton40 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown56 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown57 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown58 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton41 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton42 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl5 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBox136 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox137 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox138 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox139 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox140 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox141 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox142 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox143 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox144 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox145 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox146 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox147 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox148 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox149 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox150 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox160 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox162 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBox111 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox112 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox113 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox114 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox115 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox118 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox119 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBox82 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox83 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox84 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox92 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox93 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox94 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox95 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox96 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox97 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox98 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox99 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox100 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox101 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox102 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox103 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox104 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox105 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox106 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox107 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox121 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox122 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBox55 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox56 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox57 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox65 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox66 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox67 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox68 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox69 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox70 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox71 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox72 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox73 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox74 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox75 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox76 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox77 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox78 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox79 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox80 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox124 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox125 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBox22 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox29 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox30 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox38 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox39 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox40 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox41 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox42 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox43 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox44 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox45 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox46 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox47 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox48 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox49 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox50 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox51 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox52 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox53 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox127 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox128 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents binarycikis5a As System.Windows.Forms.Label
+    Friend WithEvents CheckBox129 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox130 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox131 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox161 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox163 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox164 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox165 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox166 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox167 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox168 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox169 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox170 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox171 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox172 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox173 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox174 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox175 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox176 As System.Windows.Forms.CheckBox
+    Friend WithEvents binarycikis4b As System.Windows.Forms.Label
+    Friend WithEvents binarycikis4a As System.Windows.Forms.Label
+    Friend WithEvents CheckBox181 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox182 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox183 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox195 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox196 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox197 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox198 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox199 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox200 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox201 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox202 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox203 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox204 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox205 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox206 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox207 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox208 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox209 As System.Windows.Forms.CheckBox
+    Friend WithEvents binarycikis3b As System.Windows.Forms.Label
+    Friend WithEvents binarycikis3a As System.Windows.Forms.Label
+    Friend WithEvents CheckBox214 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox215 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox216 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox225 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox226 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox227 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox228 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox229 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox230 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox231 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox232 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox233 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox234 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox235 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox236 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox237 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox238 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox239 As System.Windows.Forms.CheckBox
+    Friend WithEvents binarycikis2b As System.Windows.Forms.Label
+    Friend WithEvents binarycikis2a As System.Windows.Forms.Label
+    Friend WithEvents CheckBox244 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox245 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox246 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox255 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox256 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox257 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox258 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox259 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox260 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox261 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox262 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox263 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox264 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox265 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox266 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox267 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox268 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox269 As System.Windows.Forms.CheckBox
+    Friend WithEvents binarycikis1b As System.Windows.Forms.Label
+    Friend WithEvents binarycikis1a As System.Windows.Forms.Label
+    Friend WithEvents CheckBox274 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox275 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents TabPage14 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents toplam5 As System.Windows.Forms.TextBox
+    Friend WithEvents showbuyoksa2 As System.Windows.Forms.Label
+    Friend WithEvents showbuyoksa As System.Windows.Forms.Label
+    Friend WithEvents showmonth As System.Windows.Forms.Label
+    Friend WithEvents showyear As System.Windows.Forms.Label
+    Friend WithEvents atemp5 As System.Windows.Forms.TextBox
+    Friend WithEvents atemp4 As System.Windows.Forms.TextBox
+    Friend WithEvents atemp3 As System.Windows.Forms.TextBox
+    Friend WithEvents atemp2 As System.Windows.Forms.TextBox
+    Friend WithEvents atemp1 As System.Windows.Forms.TextBox
+    Friend WithEvents atemp As System.Windows.Forms.TextBox
+    Friend WithEvents temp5 As System.Windows.Forms.TextBox
+    Friend WithEvents temp4 As System.Windows.Forms.TextBox
+    Friend WithEvents temp3 As System.Windows.Forms.TextBox
+    Friend WithEvents temp As System.Windows.Forms.TextBox
+    Friend WithEvents temp2 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox46 As System.Windows.Forms.GroupBox
+    Friend WithEvents ProgressBar3 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ekranyedek As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox44 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox45 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
 
 End Class
