@@ -163,7 +163,7 @@ Partial Public Class Form1
                 ListBox8.TopIndex = 5
             End If
             ' Once this is set, the TextBox1 codes are not applied to this tab again until
-            ' something writes "devrede" back into incekontrol1.
+            ' Button1_Click writes "devrede" back into incekontrol1.
             incekontrol1.Text = "devrede değil"
         End If
 

@@ -59,6 +59,12 @@ Partial Public Class Form1
             Label196.Text = "Röleden ayrı."
         End Try
     End Sub
+    ''' <summary>
+    ''' GroupBox47's "Kapat": after a dropped connection the program must be closed and opened again.
+    ''' </summary>
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Me.Close()
+    End Sub
     Private Sub WriteMessage(ByVal message As String)
         TextBox1.Text &= message & vbCrLf
     End Sub

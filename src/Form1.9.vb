@@ -390,6 +390,17 @@ Partial Public Class Form1
             Exit Sub
         End Try
     End Sub
+    ''' <summary>
+    ''' Arms the tab clicks in Form1.11.vb, which then scroll the lists from the codes that
+    ''' Button4_Click read into TextBox1.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        incekontrol.Text = "devrede"
+        incekontrol1.Text = "devrede"
+        incekontrol2.Text = "devrede"
+        incekontrol3.Text = "devrede"
+        incekontrol4.Text = "devrede"
+    End Sub
 
 
 End Class
