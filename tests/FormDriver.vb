@@ -11,4 +11,33 @@ Public Module FormDriver
         End While
         Return True
     End Function
+
+    ''' <summary>
+    ''' Runs action while a timer answers the modal windows it opens (under Mono, the toolkit's own
+    ''' forms in Application.OpenForms): a message box is closed and its text kept; a file dialog
+    ''' gets fileName in its name box and is accepted. Returns the message box texts in order.
+    ''' </summary>
+    Public Function AnswerModals(action As Action, Optional fileName As String = Nothing) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim answered As New List(Of Form)
+        Using timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not answered.Contains(f)).ToList()
+                        answered.Add(dialog)
+                        Dim message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                        If message IsNot Nothing Then
+                            texts.Add(CStr(message.GetValue(dialog)))
+                            dialog.Close()
+                        Else
+                            dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                            CType(dialog.AcceptButton, Button).PerformClick()
+                        End If
+                    Next
+                End Sub
+            timer.Start()
+            action()
+        End Using
+        Return texts
+    End Function
 End Module
