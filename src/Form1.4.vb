@@ -242,6 +242,8 @@ Partial Public Class Form1
             ' missing, the computed length is wrong, the text is not a number, or the value is
             ' outside the control's Minimum/Maximum, the exception lands below.
             NumericUpDown3.Value = CDec(ekran.Text.Substring(ekran.Text.IndexOf("A.Tr.Primeri;") + "A.Tr.Primeri;".Length, ekran.Text.IndexOf(";;{10-2000};") - (ekran.Text.IndexOf("A.Tr.Primeri;") + "A.Tr.Primeri;".Length)))
+            ' The accepted text is kept in ekranyedek, which the error paths put back into ekran.
+            ekranyedek.Text = ekran.Text
         Catch ex As Exception
             MsgBox("Seçilen dosya, uygun bir ayar dosyası değil.", MsgBoxStyle.OkOnly, "SYBERA Enerji")
             ' A file that fails validation is discarded. ekran gets back the text held in

@@ -14,27 +14,31 @@ Public Module FormDriver
     End Function
 
     ''' <summary>
-    ''' Runs action; each message box it opens is closed from a timer. Returns the boxes' texts.
+    ''' Runs action while a timer answers the modal windows it opens (under Mono, the toolkit's own
+    ''' forms in Application.OpenForms): a message box is closed and its text kept; a file dialog
+    ''' gets fileName in its name box and is accepted. Returns the message box texts in order.
     ''' </summary>
-    Public Function AnswerMessageBoxes(action As Action) As List(Of String)
+    Public Function AnswerModals(action As Action, Optional fileName As String = Nothing) As List(Of String)
         Dim texts As New List(Of String)
-        Dim answerer As New Timer With {.Interval = 100}
-        AddHandler answerer.Tick,
-            Sub()
-                For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    Dim message = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                    If message IsNot Nothing Then
-                        texts.Add(CStr(message.GetValue(box)))
-                        box.Close()
-                    End If
-                Next
-            End Sub
-        answerer.Start()
-        Try
+        Dim answered As New List(Of Form)
+        Using timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not answered.Contains(f)).ToList()
+                        answered.Add(dialog)
+                        Dim message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                        If message IsNot Nothing Then
+                            texts.Add(CStr(message.GetValue(dialog)))
+                            dialog.Close()
+                        Else
+                            dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                            CType(dialog.AcceptButton, Button).PerformClick()
+                        End If
+                    Next
+                End Sub
+            timer.Start()
             action()
-        Finally
-            answerer.Dispose()
-        End Try
+        End Using
         Return texts
     End Function
 

@@ -29,7 +29,7 @@ Public Class FormJobTests
     Public Sub ContactBoxAndHandCursor()
         Using form As New WindowsApplication.Form1()
             form.Show()
-            Dim boxes = FormDriver.AnswerMessageBoxes(Sub() FormDriver.Raise(form.Label21, "OnClick"))
+            Dim boxes = FormDriver.AnswerModals(Sub() FormDriver.Raise(form.Label21, "OnClick"))
             Assert.Single(boxes)
             Assert.StartsWith("Tüm soru, öneri ve isteklerin için:", boxes(0))
             FormDriver.Raise(form.PictureBox1, "OnMouseHover")
