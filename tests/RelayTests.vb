@@ -1,0 +1,92 @@
+''' <summary>
+''' The relay jobs against the stand-in relay (stubs/Relay), which the tests start on COM1 in the
+''' working folder through socat, as the README's start command does.
+''' </summary>
+Public Class RelayTests
+    <Fact>
+    Public Sub SendsTheOptionsToTheRelayAndReadsThemBack()
+        Dim relay = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=COM1,ignoreeof ""EXEC:mono stubs/Relay.exe""") With {.UseShellExecute = False})
+        Try
+            Assert.True(FormDriver.WaitFor(Function() IO.File.Exists("COM1"), 5000))
+            Using form As New WindowsApplication.Form1()
+                form.Show()
+                Assert.True(FormDriver.WaitFor(Function() form.Label196.Text = "Röleye bağlı.", 5000))
+                form.TabControl1.SelectedIndex = 2
+                form.ListBox6.TopIndex = 2
+                form.TabControl1.SelectedTab = form.TabPage5
+                Dim boxes = FormDriver.AnswerMessageBoxes(
+                    Sub()
+                        For Each button In {form.Button6, form.Button7, form.Button9, form.Button8, form.Button4}
+                            button.PerformClick()
+                        Next
+                    End Sub)
+                Assert.Empty(boxes)
+                Assert.True(form.Button6.Enabled And form.Button1.Enabled)
+                ' The relay's records as the send steps built them: Button6's from NumericUpDown4,
+                ' Button7's from the changed curve list, Button9's from NumericUpDown58.
+                Assert.Contains("-A-9-0-0-" & Hex(form.NumericUpDown4.Value) & "-0-D-A-", form.TextBox1.Text)
+                Assert.Contains("-A-17-0-1-3-0-D-A-", form.TextBox1.Text)
+                Assert.Contains("-A-48-0-1-" & Hex(form.NumericUpDown58.Value) & "-0-D-A-", form.TextBox1.Text)
+                form.ListBox6.TopIndex = 0
+                form.Button1.PerformClick()
+                form.TabControl1.SelectedIndex = 2
+                Application.DoEvents()
+                FormDriver.Raise(form.TabControl1, "OnClick")
+                Assert.Equal(2, form.ListBox6.TopIndex)
+            End Using
+        Finally
+            relay.Kill()
+            relay.WaitForExit()
+            IO.File.Delete("COM1")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EachRelayButtonSaysTheRelayIsNotConnectedWithoutOne()
+        Using form As New WindowsApplication.Form1()
+            form.Show()
+            form.TabControl1.SelectedTab = form.TabPage5
+            For Each button In {form.Button8, form.Button4, form.Button6, form.Button7, form.Button9}
+                button.Enabled = True
+                Assert.Equal({"Röle, bilgisayara bağlı değil."}, FormDriver.AnswerMessageBoxes(AddressOf button.PerformClick))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Button5StartsTheSetupProgramOrSaysItIsMissing()
+        Using form As New WindowsApplication.Form1()
+            form.Show()
+            form.TabControl1.SelectedTab = form.TabPage5
+            Dim boxes = FormDriver.AnswerMessageBoxes(AddressOf form.Button5.PerformClick)
+            Assert.Single(boxes)
+            Assert.EndsWith("röle yazılımı, bu bilgisayara henüz kurulmamış.", boxes(0))
+
+            IO.File.Copy("stubs/AxIEC103.exe", "AxIEC103.exe", True)
+            Try
+                Assert.Empty(FormDriver.AnswerMessageBoxes(AddressOf form.Button5.PerformClick))
+                Dim setup As Process = Nothing
+                Assert.True(FormDriver.WaitFor(Function()
+                                                   setup = SetupProgram()
+                                                   Return setup IsNot Nothing
+                                               End Function, 5000))
+                setup.Kill()
+            Finally
+                IO.File.Delete("AxIEC103.exe")
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>The child process of this test run that runs AxIEC103.exe, if any.</summary>
+    Private Shared Function SetupProgram() As Process
+        Dim self = Process.GetCurrentProcess().Id
+        For Each child In Process.GetProcesses()
+            Try
+                If IO.File.ReadAllText($"/proc/{child.Id}/stat").Split(")"c).Last().Split(" "c)(2) = CStr(self) AndAlso
+                    IO.File.ReadAllText($"/proc/{child.Id}/cmdline").Contains("AxIEC103.exe") Then Return child
+            Catch ex As IO.IOException
+            End Try
+        Next
+        Return Nothing
+    End Function
+End Class
