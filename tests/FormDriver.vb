@@ -32,7 +32,8 @@ Public Module FormDriver
                             dialog.Close()
                         Else
                             dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                            CType(dialog.AcceptButton, Button).PerformClick()
+                            ' After this tick, so that a box the dialog opens is answered by the next one.
+                            dialog.BeginInvoke(New Action(AddressOf CType(dialog.AcceptButton, Button).PerformClick))
                         End If
                     Next
                 End Sub
