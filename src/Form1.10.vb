@@ -451,14 +451,13 @@ Partial Public Class Form1
             While ok39.Last <> -1
                 SerialPort.Read(ok39, 0, ok39.Length)
             End While
-        Catch ex As Exception
+        Catch ex As TimeoutException
         End Try
-        ' Reached only after all 44 writes succeeded. Failures in the read loops never stop the
-        ' sequence.
+        ' Reached only after all 44 writes and the last read succeeded. Failures in the other
+        ' read loops never stop the sequence.
         ProgressBar2.Visible = False
         ProgressBar2.Value = 0
         Button8.Enabled = True
-        ' The port is closed only on this path. After the outer Catch it is left open.
         SerialPort.Close()
         ' Button4 is the only button left enabled. Button8 ends disabled because the next line
         ' overrides the assignment above.
@@ -466,10 +465,15 @@ Partial Public Class Form1
         Button8.Enabled = False
         Timer1.Enabled = True
     Catch ex As Exception
-        ' Only exceptions from Write, from the progress bar, or from the UI updates after the
-        ' sequence get here, because each read loop swallows its own. Button6 and Button8 stay
-        ' disabled, and Timer1 is not re-enabled. The message therefore asks the user to restart
-        ' the program, and GroupBox47 is shown.
+        ' Exceptions from Write, from the progress bar, from the last read other than a timeout,
+        ' or from the UI updates after the sequence get here; the other read loops swallow their
+        ' own. The port is closed, Button6 and Button8 stay disabled, and Timer1 is not
+        ' re-enabled. The message therefore asks the user to restart the program, and
+        ' GroupBox47 is shown.
+        Try
+            If SerialPort.IsOpen Then SerialPort.Close()
+        Catch closeEx As Exception
+        End Try
         ProgressBar2.Visible = False
         ProgressBar2.Value = 0
         Button6.Enabled = False
