@@ -1216,11 +1216,10 @@ Partial Public Class Form1
             Do While Not Hex(bellek100(0)) = "10" And i < 130
                 i = i + 1
                 dummy = dummy - 1
-                ' CByte(dummy) in the frame below reads this "&H" text as hexadecimal. A
-                ' candidate outside 0..255 makes CByte throw, which ends in the outer Catch
-                ' with the link-lost message. Counting down 130 times from sonuc + 4 reaches
-                ' sonuc - 125, so a small sonuc gets there before the tries run out.
-                dummy = Hex(dummy)
+                ' CByte(dummy) in the frame below reads this "&H" text as hexadecimal. The
+                ' candidate is kept to its low byte first, so counting down 130 times from
+                ' sonuc + 4 to sonuc - 125 wraps below 0 round to 255 and stays a byte.
+                dummy = Hex(dummy And &HFF)
                 dummy = "&H" & dummy
                 ' Frame layout: four header bytes, then &HA0 = 160 bytes up to the checksum,
                 ' then the checksum and &H16, so 4 + 160 + 2 = 166 elements. The bound 165
@@ -1235,12 +1234,13 @@ Partial Public Class Form1
                 ' Pauses 200 ms between sending a try and reading its reply. This blocks the
                 ' form, which does not handle input until the scan ends.
                 Threading.Thread.Sleep(200)
+                Dim Konum As Integer = 0
                 Try
-                    ' bellek100 is shared by every try in both passes. Each Read refills it
-                    ' from index 0, so bellek100(0) holds the first byte of the most recent
-                    ' read, and that byte is what both loop conditions test.
-                    Do While bellek100(1024) <> -1
-                        SerialPort.Read(bellek100, 0, bellek100.Length)
+                    ' bellek100 is shared by every try in both passes. Each Read writes after
+                    ' the bytes already read in this try, so bellek100(0) holds the first byte
+                    ' of the reply, and that byte is what both loop conditions test.
+                    Do While bellek100(1024) <> -1 And Konum < bellek100.Length
+                        Konum = Konum + SerialPort.Read(bellek100, Konum, bellek100.Length - Konum)
                     Loop
                 Catch ex As Exception
                 End Try
@@ -1256,15 +1256,16 @@ Partial Public Class Form1
             Do While Not Hex(bellek100(0)) = "10" And i < 130
                 i = i + 1
                 dummy = dummy + 1
-                dummy = Hex(dummy)
+                dummy = Hex(dummy And &HFF)
                 dummy = "&H" & dummy
                 Dim sifirlakomut100 As Byte() = New Byte(165) {&H68, &HA0, &HA0, &H68, &H53, 1, &HFF, &H4D, &H53, &H45, &H54, &H54, &H49, &H4E, &H47, &H53, 13, 10, &H56, &H30, &H32, &H2E, &H31, &H35, 13, 10, 8, 0, 0, CByte(bsDeger), 0, 13, 10, 9, 0, 0, CByte(tasimaDusuk), CByte(tasimaYuksek), 13, 10, 10, 0, 0, CByte(tasimaAralik), 0, 13, 10, 11, 0, 0, CByte(rYedekSet), 0, 13, 10, 12, 0, 0, CByte(rYedekReset), 0, 13, 10, 13, 0, 0, CByte(rezDusuk), CByte(rezYuksek), 13, 10, 14, 0, 0, CByte(rezGucAcma1), 0, 13, 10, 15, 0, 0, CByte(rezGucAcma2), 0, 13, 10, 16, 0, 0, CByte(rezGucAcma3), 0, 13, 10, 17, 0, 0, CByte(bobinSecim), 0, 13, 10, 18, 0, 0, CByte(bt5Secim), 0, 13, 10, &H82, 0, 0, CByte(set4kDusuk), CByte(set4kYuksek), 13, 10, &H83, 0, 0, CByte(set4k2Dusuk), CByte(set4k2Yuksek), 13, 10, &H84, 0, 0, CByte(f2rDusuk), CByte(f2rYuksek), 13, 10, &H85, 0, 0, CByte(t2rDusuk), CByte(t2rYuksek), 13, 10, &H86, 0, 0, CByte(tBirebirDusuk), CByte(tBirebirYuksek), 13, 10, &H87, 0, 0, CByte(tRezDusuk), CByte(tRezYuksek), 13, 10, &H88, 0, 0, CByte(nBirebirDusuk), CByte(nBirebirYuksek), 13, 10, &H89, 0, 0, CByte(nRezDusuk), CByte(nRezYuksek), 13, 10, &H8A, 0, 0, CByte(rBirebirDusuk), CByte(rBirebirYuksek), CByte(dummy), &H16}
                 sifirlakomut = sifirlakomut100
                 SerialPort.Write(sifirlakomut, 0, sifirlakomut.Length)
                 Threading.Thread.Sleep(200)
+                Dim Konum As Integer = 0
                 Try
-                    Do While bellek100(1024) <> -1
-                        SerialPort.Read(bellek100, 0, bellek100.Length)
+                    Do While bellek100(1024) <> -1 And Konum < bellek100.Length
+                        Konum = Konum + SerialPort.Read(bellek100, Konum, bellek100.Length - Konum)
                     Loop
                 Catch ex As Exception
                 End Try
@@ -1891,14 +1892,16 @@ Partial Public Class Form1
                 Loop
             Catch ex As Exception
             End Try
-            ' This is the only Close in the handler. A failure after Open leaves the port as
-            ' it is. After a full send Button6 stays disabled and Button7 becomes available.
+            ' After a full send Button6 stays disabled and Button7 becomes available.
             ProgressBar3.Visible = False
             ProgressBar3.Value = 0
             SerialPort.Close()
             Timer1.Enabled = True
             Button7.Enabled = True
             Button6.Enabled = False
+            If Hex(bellek100(0)) <> "10" Then
+                MsgBox("Röle ayarları onaylamadı. Ayarlar gönderilemedi.", MsgBoxStyle.OkOnly, "SYBERA Enerji")
+            End If
 
         Catch ex As Exception
             ' Any exception from the outer Try ends here with the same "link dropped" text.
@@ -1906,6 +1909,10 @@ Partial Public Class Form1
             ' ProgressBar3.Value passing its Maximum. This path leaves Timer1 off and Button6
             ' and Button8 disabled, so the form stays locked until it is restarted, as the
             ' message tells the user.
+            Try
+                If SerialPort.IsOpen Then SerialPort.Close()
+            Catch closeEx As Exception
+            End Try
             ProgressBar3.Visible = False
             ProgressBar3.Value = 0
             Button6.Enabled = False

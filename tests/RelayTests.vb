@@ -13,6 +13,15 @@ Public Class RelayTests
                 Assert.True(FormDriver.WaitFor(Function() form.Label196.Text = "Röleye bağlı.", 5000))
                 form.TabControl1.SelectedIndex = 2
                 form.ListBox6.TopIndex = 2
+                ' With these values each telegram's first checksum guess lies above 255, so the
+                ' searches must wrap round to a byte.
+                form.NumericUpDown3.Value = 677
+                form.NumericUpDown11.Value = 35
+                form.NumericUpDown26.Value = 200
+                form.NumericUpDown29.Value = 51
+                form.NumericUpDown40.Value = 120
+                form.NumericUpDown45.Value = 120
+                form.NumericUpDown48.Value = 62
                 form.TabControl1.SelectedTab = form.TabPage5
                 Dim boxes = FormDriver.AnswerModals(
                     Sub()
