@@ -802,9 +802,8 @@ Partial Public Class Form1
             toplam4aaa.Text = CStr(CrcFark1)
             CrcTaban1 = CrcFark1
             ' The start is CrcTaban1 + 5 because the loop subtracts one before building the
-            ' first frame, so the first try is CrcTaban1 + 4. If CrcTaban1 is above 251, that
-            ' first try is over 255 and CByte throws into the outer Catch. The same happens
-            ' whenever a scan reaches a value below 0 or above 255.
+            ' first frame, so the first try is CrcTaban1 + 4. Every try is kept to its low byte,
+            ' so a value above 255 or below 0 wraps round within 0 to 255.
             CrcDeger1 = CStr(CrcTaban1 + 4)
             CrcDeger1 = CStr(CDbl(CrcDeger1) + 1)
             Sayac = 0
@@ -823,7 +822,7 @@ Partial Public Class Form1
                 ' example, "229" minus one becomes "&HE4"; on the next pass that reads as 228,
                 ' minus one gives 227, stored as "&HE3".
                 CrcDeger1 = CStr(CDbl(CrcDeger1) - 1)
-                CrcDeger1 = Hex(CrcDeger1)
+                CrcDeger1 = Hex(CrcDeger1 And &HFF)
                 CrcDeger1 = "&H" & CrcDeger1
 
                 Dim Ayarlar As Byte() = {&H68, &HCC, &HCC, &H68, &H53, &H1, &HFF, &H4D,
@@ -867,15 +866,16 @@ Partial Public Class Form1
                 ' The pause gives the reply time to start arriving before the drain loop,
                 ' which then waits until a Read throws.
                 Thread.Sleep(200)
+                Dim Konum As Integer = 0
 
                 Try
-                    ' A Byte is never -1, so this loop ends only when Read throws, for example
-                    ' a TimeoutException once ReadTimeout passes with no data. The empty Catch
-                    ' treats that as the end of the reply. Each Read writes from index 0, so
-                    ' byte 0 ends up holding the first byte of the last chunk read, not
-                    ' necessarily the first byte of the whole reply.
-                    Do Until AyarCevap1(1024) = -1
-                        SerialPort.Read(AyarCevap1, 0, AyarCevap1.Length)
+                    ' A Byte is never -1, so this loop ends when Read throws, for example
+                    ' a TimeoutException once ReadTimeout passes with no data, or when the
+                    ' buffer is full. The empty Catch treats that as the end of the reply.
+                    ' Each Read writes after the bytes already read in this try, so byte 0
+                    ' holds the first byte of the whole reply.
+                    Do Until AyarCevap1(1024) = -1 Or Konum = AyarCevap1.Length
+                        Konum = Konum + SerialPort.Read(AyarCevap1, Konum, AyarCevap1.Length - Konum)
                     Loop
                 Catch ex As Exception
                 End Try
@@ -895,7 +895,7 @@ Partial Public Class Form1
             Do While Hex(AyarCevap1(0)) <> "10" And Sayac < 126
                 Sayac = Sayac + 1
                 CrcDeger1 = CStr(CDbl(CrcDeger1) + 1)
-                CrcDeger1 = Hex(CrcDeger1)
+                CrcDeger1 = Hex(CrcDeger1 And &HFF)
                 CrcDeger1 = "&H" & CrcDeger1
 
                 Dim Ayarlar As Byte() = {&H68, &HCC, &HCC, &H68, &H53, &H1, &HFF, &H4D,
@@ -930,10 +930,11 @@ Partial Public Class Form1
                     CByte(CrcDeger1), &H16}
                 SerialPort.Write(Ayarlar, 0, Ayarlar.Length)
                 Thread.Sleep(200)
+                Dim Konum As Integer = 0
 
                 Try
-                    Do Until AyarCevap1(1024) = -1
-                        SerialPort.Read(AyarCevap1, 0, AyarCevap1.Length)
+                    Do Until AyarCevap1(1024) = -1 Or Konum = AyarCevap1.Length
+                        Konum = Konum + SerialPort.Read(AyarCevap1, Konum, AyarCevap1.Length - Konum)
                     Loop
                 Catch ex As Exception
                 End Try
@@ -1951,12 +1952,12 @@ Partial Public Class Form1
 
             ' The search is the same two-scan search as for the first frame, but with 136
             ' tries per scan. It runs down from CrcTaban2 + 4 to CrcTaban2 - 131, then up from
-            ' CrcTaban2 + 5 to CrcTaban2 + 140. A candidate outside 0 to 255 makes CByte throw
-            ' into the outer Catch.
+            ' CrcTaban2 + 5 to CrcTaban2 + 140. Each candidate is kept to its low byte, so it
+            ' always fits a byte.
             Do While Hex(AyarCevap2(0)) <> "10" And Sayac < 136
                 Sayac = Sayac + 1
                 CrcDeger2 = CStr(CDbl(CrcDeger2) - 1)
-                CrcDeger2 = Hex(CrcDeger2)
+                CrcDeger2 = Hex(CrcDeger2 And &HFF)
                 CrcDeger2 = "&H" & CrcDeger2
 
                 '###################################################################################################################################################################################
@@ -2002,10 +2003,11 @@ Partial Public Class Form1
                 SerialPort.Write(Ayarlar1, 0, Ayarlar1.Length)
 
                 Thread.Sleep(200)
+                Dim Konum As Integer = 0
 
                 Try
-                    Do Until AyarCevap2(1024) = -1
-                        SerialPort.Read(AyarCevap2, 0, AyarCevap2.Length)
+                    Do Until AyarCevap2(1024) = -1 Or Konum = AyarCevap2.Length
+                        Konum = Konum + SerialPort.Read(AyarCevap2, Konum, AyarCevap2.Length - Konum)
                     Loop
                 Catch ex As Exception
 
@@ -2021,7 +2023,7 @@ Partial Public Class Form1
             Do While Hex(AyarCevap2(0)) <> "10" And Sayac < 136
                 Sayac = Sayac + 1
                 CrcDeger2 = CStr(CDbl(CrcDeger2) + 1)
-                CrcDeger2 = Hex(CrcDeger2)
+                CrcDeger2 = Hex(CrcDeger2 And &HFF)
                 CrcDeger2 = "&H" & CrcDeger2
 
                 '###################################################################################################################################################################################
@@ -2063,10 +2065,11 @@ Partial Public Class Form1
                 SerialPort.Write(Ayarlar1, 0, Ayarlar1.Length)
 
                 Thread.Sleep(200)
+                Dim Konum As Integer = 0
 
                 Try
-                    Do Until AyarCevap2(1024) = -1
-                        SerialPort.Read(AyarCevap2, 0, AyarCevap2.Length)
+                    Do Until AyarCevap2(1024) = -1 Or Konum = AyarCevap2.Length
+                        Konum = Konum + SerialPort.Read(AyarCevap2, Konum, AyarCevap2.Length - Konum)
                     Loop
                 Catch ex As Exception
 
@@ -2084,11 +2087,18 @@ Partial Public Class Form1
             Timer1.Enabled = True
             Button9.Enabled = True
             Button7.Enabled = False
+            If Hex(AyarCevap1(0)) <> "10" Or Hex(AyarCevap2(0)) <> "10" Then
+                MsgBox("Röle ayarları onaylamadı. Ayarlar gönderilemedi.", , "Örnek Teknik")
+            End If
 
         Catch ex As Exception
             ' Any exception after the port opened lands here. That includes CByte overflows
             ' and Remove errors caused by out-of-range settings, not only a lost link. Unlike
-            ' the normal end, this path neither closes the port nor re-enables Timer1.
+            ' the normal end, this path does not re-enable Timer1.
+            Try
+                If SerialPort.IsOpen Then SerialPort.Close()
+            Catch closeEx As Exception
+            End Try
             ProgressBar4.Visible = False
             ProgressBar4.Value = 0
             Button7.Enabled = False
