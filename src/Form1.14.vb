@@ -1234,14 +1234,14 @@ Partial Public Class Form1
         Dim Buffer106 As Byte() = New Byte(1024) {}
         ' Checksum search for the first settings telegram. Each pass sends the whole telegram with
         ' the next candidate checksum byte, then drains the reply. The search stops once byte 0 of
-        ' the last chunk read is 0x10 (Hex(16) is "10") or after 136 passes. Buffer106 starts
-        ' zeroed and Hex(0) is "0", so at least one pass always runs.
+        ' the reply read in the last pass is 0x10 (Hex(16) is "10") or after 136 passes.
+        ' Buffer106 starts zeroed and Hex(0) is "0", so at least one pass always runs.
         While Hex(Buffer106(0)) <> "10" And hh < 136
             ' toplam8aa1 is a String that changes form on each pass. The subtraction reads it as a
             ' number, Hex turns it into hex digits, and the "&H" prefix lets Option Strict Off
             ' read it back as a number on the next pass. The candidates run from data2k+4 down to
             ' data2k-131. With data2k = 106 they are 110, 109, 108 and so on.
-            hh = hh + 1 : toplam8aa1 = toplam8aa1 - 1 : toplam8aa1 = Hex(toplam8aa1)
+            hh = hh + 1 : toplam8aa1 = toplam8aa1 - 1 : toplam8aa1 = Hex(toplam8aa1 And &HFF)
             toplam8aa1 = "&H" & toplam8aa1
             ' Layout of the first settings telegram. It starts with 0x68, the length 0xCC twice
             ' and 0x68 again. The 204 body bytes fill indexes 4 to 207, the checksum sits at 208
@@ -1460,16 +1460,16 @@ Partial Public Class Form1
             yText4(206) = &HD
             yText4(207) = &HA
             ' The "&H" candidate string becomes the checksum byte through a late-bound conversion.
-            ' A candidate below 0 or above 255 throws here, outside any inner Try. That exception
-            ' ends the whole method in the outer handler, which reports a dropped connection.
+            ' Each candidate is kept to its low byte, so it always lies within 0 to 255.
             yText4(208) = toplam8aa1
             yText4(209) = &H16 'END
             SerialPort.Write(yText4, 0, yText4.Length)
             ' Waits 200 ms after sending the full telegram before the drain starts.
             System.Threading.Thread.Sleep(200)
+            Dim nRead As Integer = 0
             Try
-                While Buffer106(1024) <> -1
-                    SerialPort.Read(Buffer106, 0, Buffer106.Length)
+                While Buffer106(1024) <> -1 And nRead < Buffer106.Length
+                    nRead = nRead + SerialPort.Read(Buffer106, nRead, Buffer106.Length - nRead)
                 End While
             Catch ex As Exception
             End Try
@@ -1488,7 +1488,7 @@ Partial Public Class Form1
         ' between the two loops.
         While Hex(Buffer106(0)) <> "10" And hh < 136
 
-            hh = hh + 1 : toplam8aa1 = toplam8aa1 + 1 : toplam8aa1 = Hex(toplam8aa1)
+            hh = hh + 1 : toplam8aa1 = toplam8aa1 + 1 : toplam8aa1 = Hex(toplam8aa1 And &HFF)
             toplam8aa1 = "&H" & toplam8aa1
             Dim yText4 = New Byte(209) {}
             yText4(0) = &H68 'START
@@ -1703,9 +1703,10 @@ Partial Public Class Form1
             yText4(209) = &H16 'END
             SerialPort.Write(yText4, 0, yText4.Length)
             System.Threading.Thread.Sleep(200)
+            Dim nRead As Integer = 0
             Try
-                While Buffer106(1024) <> -1
-                    SerialPort.Read(Buffer106, 0, Buffer106.Length)
+                While Buffer106(1024) <> -1 And nRead < Buffer106.Length
+                    nRead = nRead + SerialPort.Read(Buffer106, nRead, Buffer106.Length - nRead)
                 End While
             Catch ex As Exception
             End Try
@@ -2881,10 +2882,9 @@ Partial Public Class Form1
         Dim Buffer244 As Byte() = New Byte(1024) {}
         ProgressBar5.Value = ProgressBar5.Value + 1
         ' Same stop rule as the first search: a 0x10 reply or 136 passes. The candidates run from
-        ' byt2+4 down to byt2-131, and each must stay within 0 to 255 or the checksum assignment
-        ' throws.
+        ' byt2+4 down to byt2-131, each kept to its low byte so it lies within 0 to 255.
         While Hex(Buffer244(0)) <> "10" And hh < 136
-            hh = hh + 1 : toplam10aa1 = toplam10aa1 - 1 : toplam10aa1 = Hex(toplam10aa1)
+            hh = hh + 1 : toplam10aa1 = toplam10aa1 - 1 : toplam10aa1 = Hex(toplam10aa1 And &HFF)
             toplam10aa1 = "&H" & toplam10aa1
             ' Second telegram: the length is 0xA9 = 169, the body is indexes 4 to 172, the
             ' checksum is at 173 and the array has 175 bytes. From index 26 on there are 21
@@ -3064,15 +3064,16 @@ Partial Public Class Form1
             yText5(170) = yPhaseDirectionalFunctionC21
             yText5(171) = &HD
             yText5(172) = &HA
-            ' The candidate checksum string converts to a byte here. A value outside 0 to 255
-            ' throws into the outer handler.
+            ' The candidate checksum string converts to a byte here. It is always within 0 to
+            ' 255.
             yText5(173) = toplam10aa1
             yText5(174) = &H16 'END
             SerialPort.Write(yText5, 0, yText5.Length)
             System.Threading.Thread.Sleep(200)
+            Dim nRead As Integer = 0
             Try
-                While Buffer244(1024) <> -1
-                    SerialPort.Read(Buffer244, 0, Buffer244.Length)
+                While Buffer244(1024) <> -1 And nRead < Buffer244.Length
+                    nRead = nRead + SerialPort.Read(Buffer244, nRead, Buffer244.Length - nRead)
                 End While
             Catch ex As Exception
             End Try
@@ -3085,7 +3086,7 @@ Partial Public Class Form1
         ' passes.
         While Hex(Buffer244(0)) <> "10" And hh < 136
 
-            hh = hh + 1 : toplam10aa1 = toplam10aa1 + 1 : toplam10aa1 = Hex(toplam10aa1)
+            hh = hh + 1 : toplam10aa1 = toplam10aa1 + 1 : toplam10aa1 = Hex(toplam10aa1 And &HFF)
             toplam10aa1 = "&H" & toplam10aa1
             Dim yText5 = New Byte(174) {}
             yText5(0) = &H68 'START
@@ -3265,9 +3266,10 @@ Partial Public Class Form1
             yText5(174) = &H16 'END
             SerialPort.Write(yText5, 0, yText5.Length)
             System.Threading.Thread.Sleep(200)
+            Dim nRead As Integer = 0
             Try
-                While Buffer244(1024) <> -1
-                    SerialPort.Read(Buffer244, 0, Buffer244.Length)
+                While Buffer244(1024) <> -1 And nRead < Buffer244.Length
+                    nRead = nRead + SerialPort.Read(Buffer244, nRead, Buffer244.Length - nRead)
                 End While
             Catch ex As Exception
             End Try
@@ -3280,7 +3282,14 @@ Partial Public Class Form1
         Timer1.Enabled = True
         Button6.Enabled = True
         Button9.Enabled = False
+        If Hex(Buffer106(0)) <> "10" Or Hex(Buffer244(0)) <> "10" Then
+            MsgBox("Röle ayarları onaylamadı. Ayarlar gönderilemedi.", MsgBoxStyle.OkOnly, "SYBERA Enerji")
+        End If
     Catch ex As Exception
+        Try
+            If SerialPort.IsOpen Then SerialPort.Close()
+        Catch closeEx As Exception
+        End Try
         ProgressBar5.Visible = False
         ProgressBar5.Value = 0
         Button9.Enabled = False
