@@ -78,7 +78,7 @@ Partial Public Class Form1
         End If
     End Sub
     Public Function StringToHex(ByVal str As String) As String
-        Dim sTemp As String
+        Dim sTemp As String = ""
         For i As Integer = 0 To str.Length - 1
             ' Each character becomes its character code in uppercase hex, followed by a space. For
             ' example, "AB" gives "41 42" after the trailing space is trimmed.
