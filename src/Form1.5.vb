@@ -15,6 +15,43 @@ Partial Public Class Form1
         ' Edits go straight into ekran.Text, one statement at a time, so a failure part way
         ' through leaves the text partly changed until the Catch block restores it.
         Try
+            ' Every label that the edits below look for must be in the text. For a missing one
+            ' IndexOf gives -1, and its value would be written near the start of the text
+            ' instead, so the file is reported as damaged before anything is changed.
+            For Each etiket As String In {"23;IP>Egri;", "28;IP>>Egri;", "37;IE>Egri;",
+                                          "42;IE>>Egri;", "51;3Io>Egri;", "56;3Io>>Egri;",
+                                          "74;IP>Egri;", "79;IP>>Egri;", "88;IE>Egri;",
+                                          "93;IE>>Egri;", "102;3Io>Egri;", "107;3Io>>Egri;",
+                                          "A.Tr.Primeri;", "Kes.Hat.zmn;", "OTK Sayisi;",
+                                          "RESET Zamani;", "OTK zamani1;", "OTK zamani2;",
+                                          "OTK zamani3;", "OTK zamani4;", "1;2;21;IP>;",
+                                          "22;IP>TZC;", "24;IP>E6 S.zmn;", "26;IP>>;",
+                                          "27;IP>>TZC;", "29;IP>>E6 S.zmn;", "31;IP>>>;",
+                                          "32;IP>>>E6 S.zmn;", "15;35;IE>;", "36;IE>TZC;",
+                                          "38;IE>E6 S.Zmn;", "20;40;IE>>;", "41;IE>>TZC;",
+                                          "43;IE>>E6 S.zmn;", "25;45;IE>>>;",
+                                          "26;46;IE>>>E6 S.zmn;", "28;49;3Io>;", "50;3Io>TZC;",
+                                          "52;3Io>E6 S.Zmn;", "33;54;3Io>>;", "34;55;3Io>>TZC;",
+                                          "36;57;3Io>>E6 S.zmn;", "38;59;3Io>>>;",
+                                          "39;60;3Io>>>E6 S.zmn;", "72;IP>;", "73;IP>TZC;",
+                                          "75;IP>E6 S.zmn;", "77;IP>>;", "78;IP>>TZC;",
+                                          "80;IP>>E6 S.zmn;", "82;IP>>>;", "83;IP>>>E6 S.zmn;",
+                                          "86;IE>;", "87;IE>TZC;", "89;IE>E6 S.Zmn;", "91;IE>>;",
+                                          "92;IE>>TZC;", "94;IE>>E6 S.zmn;", "96;IE>>>;",
+                                          "97;IE>>>E6 S.zmn;", "100;3Io>;", "101;3Io>TZC;",
+                                          "103;3Io>E6 S.Zmn;", "105;3Io>>;", "106;3Io>>TZC;",
+                                          "108;3Io>>E6 S.zmn;", "110;3Io>>>;",
+                                          "111;3Io>>>E6 S.zmn;", "Prg.S5;", "Prg.S4;", "Prg.S3;",
+                                          "Prg.S2;", "Prg.S1;", "L7 Kirmizi A;", "L7 Kirmizi B;",
+                                          "L7 Yesil A;", "L7 Yesil B;", "L6 Kirmizi A;",
+                                          "L6 Kirmizi B;", "L6 Yesil A;", "L6 Yesil B;",
+                                          "L5 Kirmizi A;", "L5 Kirmizi B;", "Prg.Kon5  A;",
+                                          "Prg.Kon5. B;", "Prg.Kon4  A;", "Prg.Kon4. B;",
+                                          "Prg.Kon3  A;", "Prg.Kon3. B;", "Prg.Kon2  A;",
+                                          "Prg.Kon2. B;", "Prg.Kon1  A;", "Prg.Kon1. B;",
+                                          "S;Aralik   1.0-200.0S"}
+                If ekran.Text.IndexOf(etiket) < 0 Then Throw New Exception()
+            Next
 
             ' Enable flags are stored as label;1 for on and label;2 for off. Replace changes every
             ' occurrence of the pattern in the text, not only the first. It does nothing if

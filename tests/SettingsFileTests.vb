@@ -121,6 +121,10 @@ Public Class SettingsFileTests
                 Assert.Equal({"Seçilen ayar dosyası bozulmuş."}, FormDriver.AnswerModals(Sub() form.Button2.PerformClick()))
                 Assert.Equal(broken, form.ekran.Text)
                 Assert.False(form.btnSaveTextFile.Enabled)
+                ' So does a curve label that is not found, instead of its digit going elsewhere.
+                form.ekran.Text = IO.File.ReadAllText(Sample).Replace("23;IP>Egri;", "23;IP>EGRI;")
+                Assert.Equal({"Seçilen ayar dosyası bozulmuş."}, FormDriver.AnswerModals(Sub() form.Button2.PerformClick()))
+                Assert.Equal(broken, form.ekran.Text)
             End Using
         Finally
             IO.File.Delete(file)
