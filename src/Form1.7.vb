@@ -484,9 +484,10 @@ Partial Public Class Form1
             ' CheckBox305) drive Panel3, and positions 8 and 9 go to CheckBox152 and CheckBox149.
             CheckBox160.CheckState = CheckState.Checked
 
-            ' Panel3 is not hidden before this group. A "1" in positions 5 to 7 turns it on, and
-            ' it is turned off only by the Else of the CheckBox306 block, when the string ends
-            ' before position 6.
+            ' Panel3 is hidden before this group. A "1" in positions 5 to 7 turns it on, and
+            ' the Else of the CheckBox306 block also hides it when the string ends before
+            ' position 6.
+            Panel3.Visible = False
             CheckBox304.Checked = False
             If binaryl7ka.Text.Length > 0 Then
                 binaryl7ka.Text = binaryl7ka.Text.Remove(binaryl7ka.Text.Length - 1, 1)
@@ -551,6 +552,7 @@ Partial Public Class Form1
             ' CheckBox308) drive Panel4 in the same way as Panel3, and positions 14 and 15 go to
             ' CheckBox151 and CheckBox148.
             CheckBox1.CheckState = CheckState.Checked
+            Panel4.Visible = False
 
             CheckBox307.Checked = False
             If binaryl7ka.Text.Length > 0 Then
@@ -772,9 +774,10 @@ Partial Public Class Form1
             End If
 
             ' Positions 5, 6 and 7 go to CheckBox5, CheckBox13 and CheckBox12, and positions 8 and
-            ' 9 to CheckBox10 and CheckBox114. Panel5 is not hidden beforehand; only the Else of
-            ' the CheckBox13 block hides it.
+            ' 9 to CheckBox10 and CheckBox114. Panel5 is hidden beforehand and recomputed from
+            ' positions 5 to 7.
             CheckBox118.CheckState = CheckState.Checked
+            Panel5.Visible = False
             CheckBox5.Checked = False
             If binaryl7ya.Text.Length > 0 Then
                 binaryl7ya.Text = binaryl7ya.Text.Remove(binaryl7ya.Text.Length - 1, 1)
@@ -834,6 +837,7 @@ Partial Public Class Form1
             ' Positions 11, 12 and 13 go to CheckBox2, CheckBox4 and CheckBox3 and drive Panel2.
             ' Positions 14 and 15 go to CheckBox9 and CheckBox113.
             CheckBox19.CheckState = CheckState.Checked
+            Panel2.Visible = False
 
             CheckBox2.Checked = False
             If binaryl7ya.Text.Length > 0 Then
@@ -1044,9 +1048,10 @@ Partial Public Class Form1
             End If
 
             ' Positions 5, 6 and 7 go to CheckBox86, CheckBox88 and CheckBox87 and drive Panel8.
-            ' Positions 8 and 9 go to CheckBox83 and CheckBox106. Panel8 is hidden only by the
-            ' Else of the CheckBox88 block.
+            ' Positions 8 and 9 go to CheckBox83 and CheckBox106. Panel8 is hidden first and
+            ' recomputed from positions 5 to 7.
             CheckBox121.CheckState = CheckState.Checked
+            Panel8.Visible = False
             CheckBox86.Checked = False
             If binaryl6ka.Text.Length > 0 Then
                 binaryl6ka.Text = binaryl6ka.Text.Remove(binaryl6ka.Text.Length - 1, 1)
@@ -1105,6 +1110,7 @@ Partial Public Class Form1
             ' Positions 11, 12 and 13 go to CheckBox17, CheckBox85 and CheckBox18 and drive
             ' Panel7. Positions 14 and 15 go to CheckBox82 and CheckBox105.
             CheckBox92.CheckState = CheckState.Checked
+            Panel7.Visible = False
 
             CheckBox17.Checked = False
             If binaryl6ka.Text.Length > 0 Then
@@ -1323,6 +1329,7 @@ Partial Public Class Form1
             ' Positions 5, 6 and 7 go to CheckBox61, CheckBox63 and CheckBox62 and drive Panel11.
             ' Positions 8 and 9 go to CheckBox56 and CheckBox79.
             CheckBox124.CheckState = CheckState.Checked
+            Panel11.Visible = False
             CheckBox61.Checked = False
             If binaryl6ya.Text.Length > 0 Then
                 binaryl6ya.Text = binaryl6ya.Text.Remove(binaryl6ya.Text.Length - 1, 1)
@@ -1383,6 +1390,7 @@ Partial Public Class Form1
             ' Positions 11, 12 and 13 go to CheckBox58, CheckBox60 and CheckBox59 and drive
             ' Panel10. Positions 14 and 15 go to CheckBox55 and CheckBox78.
             CheckBox65.CheckState = CheckState.Checked
+            Panel10.Visible = False
 
 
             CheckBox58.Checked = False
@@ -1598,6 +1606,7 @@ Partial Public Class Form1
             ' Positions 5, 6 and 7 go to CheckBox34, CheckBox36 and CheckBox35 and drive Panel14.
             ' Positions 8 and 9 go to CheckBox29 and CheckBox52.
             CheckBox127.CheckState = CheckState.Checked
+            Panel14.Visible = False
             CheckBox34.Checked = False
             If binaryl5ka.Text.Length > 0 Then
                 binaryl5ka.Text = binaryl5ka.Text.Remove(binaryl5ka.Text.Length - 1, 1)
@@ -1656,6 +1665,7 @@ Partial Public Class Form1
             ' Positions 11, 12 and 13 go to CheckBox31, CheckBox33 and CheckBox32 and drive
             ' Panel13. Positions 14 and 15 go to CheckBox22 and CheckBox51.
             CheckBox38.CheckState = CheckState.Checked
+            Panel13.Visible = False
 
             CheckBox31.Checked = False
             If binaryl5ka.Text.Length > 0 Then
@@ -1873,6 +1883,7 @@ Partial Public Class Form1
             ' Positions 5, 6 and 7 go to CheckBox126, CheckBox133 and CheckBox132 and drive
             ' Panel17. Positions 8 and 9 go to CheckBox130 and CheckBox175.
             CheckBox156.CheckState = CheckState.Checked
+            Panel17.Visible = False
             CheckBox126.Checked = False
             If binarycikis5a.Text.Length > 0 Then
                 binarycikis5a.Text = binarycikis5a.Text.Remove(binarycikis5a.Text.Length - 1, 1)
@@ -1932,6 +1943,7 @@ Partial Public Class Form1
             ' Positions 11, 12 and 13 go to CheckBox117, CheckBox123 and CheckBox120 and drive
             ' Panel16. Positions 14 and 15 go to CheckBox129 and CheckBox174.
             CheckBox155.CheckState = CheckState.Checked
+            Panel16.Visible = False
 
             CheckBox117.Checked = False
             If binarycikis5a.Text.Length > 0 Then
@@ -2147,6 +2159,7 @@ Partial Public Class Form1
             ' Positions 5, 6 and 7 go to CheckBox178, CheckBox180 and CheckBox179 and drive
             ' Panel20. Positions 8 and 9 go to CheckBox182 and CheckBox208.
             CheckBox191.CheckState = CheckState.Checked
+            Panel20.Visible = False
             CheckBox178.Checked = False
             If binarycikis4a.Text.Length > 0 Then
                 binarycikis4a.Text = binarycikis4a.Text.Remove(binarycikis4a.Text.Length - 1, 1)
@@ -2207,6 +2220,7 @@ Partial Public Class Form1
             ' Positions 11, 12 and 13 go to CheckBox158, CheckBox177 and CheckBox159 and drive
             ' Panel19. Positions 14 and 15 go to CheckBox181 and CheckBox207.
             CheckBox190.CheckState = CheckState.Checked
+            Panel19.Visible = False
             CheckBox158.Checked = False
             If binarycikis4a.Text.Length > 0 Then
                 binarycikis4a.Text = binarycikis4a.Text.Remove(binarycikis4a.Text.Length - 1, 1)
@@ -2422,6 +2436,7 @@ Partial Public Class Form1
             ' Positions 5, 6 and 7 go to CheckBox211, CheckBox213 and CheckBox212 and drive
             ' Panel23. Positions 8 and 9 go to CheckBox215 and CheckBox238.
             CheckBox221.CheckState = CheckState.Checked
+            Panel23.Visible = False
             CheckBox211.Checked = False
             If binarycikis3a.Text.Length > 0 Then
                 binarycikis3a.Text = binarycikis3a.Text.Remove(binarycikis3a.Text.Length - 1, 1)
@@ -2481,6 +2496,7 @@ Partial Public Class Form1
             ' Positions 11, 12 and 13 go to CheckBox193, CheckBox210 and CheckBox194 and drive
             ' Panel22. Positions 14 and 15 go to CheckBox214 and CheckBox237.
             CheckBox220.CheckState = CheckState.Checked
+            Panel22.Visible = False
 
             CheckBox193.Checked = False
             If binarycikis3a.Text.Length > 0 Then
@@ -2696,6 +2712,7 @@ Partial Public Class Form1
             ' Positions 5, 6 and 7 go to CheckBox241, CheckBox243 and CheckBox242 and drive
             ' Panel26. Positions 8 and 9 go to CheckBox245 and CheckBox268.
             CheckBox251.CheckState = CheckState.Checked
+            Panel26.Visible = False
             CheckBox241.Checked = False
             If binarycikis2a.Text.Length > 0 Then
                 binarycikis2a.Text = binarycikis2a.Text.Remove(binarycikis2a.Text.Length - 1, 1)
@@ -2755,6 +2772,7 @@ Partial Public Class Form1
             ' Positions 11, 12 and 13 go to CheckBox223, CheckBox240 and CheckBox224 and drive
             ' Panel25. Positions 14 and 15 go to CheckBox244 and CheckBox267.
             CheckBox250.CheckState = CheckState.Checked
+            Panel25.Visible = False
 
             CheckBox223.Checked = False
             If binarycikis2a.Text.Length > 0 Then
@@ -2972,6 +2990,7 @@ Partial Public Class Form1
             ' Positions 5, 6 and 7 go to CheckBox271, CheckBox273 and CheckBox272 and drive
             ' Panel29. Positions 8 and 9 go to CheckBox275 and CheckBox298.
             CheckBox281.CheckState = CheckState.Checked
+            Panel29.Visible = False
             CheckBox271.Checked = False
             If binarycikis1a.Text.Length > 0 Then
                 binarycikis1a.Text = binarycikis1a.Text.Remove(binarycikis1a.Text.Length - 1, 1)
@@ -3031,6 +3050,7 @@ Partial Public Class Form1
             ' Positions 11, 12 and 13 go to CheckBox253, CheckBox270 and CheckBox254 and drive
             ' Panel28. Positions 14 and 15 go to CheckBox274 and CheckBox297.
             CheckBox280.CheckState = CheckState.Checked
+            Panel28.Visible = False
             CheckBox253.Checked = False
             If binarycikis1a.Text.Length > 0 Then
                 binarycikis1a.Text = binarycikis1a.Text.Remove(binarycikis1a.Text.Length - 1, 1)

@@ -42,9 +42,11 @@ Public Class SettingsFileTests
             ' IP>Aktif -G1;2 and 3Io>Aktif -G1;1: the second and the first button of their pairs.
             Assert.True(form.RadioButton8.Checked)
             Assert.True(form.RadioButton20.Checked)
-            ' IP>Egri;3 scrolls ListBox6 to item 2; IP>TZC;0,15 is 0.15 in the Turkish culture.
+            ' IP>Egri;3 scrolls ListBox6 to item 2; IP>TZC;0,15 and OTK zamani1;0,5 are 0.15 and
+            ' 0.5 in the Turkish culture.
             Assert.Equal(2, form.ListBox6.TopIndex)
             Assert.Equal(0.15D, form.NumericUpDown12.Value)
+            Assert.Equal(0.5D, form.NumericUpDown6.Value)
             ' L7 Kirmizi A;34829 has bits 0, 2, 3, 11 and 15 set.
             Assert.Equal({True, False, True, True, False, True, True},
                          {form.CheckBox6, form.CheckBox7, form.CheckBox8, form.CheckBox153, form.CheckBox150, form.CheckBox307, form.CheckBox148}.Select(Function(c) c.Checked))
