@@ -295,7 +295,7 @@ Partial Public Class Form1
                 Do While Not myResult26(220) = -1
                     SerialPort.Read(myResult26, 0, myResult26.Length)
                 Loop
-            Catch ex As Exception
+            Catch ex As TimeoutException
             End Try
 
 
@@ -372,8 +372,13 @@ Partial Public Class Form1
         Catch ex As Exception
 
             ' Reached when a step outside the inner Catch blocks fails, such as a Write after the
-            ' link drops. Button4 and Button6 are disabled and GroupBox47 is shown, and the
-            ' message asks the operator to restart the program.
+            ' link drops, or when the last read fails other than by a timeout. The port is
+            ' closed, Button4 and Button6 are disabled and GroupBox47 is shown, and the message
+            ' asks the operator to restart the program.
+            Try
+                If SerialPort.IsOpen Then SerialPort.Close()
+            Catch closeEx As Exception
+            End Try
             ProgressBar1.Visible = False
             ProgressBar1.Value = 0
             Button6.Enabled = False
