@@ -396,7 +396,7 @@ Partial Public Class Form1
         End Try
     End Sub
     ''' <summary>
-    ''' Arms the tab clicks in Form1.11.vb, which then scroll the lists from the codes that
+    ''' Arms the tab clicks in Form1.TabClicks.vb, which then scroll the lists from the codes that
     ''' Button4_Click read into TextBox1.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
