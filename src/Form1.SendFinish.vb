@@ -20,18 +20,18 @@ Partial Public Class Form1
         ' These hold "&H" hex strings. Option Strict Off converts them to Byte when they are
         ' stored into a frame, so "&H5E" is sent as 94. Any of them left unassigned is Nothing at
         ' that point.
-        Dim yHarmonicOrderAp0, yHarmonicOrderApFunctionT0, yHarmonicOrderApFunctionC0, yPhaseDirectionalOrderAp0, yPhaseDirectionalFunctionT0, yPhaseDirectionalFunctionC0 As String
-        Dim yHarmonicOrderAp1, yHarmonicOrderApFunctionT1, yHarmonicOrderApFunctionC1, yPhaseDirectionalOrderAp1, yPhaseDirectionalFunctionT1, yPhaseDirectionalFunctionC1 As String
-        Dim yHarmonicOrderAp2, yHarmonicOrderApFunctionT2, yHarmonicOrderApFunctionC2, yHarmonicOrderApFunctionD2 As String
-        Dim yHarmonicOrderAp3, yHarmonicOrderApFunctionT3, yHarmonicOrderApFunctionC3, yPhaseDirectionalOrderAp3, yPhaseDirectionalFunctionT3, yPhaseDirectionalFunctionC3 As String
-        Dim yHarmonicOrderAp4, yHarmonicOrderApFunctionT4, yHarmonicOrderApFunctionC4, yPhaseDirectionalOrderAp4, yPhaseDirectionalFunctionT4, yPhaseDirectionalFunctionC4 As String
-        Dim yHarmonicOrderAp5, yHarmonicOrderApFunctionT5, yHarmonicOrderApFunctionC5, yHarmonicOrderApFunctionD5 As String
-        Dim yHarmonicOrderAp14, yHarmonicOrderApFunctionT14, yHarmonicOrderApFunctionC14, yPhaseDirectionalOrderAp14, yPhaseDirectionalFunctionT14, yPhaseDirectionalFunctionC14 As String
-        Dim yHarmonicOrderAp15, yHarmonicOrderApFunctionT15, yHarmonicOrderApFunctionC15, yPhaseDirectionalOrderAp15, yPhaseDirectionalFunctionT15, yPhaseDirectionalFunctionC15 As String
-        Dim yHarmonicOrderAp16, yHarmonicOrderApFunctionT16, yHarmonicOrderApFunctionC16, yHarmonicOrderApFunctionD16 As String
-        Dim yHarmonicOrderAp17, yPhaseDirectionalOrderAp17, yPhaseDirectionalFunctionT17, yPhaseDirectionalFunctionC17 As String
-        Dim yPhaseDirectionalFunctionT18, yPhaseDirectionalFunctionC18, yPhaseDirectionalFunctionT19, yPhaseDirectionalFunctionC19 As String
-        Dim yPhaseDirectionalFunctionT20, yPhaseDirectionalFunctionC20, yPhaseDirectionalFunctionT21, yPhaseDirectionalFunctionC21 As String
+        Dim RadioButton42Deger, NumericUpDown58Deger, NumericUpDown57Deger, ListBox17Deger, NumericUpDown56Alt, NumericUpDown56Ust As String
+        Dim RadioButton40Deger, NumericUpDown55Deger, NumericUpDown54Deger, ListBox16Deger, NumericUpDown53Alt, NumericUpDown53Ust As String
+        Dim RadioButton38Deger, NumericUpDown52Alt, NumericUpDown52Ust, NumericUpDown51Deger As String
+        Dim RadioButton26Deger, NumericUpDown37Deger, NumericUpDown36Deger, ListBox12Deger, NumericUpDown35Alt, NumericUpDown35Ust As String
+        Dim RadioButton28Deger, NumericUpDown40Deger, NumericUpDown39Deger, ListBox13Deger, NumericUpDown38Alt, NumericUpDown38Ust As String
+        Dim RadioButton30Deger, NumericUpDown42Alt, NumericUpDown42Ust, NumericUpDown41Deger As String
+        Dim RadioButton32Deger, NumericUpDown45Deger, NumericUpDown44Deger, ListBox14Deger, NumericUpDown43Alt, NumericUpDown43Ust As String
+        Dim RadioButton34Deger, NumericUpDown48Deger, NumericUpDown47Deger, ListBox15Deger, NumericUpDown46Alt, NumericUpDown46Ust As String
+        Dim RadioButton36Deger, NumericUpDown50Alt, NumericUpDown50Ust, NumericUpDown49Deger As String
+        Dim RadioButton5Deger, NumericUpDown5Deger, NumericUpDown6Alt, NumericUpDown6Ust As String
+        Dim NumericUpDown10Alt, NumericUpDown10Ust, NumericUpDown9Alt, NumericUpDown9Ust As String
+        Dim NumericUpDown8Alt, NumericUpDown8Ust, NumericUpDown7Alt, NumericUpDown7Ust As String
     Try
         Try
 
@@ -58,13 +58,13 @@ Partial Public Class Form1
         End Try
         ' Short frame layout: 0x10, two data bytes, their sum modulo 256, then 0x16. Here 0x40 +
         ' 0x01 = 0x41. If byte 1 or byte 2 changes, byte 3 must change with it.
-        Dim RXBuffer0 As Byte() = New Byte(4) {}
-        RXBuffer0(0) = 16
-        RXBuffer0(1) = 64
-        RXBuffer0(2) = 1
-        RXBuffer0(3) = 65
-        RXBuffer0(4) = 22
-        SerialPort.Write(RXBuffer0, 0, RXBuffer0.Length)
+        Dim TXBuffer0 As Byte() = New Byte(4) {}
+        TXBuffer0(0) = 16
+        TXBuffer0(1) = 64
+        TXBuffer0(2) = 1
+        TXBuffer0(3) = 65
+        TXBuffer0(4) = 22
+        SerialPort.Write(TXBuffer0, 0, TXBuffer0.Length)
 
         ' Reply drain used after every send. A Byte is always 0 to 255 and never equals -1, so
         ' this condition is always true. The loop ends only when Read throws, for example with a
@@ -100,13 +100,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer1 As Byte() = New Byte(4) {}
-        RXBuffer1(0) = 16
-        RXBuffer1(1) = 90
-        RXBuffer1(2) = 1
-        RXBuffer1(3) = 91
-        RXBuffer1(4) = 22
-        SerialPort.Write(RXBuffer1, 0, RXBuffer1.Length)
+        Dim TXBuffer1 As Byte() = New Byte(4) {}
+        TXBuffer1(0) = 16
+        TXBuffer1(1) = 90
+        TXBuffer1(2) = 1
+        TXBuffer1(3) = 91
+        TXBuffer1(4) = 22
+        SerialPort.Write(TXBuffer1, 0, TXBuffer1.Length)
 
         Dim Buffer3 As Byte() = New Byte(1024) {}
         Try
@@ -134,13 +134,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer2 As Byte() = New Byte(4) {}
-        RXBuffer2(0) = 16
-        RXBuffer2(1) = 90
-        RXBuffer2(2) = 1
-        RXBuffer2(3) = 91
-        RXBuffer2(4) = 22
-        SerialPort.Write(RXBuffer2, 0, RXBuffer2.Length)
+        Dim TXBuffer2 As Byte() = New Byte(4) {}
+        TXBuffer2(0) = 16
+        TXBuffer2(1) = 90
+        TXBuffer2(2) = 1
+        TXBuffer2(3) = 91
+        TXBuffer2(4) = 22
+        SerialPort.Write(TXBuffer2, 0, TXBuffer2.Length)
 
         Dim Buffer5 As Byte() = New Byte(1024) {}
         Try
@@ -166,13 +166,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer3 As Byte() = New Byte(4) {}
-        RXBuffer3(0) = 16
-        RXBuffer3(1) = 90
-        RXBuffer3(2) = 1
-        RXBuffer3(3) = 91
-        RXBuffer3(4) = 22
-        SerialPort.Write(RXBuffer3, 0, RXBuffer3.Length)
+        Dim TXBuffer3 As Byte() = New Byte(4) {}
+        TXBuffer3(0) = 16
+        TXBuffer3(1) = 90
+        TXBuffer3(2) = 1
+        TXBuffer3(3) = 91
+        TXBuffer3(4) = 22
+        SerialPort.Write(TXBuffer3, 0, TXBuffer3.Length)
 
         Dim Buffer7 As Byte() = New Byte(1024) {}
         Try
@@ -218,13 +218,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer4 As Byte() = New Byte(4) {}
-        RXBuffer4(0) = 16
-        RXBuffer4(1) = 90
-        RXBuffer4(2) = 1
-        RXBuffer4(3) = 91
-        RXBuffer4(4) = 22
-        SerialPort.Write(RXBuffer4, 0, RXBuffer4.Length)
+        Dim TXBuffer4 As Byte() = New Byte(4) {}
+        TXBuffer4(0) = 16
+        TXBuffer4(1) = 90
+        TXBuffer4(2) = 1
+        TXBuffer4(3) = 91
+        TXBuffer4(4) = 22
+        SerialPort.Write(TXBuffer4, 0, TXBuffer4.Length)
 
         Dim Buffer9 As Byte() = New Byte(1024) {}
         Try
@@ -269,13 +269,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer5 As Byte() = New Byte(4) {}
-        RXBuffer5(0) = 16
-        RXBuffer5(1) = 90
-        RXBuffer5(2) = 1
-        RXBuffer5(3) = 91
-        RXBuffer5(4) = 22
-        SerialPort.Write(RXBuffer5, 0, RXBuffer5.Length)
+        Dim TXBuffer5 As Byte() = New Byte(4) {}
+        TXBuffer5(0) = 16
+        TXBuffer5(1) = 90
+        TXBuffer5(2) = 1
+        TXBuffer5(3) = 91
+        TXBuffer5(4) = 22
+        SerialPort.Write(TXBuffer5, 0, TXBuffer5.Length)
 
         Dim Buffer11 As Byte() = New Byte(1024) {}
         Try
@@ -313,13 +313,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer6 As Byte() = New Byte(4) {}
-        RXBuffer6(0) = 16
-        RXBuffer6(1) = 90
-        RXBuffer6(2) = 1
-        RXBuffer6(3) = 91
-        RXBuffer6(4) = 22
-        SerialPort.Write(RXBuffer6, 0, RXBuffer6.Length)
+        Dim TXBuffer6 As Byte() = New Byte(4) {}
+        TXBuffer6(0) = 16
+        TXBuffer6(1) = 90
+        TXBuffer6(2) = 1
+        TXBuffer6(3) = 91
+        TXBuffer6(4) = 22
+        SerialPort.Write(TXBuffer6, 0, TXBuffer6.Length)
 
         Dim Buffer13 As Byte() = New Byte(1024) {}
         Try
@@ -345,13 +345,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer7 As Byte() = New Byte(4) {}
-        RXBuffer7(0) = 16
-        RXBuffer7(1) = 90
-        RXBuffer7(2) = 1
-        RXBuffer7(3) = 91
-        RXBuffer7(4) = 22
-        SerialPort.Write(RXBuffer7, 0, RXBuffer7.Length)
+        Dim TXBuffer7 As Byte() = New Byte(4) {}
+        TXBuffer7(0) = 16
+        TXBuffer7(1) = 90
+        TXBuffer7(2) = 1
+        TXBuffer7(3) = 91
+        TXBuffer7(4) = 22
+        SerialPort.Write(TXBuffer7, 0, TXBuffer7.Length)
 
         Dim Buffer15 As Byte() = New Byte(1024) {}
         Try
@@ -377,13 +377,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer8 As Byte() = New Byte(4) {}
-        RXBuffer8(0) = 16
-        RXBuffer8(1) = 90
-        RXBuffer8(2) = 1
-        RXBuffer8(3) = 91
-        RXBuffer8(4) = 22
-        SerialPort.Write(RXBuffer8, 0, RXBuffer8.Length)
+        Dim TXBuffer8 As Byte() = New Byte(4) {}
+        TXBuffer8(0) = 16
+        TXBuffer8(1) = 90
+        TXBuffer8(2) = 1
+        TXBuffer8(3) = 91
+        TXBuffer8(4) = 22
+        SerialPort.Write(TXBuffer8, 0, TXBuffer8.Length)
 
         Dim Buffer17 As Byte() = New Byte(1024) {}
         Try
@@ -409,13 +409,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer9 As Byte() = New Byte(4) {}
-        RXBuffer9(0) = 16
-        RXBuffer9(1) = 90
-        RXBuffer9(2) = 1
-        RXBuffer9(3) = 91
-        RXBuffer9(4) = 22
-        SerialPort.Write(RXBuffer9, 0, RXBuffer9.Length)
+        Dim TXBuffer9 As Byte() = New Byte(4) {}
+        TXBuffer9(0) = 16
+        TXBuffer9(1) = 90
+        TXBuffer9(2) = 1
+        TXBuffer9(3) = 91
+        TXBuffer9(4) = 22
+        SerialPort.Write(TXBuffer9, 0, TXBuffer9.Length)
 
         Dim Buffer19 As Byte() = New Byte(1024) {}
         Try
@@ -441,13 +441,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer10 As Byte() = New Byte(4) {}
-        RXBuffer10(0) = 16
-        RXBuffer10(1) = 90
-        RXBuffer10(2) = 1
-        RXBuffer10(3) = 91
-        RXBuffer10(4) = 22
-        SerialPort.Write(RXBuffer10, 0, RXBuffer10.Length)
+        Dim TXBuffer10 As Byte() = New Byte(4) {}
+        TXBuffer10(0) = 16
+        TXBuffer10(1) = 90
+        TXBuffer10(2) = 1
+        TXBuffer10(3) = 91
+        TXBuffer10(4) = 22
+        SerialPort.Write(TXBuffer10, 0, TXBuffer10.Length)
 
         Dim Buffer21 As Byte() = New Byte(1024) {}
         Try
@@ -473,13 +473,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer11 As Byte() = New Byte(4) {}
-        RXBuffer11(0) = 16
-        RXBuffer11(1) = 90
-        RXBuffer11(2) = 1
-        RXBuffer11(3) = 91
-        RXBuffer11(4) = 22
-        SerialPort.Write(RXBuffer11, 0, RXBuffer11.Length)
+        Dim TXBuffer11 As Byte() = New Byte(4) {}
+        TXBuffer11(0) = 16
+        TXBuffer11(1) = 90
+        TXBuffer11(2) = 1
+        TXBuffer11(3) = 91
+        TXBuffer11(4) = 22
+        SerialPort.Write(TXBuffer11, 0, TXBuffer11.Length)
 
         Dim Buffer23 As Byte() = New Byte(1024) {}
         Try
@@ -505,13 +505,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer12 As Byte() = New Byte(4) {}
-        RXBuffer12(0) = 16
-        RXBuffer12(1) = 90
-        RXBuffer12(2) = 1
-        RXBuffer12(3) = 91
-        RXBuffer12(4) = 22
-        SerialPort.Write(RXBuffer12, 0, RXBuffer12.Length)
+        Dim TXBuffer12 As Byte() = New Byte(4) {}
+        TXBuffer12(0) = 16
+        TXBuffer12(1) = 90
+        TXBuffer12(2) = 1
+        TXBuffer12(3) = 91
+        TXBuffer12(4) = 22
+        SerialPort.Write(TXBuffer12, 0, TXBuffer12.Length)
 
         Dim Buffer25 As Byte() = New Byte(1024) {}
         Try
@@ -537,13 +537,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer13 As Byte() = New Byte(4) {}
-        RXBuffer13(0) = 16
-        RXBuffer13(1) = 90
-        RXBuffer13(2) = 1
-        RXBuffer13(3) = 91
-        RXBuffer13(4) = 22
-        SerialPort.Write(RXBuffer13, 0, RXBuffer13.Length)
+        Dim TXBuffer13 As Byte() = New Byte(4) {}
+        TXBuffer13(0) = 16
+        TXBuffer13(1) = 90
+        TXBuffer13(2) = 1
+        TXBuffer13(3) = 91
+        TXBuffer13(4) = 22
+        SerialPort.Write(TXBuffer13, 0, TXBuffer13.Length)
 
         Dim Buffer27 As Byte() = New Byte(1024) {}
         Try
@@ -569,13 +569,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer14 As Byte() = New Byte(4) {}
-        RXBuffer14(0) = 16
-        RXBuffer14(1) = 90
-        RXBuffer14(2) = 1
-        RXBuffer14(3) = 91
-        RXBuffer14(4) = 22
-        SerialPort.Write(RXBuffer14, 0, RXBuffer14.Length)
+        Dim TXBuffer14 As Byte() = New Byte(4) {}
+        TXBuffer14(0) = 16
+        TXBuffer14(1) = 90
+        TXBuffer14(2) = 1
+        TXBuffer14(3) = 91
+        TXBuffer14(4) = 22
+        SerialPort.Write(TXBuffer14, 0, TXBuffer14.Length)
 
         Dim Buffer29 As Byte() = New Byte(1024) {}
         Try
@@ -601,13 +601,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer15 As Byte() = New Byte(4) {}
-        RXBuffer15(0) = 16
-        RXBuffer15(1) = 90
-        RXBuffer15(2) = 1
-        RXBuffer15(3) = 91
-        RXBuffer15(4) = 22
-        SerialPort.Write(RXBuffer15, 0, RXBuffer15.Length)
+        Dim TXBuffer15 As Byte() = New Byte(4) {}
+        TXBuffer15(0) = 16
+        TXBuffer15(1) = 90
+        TXBuffer15(2) = 1
+        TXBuffer15(3) = 91
+        TXBuffer15(4) = 22
+        SerialPort.Write(TXBuffer15, 0, TXBuffer15.Length)
 
         Dim Buffer31 As Byte() = New Byte(1024) {}
         Try
@@ -633,13 +633,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer16 As Byte() = New Byte(4) {}
-        RXBuffer16(0) = 16
-        RXBuffer16(1) = 90
-        RXBuffer16(2) = 1
-        RXBuffer16(3) = 91
-        RXBuffer16(4) = 22
-        SerialPort.Write(RXBuffer16, 0, RXBuffer16.Length)
+        Dim TXBuffer16 As Byte() = New Byte(4) {}
+        TXBuffer16(0) = 16
+        TXBuffer16(1) = 90
+        TXBuffer16(2) = 1
+        TXBuffer16(3) = 91
+        TXBuffer16(4) = 22
+        SerialPort.Write(TXBuffer16, 0, TXBuffer16.Length)
 
         Dim Buffer33 As Byte() = New Byte(1024) {}
         Try
@@ -665,13 +665,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
         ProgressBar5.Value = ProgressBar5.Value + 1
-        Dim RXBuffer17 As Byte() = New Byte(4) {}
-        RXBuffer17(0) = 16
-        RXBuffer17(1) = 90
-        RXBuffer17(2) = 1
-        RXBuffer17(3) = 91
-        RXBuffer17(4) = 22
-        SerialPort.Write(RXBuffer17, 0, RXBuffer17.Length)
+        Dim TXBuffer17 As Byte() = New Byte(4) {}
+        TXBuffer17(0) = 16
+        TXBuffer17(1) = 90
+        TXBuffer17(2) = 1
+        TXBuffer17(3) = 91
+        TXBuffer17(4) = 22
+        SerialPort.Write(TXBuffer17, 0, TXBuffer17.Length)
 
         Dim Buffer35 As Byte() = New Byte(1024) {}
         Try
@@ -697,13 +697,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer18 As Byte() = New Byte(4) {}
-        RXBuffer18(0) = 16
-        RXBuffer18(1) = 90
-        RXBuffer18(2) = 1
-        RXBuffer18(3) = 91
-        RXBuffer18(4) = 22
-        SerialPort.Write(RXBuffer18, 0, RXBuffer18.Length)
+        Dim TXBuffer18 As Byte() = New Byte(4) {}
+        TXBuffer18(0) = 16
+        TXBuffer18(1) = 90
+        TXBuffer18(2) = 1
+        TXBuffer18(3) = 91
+        TXBuffer18(4) = 22
+        SerialPort.Write(TXBuffer18, 0, TXBuffer18.Length)
 
         Dim Buffer37 As Byte() = New Byte(1024) {}
         Try
@@ -729,13 +729,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer19 As Byte() = New Byte(4) {}
-        RXBuffer19(0) = 16
-        RXBuffer19(1) = 90
-        RXBuffer19(2) = 1
-        RXBuffer19(3) = 91
-        RXBuffer19(4) = 22
-        SerialPort.Write(RXBuffer19, 0, RXBuffer19.Length)
+        Dim TXBuffer19 As Byte() = New Byte(4) {}
+        TXBuffer19(0) = 16
+        TXBuffer19(1) = 90
+        TXBuffer19(2) = 1
+        TXBuffer19(3) = 91
+        TXBuffer19(4) = 22
+        SerialPort.Write(TXBuffer19, 0, TXBuffer19.Length)
 
         Dim Buffer39 As Byte() = New Byte(1024) {}
         Try
@@ -761,13 +761,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer20 As Byte() = New Byte(4) {}
-        RXBuffer20(0) = 16
-        RXBuffer20(1) = 90
-        RXBuffer20(2) = 1
-        RXBuffer20(3) = 91
-        RXBuffer20(4) = 22
-        SerialPort.Write(RXBuffer20, 0, RXBuffer20.Length)
+        Dim TXBuffer20 As Byte() = New Byte(4) {}
+        TXBuffer20(0) = 16
+        TXBuffer20(1) = 90
+        TXBuffer20(2) = 1
+        TXBuffer20(3) = 91
+        TXBuffer20(4) = 22
+        SerialPort.Write(TXBuffer20, 0, TXBuffer20.Length)
 
         Dim Buffer41 As Byte() = New Byte(1024) {}
         Try
@@ -793,13 +793,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
         ProgressBar5.Value = ProgressBar5.Value + 1
-        Dim RXBuffer21 As Byte() = New Byte(4) {}
-        RXBuffer21(0) = 16
-        RXBuffer21(1) = 90
-        RXBuffer21(2) = 1
-        RXBuffer21(3) = 91
-        RXBuffer21(4) = 22
-        SerialPort.Write(RXBuffer21, 0, RXBuffer21.Length)
+        Dim TXBuffer21 As Byte() = New Byte(4) {}
+        TXBuffer21(0) = 16
+        TXBuffer21(1) = 90
+        TXBuffer21(2) = 1
+        TXBuffer21(3) = 91
+        TXBuffer21(4) = 22
+        SerialPort.Write(TXBuffer21, 0, TXBuffer21.Length)
 
         Dim Buffer43 As Byte() = New Byte(1024) {}
         Try
@@ -829,8 +829,8 @@ Partial Public Class Form1
         ' Start of the fields for the first telegram. The radio button gives 1 or 2 in record
         ' 0x47, index 29. The "&H" prefix is removed so the digit can be read as a decimal number
         ' for the sum. That only works because every value here is a single digit.
-        If RadioButton42.Checked Then yHarmonicOrderAp0 = "&H1" Else yHarmonicOrderAp0 = "&H2"
-        toplam7.Text = yHarmonicOrderAp0 : toplam7.Text = toplam7.Text.Remove(0, 2)
+        If RadioButton42.Checked Then RadioButton42Deger = "&H1" Else RadioButton42Deger = "&H2"
+        toplam7.Text = RadioButton42Deger : toplam7.Text = toplam7.Text.Remove(0, 2)
         ' data2b adds up the value of every field in the first telegram. It starts at 0 as an
         ' Integer local.
         Dim sayi As Integer = toplam7.Text : data2b = data2b + sayi
@@ -840,7 +840,7 @@ Partial Public Class Form1
         atemp.Text = NumericUpDown58.Value
         atemp1.Text = Hex(atemp.Text)
         atemp2.Text = "&H" & atemp1.Text
-        yHarmonicOrderApFunctionT0 = atemp2.Text
+        NumericUpDown58Deger = atemp2.Text
         Dim sayi1 As Integer = atemp.Text : data2b = data2b + sayi1
 
         ' Record 0x49, index 43. The value is scaled by 100 into a single byte, so only 0 to 2.55
@@ -850,38 +850,38 @@ Partial Public Class Form1
         atemp1.Text = 100 * NumericUpDown57.Value
         atemp2.Text = Hex(atemp1.Text)
         atemp3.Text = "&H" & atemp2.Text
-        yHarmonicOrderApFunctionC0 = atemp3.Text
+        NumericUpDown57Deger = atemp3.Text
         Dim sayi2 As Integer = atemp1.Text : data2b = data2b + sayi2
         ' Uses TopIndex, the first visible row of the list, not the selected row. Rows 0 to 5 map
         ' to 1 to 6. Any other TopIndex leaves the variable as Nothing, and then the Remove(0, 2)
         ' below throws on an empty string.
-        If ListBox17.TopIndex = 0 Then yPhaseDirectionalOrderAp0 = "&H1"
-        If ListBox17.TopIndex = 1 Then yPhaseDirectionalOrderAp0 = "&H2"
-        If ListBox17.TopIndex = 2 Then yPhaseDirectionalOrderAp0 = "&H3"
-        If ListBox17.TopIndex = 3 Then yPhaseDirectionalOrderAp0 = "&H4"
-        If ListBox17.TopIndex = 4 Then yPhaseDirectionalOrderAp0 = "&H5"
-        If ListBox17.TopIndex = 5 Then yPhaseDirectionalOrderAp0 = "&H6"
-        toplam7.Text = yPhaseDirectionalOrderAp0 : toplam7.Text = toplam7.Text.Remove(0, 2)
+        If ListBox17.TopIndex = 0 Then ListBox17Deger = "&H1"
+        If ListBox17.TopIndex = 1 Then ListBox17Deger = "&H2"
+        If ListBox17.TopIndex = 2 Then ListBox17Deger = "&H3"
+        If ListBox17.TopIndex = 3 Then ListBox17Deger = "&H4"
+        If ListBox17.TopIndex = 4 Then ListBox17Deger = "&H5"
+        If ListBox17.TopIndex = 5 Then ListBox17Deger = "&H6"
+        toplam7.Text = ListBox17Deger : toplam7.Text = toplam7.Text.Remove(0, 2)
         Dim sayi3 As Integer = toplam7.Text : data2b = data2b + sayi3
 
-        ' Two-byte setting: the value times 100 is split into a low byte (T) and a high byte (C).
-        ' The low byte goes first, at indexes 57 and 58 of record 0x4B. Example: 3.5 gives 350,
-        ' which is "15E" in hex, so C = "&H1" and T = "&H5E".
+        ' Two-byte setting: the value times 100 is split into a low byte (Alt) and a high byte
+        ' (Ust). The low byte goes first, at indexes 57 and 58 of record 0x4B. Example: 3.5 gives
+        ' 350, which is "15E" in hex, so Ust = "&H1" and Alt = "&H5E".
         atemp.Text = NumericUpDown56.Value : atemp.Text = 100 * atemp.Text
         atemp1.Text = Hex(atemp.Text)
         ' One or two hex digits means the value is 255 or less, so the high byte is 0.
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT0 = atemp2.Text
+            NumericUpDown56Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC0 = "&H0"
+            NumericUpDown56Ust = "&H0"
         End If
 
         ' Three hex digits: the first digit is the high byte and the last two are the low byte.
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC0 = atemp3.Text
+            NumericUpDown56Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             ' Dropping a leading zero does not change the byte, because "&H05" and "&H5" convert
@@ -889,27 +889,27 @@ Partial Public Class Form1
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT0 = atemp5.Text
+                NumericUpDown56Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT0 = atemp5.Text
+            NumericUpDown56Alt = atemp5.Text
         End If
 
         ' Four hex digits cover 0x1000 to 0xFFFF. For values of 65536 or more (a setting of 655.36
-        ' or more) none of these branches assigns T or C.
+        ' or more) none of these branches assigns Alt or Ust.
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC0 = atemp3.Text
+            NumericUpDown56Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT0 = atemp5.Text
+                NumericUpDown56Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT0 = atemp5.Text
+            NumericUpDown56Alt = atemp5.Text
         End If
         ' The checksum sum gets the whole scaled value, 350 in the example, not the two bytes. The
         ' 255 reduction further down accounts for the difference.
@@ -917,30 +917,30 @@ Partial Public Class Form1
 
         ' Group 1 follows the same pattern as group 0: record 0x4C at index 64, then 0x4D at 71
         ' unscaled, 0x4E at 78 scaled by 100.
-        If RadioButton40.Checked Then yHarmonicOrderAp1 = "&H1" Else yHarmonicOrderAp1 = "&H2"
-        toplam7.Text = yHarmonicOrderAp1 : toplam7.Text = toplam7.Text.Remove(0, 2)
+        If RadioButton40.Checked Then RadioButton40Deger = "&H1" Else RadioButton40Deger = "&H2"
+        toplam7.Text = RadioButton40Deger : toplam7.Text = toplam7.Text.Remove(0, 2)
         Dim sayi5 As Integer = toplam7.Text : data2b = data2b + sayi5
 
         atemp.Text = NumericUpDown55.Value
         atemp1.Text = Hex(atemp.Text)
         atemp2.Text = "&H" & atemp1.Text
-        yHarmonicOrderApFunctionT1 = atemp2.Text
+        NumericUpDown55Deger = atemp2.Text
         Dim sayi6 As Integer = atemp.Text : data2b = data2b + sayi6
 
         atemp.Text = NumericUpDown54.Value
         atemp1.Text = 100 * NumericUpDown54.Value
         atemp2.Text = Hex(atemp1.Text)
         atemp3.Text = "&H" & atemp2.Text
-        yHarmonicOrderApFunctionC1 = atemp3.Text
+        NumericUpDown54Deger = atemp3.Text
         Dim sayi7 As Integer = atemp1.Text : data2b = data2b + sayi7
         ' Record 0x4F, index 85, with the same TopIndex mapping as ListBox17.
-        If ListBox16.TopIndex = 0 Then yPhaseDirectionalOrderAp1 = "&H1"
-        If ListBox16.TopIndex = 1 Then yPhaseDirectionalOrderAp1 = "&H2"
-        If ListBox16.TopIndex = 2 Then yPhaseDirectionalOrderAp1 = "&H3"
-        If ListBox16.TopIndex = 3 Then yPhaseDirectionalOrderAp1 = "&H4"
-        If ListBox16.TopIndex = 4 Then yPhaseDirectionalOrderAp1 = "&H5"
-        If ListBox16.TopIndex = 5 Then yPhaseDirectionalOrderAp1 = "&H6"
-        toplam7.Text = yPhaseDirectionalOrderAp1 : toplam7.Text = toplam7.Text.Remove(0, 2)
+        If ListBox16.TopIndex = 0 Then ListBox16Deger = "&H1"
+        If ListBox16.TopIndex = 1 Then ListBox16Deger = "&H2"
+        If ListBox16.TopIndex = 2 Then ListBox16Deger = "&H3"
+        If ListBox16.TopIndex = 3 Then ListBox16Deger = "&H4"
+        If ListBox16.TopIndex = 4 Then ListBox16Deger = "&H5"
+        If ListBox16.TopIndex = 5 Then ListBox16Deger = "&H6"
+        toplam7.Text = ListBox16Deger : toplam7.Text = toplam7.Text.Remove(0, 2)
         Dim sayi8 As Integer = toplam7.Text : data2b = data2b + sayi8
 
         ' Record 0x50 takes this value times 100 split across indexes 92 and 93, low byte first.
@@ -948,45 +948,45 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT1 = atemp2.Text
+            NumericUpDown53Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC1 = "&H0"
+            NumericUpDown53Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC1 = atemp3.Text
+            NumericUpDown53Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT1 = atemp5.Text
+                NumericUpDown53Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT1 = atemp5.Text
+            NumericUpDown53Alt = atemp5.Text
         End If
 
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC1 = atemp3.Text
+            NumericUpDown53Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT1 = atemp5.Text
+                NumericUpDown53Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT1 = atemp5.Text
+            NumericUpDown53Alt = atemp5.Text
         End If
         Dim sayi9 As Integer = atemp.Text : data2b = data2b + sayi9
 
         ' Record 0x51, index 99.
-        If RadioButton38.Checked Then yHarmonicOrderAp2 = "&H1" Else yHarmonicOrderAp2 = "&H2"
-        toplam7.Text = yHarmonicOrderAp2 : toplam7.Text = toplam7.Text.Remove(0, 2)
+        If RadioButton38.Checked Then RadioButton38Deger = "&H1" Else RadioButton38Deger = "&H2"
+        toplam7.Text = RadioButton38Deger : toplam7.Text = toplam7.Text.Remove(0, 2)
         Dim sayi10 As Integer = toplam7.Text : data2b = data2b + sayi10
 
         ' Record 0x52, indexes 106 and 107. The value is split into two bytes without scaling.
@@ -996,24 +996,24 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yHarmonicOrderApFunctionT2 = atemp2.Text
+            NumericUpDown52Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yHarmonicOrderApFunctionC2 = "&H0"
+            NumericUpDown52Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yHarmonicOrderApFunctionC2 = atemp3.Text
+            NumericUpDown52Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yHarmonicOrderApFunctionT2 = atemp5.Text
+                NumericUpDown52Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yHarmonicOrderApFunctionT2 = atemp5.Text
+            NumericUpDown52Alt = atemp5.Text
         End If
         Dim sayi11 As Integer = atemp.Text : data2b = data2b + sayi11
         ' Record 0x53, index 113. The value is scaled by 100 into one byte, so the range is 0 to
@@ -1022,19 +1022,19 @@ Partial Public Class Form1
         atemp1.Text = 100 * atemp.Text
         atemp2.Text = Hex(atemp1.Text)
         atemp3.Text = "&H" & atemp2.Text
-        yHarmonicOrderApFunctionD2 = atemp3.Text
+        NumericUpDown51Deger = atemp3.Text
         Dim sayi12 As Integer = atemp1.Text : data2b = data2b + sayi12
         ' Group 3 fills records 0x55 to 0x59; the record codes skip 0x54. Index 120 holds this
         ' radio value.
-        If RadioButton26.Checked Then yHarmonicOrderAp3 = "&H1" Else yHarmonicOrderAp3 = "&H2"
-        toplam7.Text = yHarmonicOrderAp3 : toplam7.Text = toplam7.Text.Remove(0, 2)
+        If RadioButton26.Checked Then RadioButton26Deger = "&H1" Else RadioButton26Deger = "&H2"
+        toplam7.Text = RadioButton26Deger : toplam7.Text = toplam7.Text.Remove(0, 2)
         Dim sayi13 As Integer = toplam7.Text : data2b = data2b + sayi13
 
         ' Record 0x56, index 127, unscaled, 0 to 255.
         atemp.Text = NumericUpDown37.Value
         atemp1.Text = Hex(atemp.Text)
         atemp2.Text = "&H" & atemp1.Text
-        yHarmonicOrderApFunctionT3 = atemp2.Text
+        NumericUpDown37Deger = atemp2.Text
         Dim sayi14 As Integer = atemp.Text : data2b = data2b + sayi14
 
         ' Record 0x57, index 134, scaled by 100, 0 to 2.55.
@@ -1042,16 +1042,16 @@ Partial Public Class Form1
         atemp1.Text = 100 * NumericUpDown36.Value
         atemp2.Text = Hex(atemp1.Text)
         atemp3.Text = "&H" & atemp2.Text
-        yHarmonicOrderApFunctionC3 = atemp3.Text
+        NumericUpDown36Deger = atemp3.Text
         Dim sayi15 As Integer = atemp1.Text : data2b = data2b + sayi15
         ' Record 0x58, index 141.
-        If ListBox12.TopIndex = 0 Then yPhaseDirectionalOrderAp3 = "&H1"
-        If ListBox12.TopIndex = 1 Then yPhaseDirectionalOrderAp3 = "&H2"
-        If ListBox12.TopIndex = 2 Then yPhaseDirectionalOrderAp3 = "&H3"
-        If ListBox12.TopIndex = 3 Then yPhaseDirectionalOrderAp3 = "&H4"
-        If ListBox12.TopIndex = 4 Then yPhaseDirectionalOrderAp3 = "&H5"
-        If ListBox12.TopIndex = 5 Then yPhaseDirectionalOrderAp3 = "&H6"
-        toplam7.Text = yPhaseDirectionalOrderAp3 : toplam7.Text = toplam7.Text.Remove(0, 2)
+        If ListBox12.TopIndex = 0 Then ListBox12Deger = "&H1"
+        If ListBox12.TopIndex = 1 Then ListBox12Deger = "&H2"
+        If ListBox12.TopIndex = 2 Then ListBox12Deger = "&H3"
+        If ListBox12.TopIndex = 3 Then ListBox12Deger = "&H4"
+        If ListBox12.TopIndex = 4 Then ListBox12Deger = "&H5"
+        If ListBox12.TopIndex = 5 Then ListBox12Deger = "&H6"
+        toplam7.Text = ListBox12Deger : toplam7.Text = toplam7.Text.Remove(0, 2)
         Dim sayi16 As Integer = toplam7.Text : data2b = data2b + sayi16
 
         ' Record 0x59 takes this value times 100 split across indexes 148 and 149.
@@ -1059,52 +1059,52 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT3 = atemp2.Text
+            NumericUpDown35Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC3 = "&H0"
+            NumericUpDown35Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC3 = atemp3.Text
+            NumericUpDown35Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT3 = atemp5.Text
+                NumericUpDown35Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT3 = atemp5.Text
+            NumericUpDown35Alt = atemp5.Text
         End If
 
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC3 = atemp3.Text
+            NumericUpDown35Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT3 = atemp5.Text
+                NumericUpDown35Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT3 = atemp5.Text
+            NumericUpDown35Alt = atemp5.Text
         End If
         Dim sayi17 As Integer = atemp.Text : data2b = data2b + sayi17
 
         ' Group 4: record 0x5A at index 155.
-        If RadioButton28.Checked Then yHarmonicOrderAp4 = "&H1" Else yHarmonicOrderAp4 = "&H2"
-        toplam7.Text = yHarmonicOrderAp4 : toplam7.Text = toplam7.Text.Remove(0, 2)
+        If RadioButton28.Checked Then RadioButton28Deger = "&H1" Else RadioButton28Deger = "&H2"
+        toplam7.Text = RadioButton28Deger : toplam7.Text = toplam7.Text.Remove(0, 2)
         Dim sayi18 As Integer = toplam7.Text : data2b = data2b + sayi18
 
         ' Record 0x5B, index 162, unscaled.
         atemp.Text = NumericUpDown40.Value
         atemp1.Text = Hex(atemp.Text)
         atemp2.Text = "&H" & atemp1.Text
-        yHarmonicOrderApFunctionT4 = atemp2.Text
+        NumericUpDown40Deger = atemp2.Text
         Dim sayi19 As Integer = atemp.Text : data2b = data2b + sayi19
 
         ' Record 0x5C, index 169, scaled by 100, 0 to 2.55.
@@ -1112,16 +1112,16 @@ Partial Public Class Form1
         atemp1.Text = 100 * NumericUpDown39.Value
         atemp2.Text = Hex(atemp1.Text)
         atemp3.Text = "&H" & atemp2.Text
-        yHarmonicOrderApFunctionC4 = atemp3.Text
+        NumericUpDown39Deger = atemp3.Text
         Dim sayi20 As Integer = atemp1.Text : data2b = data2b + sayi20
         ' Record 0x5D, index 176.
-        If ListBox13.TopIndex = 0 Then yPhaseDirectionalOrderAp4 = "&H1"
-        If ListBox13.TopIndex = 1 Then yPhaseDirectionalOrderAp4 = "&H2"
-        If ListBox13.TopIndex = 2 Then yPhaseDirectionalOrderAp4 = "&H3"
-        If ListBox13.TopIndex = 3 Then yPhaseDirectionalOrderAp4 = "&H4"
-        If ListBox13.TopIndex = 4 Then yPhaseDirectionalOrderAp4 = "&H5"
-        If ListBox13.TopIndex = 5 Then yPhaseDirectionalOrderAp4 = "&H6"
-        toplam7.Text = yPhaseDirectionalOrderAp4 : toplam7.Text = toplam7.Text.Remove(0, 2)
+        If ListBox13.TopIndex = 0 Then ListBox13Deger = "&H1"
+        If ListBox13.TopIndex = 1 Then ListBox13Deger = "&H2"
+        If ListBox13.TopIndex = 2 Then ListBox13Deger = "&H3"
+        If ListBox13.TopIndex = 3 Then ListBox13Deger = "&H4"
+        If ListBox13.TopIndex = 4 Then ListBox13Deger = "&H5"
+        If ListBox13.TopIndex = 5 Then ListBox13Deger = "&H6"
+        toplam7.Text = ListBox13Deger : toplam7.Text = toplam7.Text.Remove(0, 2)
         Dim sayi21 As Integer = toplam7.Text : data2b = data2b + sayi21
 
         ' Record 0x5E takes this value times 100 split across indexes 183 and 184.
@@ -1129,44 +1129,44 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT4 = atemp2.Text
+            NumericUpDown38Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC4 = "&H0"
+            NumericUpDown38Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC4 = atemp3.Text
+            NumericUpDown38Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT4 = atemp5.Text
+                NumericUpDown38Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT4 = atemp5.Text
+            NumericUpDown38Alt = atemp5.Text
         End If
 
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC4 = atemp3.Text
+            NumericUpDown38Ust = atemp3.Text
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT4 = atemp5.Text
+                NumericUpDown38Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT4 = atemp5.Text
+            NumericUpDown38Alt = atemp5.Text
         End If
         Dim sayi22 As Integer = atemp.Text : data2b = data2b + sayi22
 
         ' Group 5: record 0x5F at index 190.
-        If RadioButton30.Checked Then yHarmonicOrderAp5 = "&H1" Else yHarmonicOrderAp5 = "&H2"
-        toplam7.Text = yHarmonicOrderAp5 : toplam7.Text = toplam7.Text.Remove(0, 2)
+        If RadioButton30.Checked Then RadioButton30Deger = "&H1" Else RadioButton30Deger = "&H2"
+        toplam7.Text = RadioButton30Deger : toplam7.Text = toplam7.Text.Remove(0, 2)
         Dim sayi23 As Integer = toplam7.Text : data2b = data2b + sayi23
 
         ' Record 0x60, indexes 197 and 198. The value is split without scaling, up to 0xFFF, like
@@ -1175,24 +1175,24 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yHarmonicOrderApFunctionT5 = atemp2.Text
+            NumericUpDown42Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yHarmonicOrderApFunctionC5 = "&H0"
+            NumericUpDown42Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yHarmonicOrderApFunctionC5 = atemp3.Text
+            NumericUpDown42Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yHarmonicOrderApFunctionT5 = atemp5.Text
+                NumericUpDown42Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yHarmonicOrderApFunctionT5 = atemp5.Text
+            NumericUpDown42Alt = atemp5.Text
         End If
         Dim sayi24 As Integer = atemp.Text : data2b = data2b + sayi24
         ' Record 0x61, index 204, scaled by 100 into one byte.
@@ -1200,7 +1200,7 @@ Partial Public Class Form1
         atemp1.Text = 100 * atemp.Text
         atemp2.Text = Hex(atemp1.Text)
         atemp3.Text = "&H" & atemp2.Text
-        yHarmonicOrderApFunctionD5 = atemp3.Text
+        NumericUpDown41Deger = atemp3.Text
         Dim sayi25 As Integer = atemp1.Text : data2b = data2b + sayi25
         ' Turns the field sum into the first candidate checksum. The sum uses whole setting
         ' values, but a split field puts only its low and high byte into the telegram. For 350
@@ -1280,182 +1280,182 @@ Partial Public Class Form1
             ' A single-byte setting goes in the low-byte slot and its high byte stays 0x00. Each
             ' "&H" string converts to a byte here, so a string above "&HFF" or an unassigned one
             ' throws or sends 0.
-            yText4(29) = yHarmonicOrderAp0
+            yText4(29) = RadioButton42Deger
             yText4(30) = &H0
             yText4(31) = &HD
             yText4(32) = &HA
             yText4(33) = &H48 'H
             yText4(34) = &H0
             yText4(35) = &H1
-            yText4(36) = yHarmonicOrderApFunctionT0
+            yText4(36) = NumericUpDown58Deger
             yText4(37) = &H0
             yText4(38) = &HD
             yText4(39) = &HA
             yText4(40) = &H49 'i
             yText4(41) = &H0
             yText4(42) = &H1
-            yText4(43) = yHarmonicOrderApFunctionC0
+            yText4(43) = NumericUpDown57Deger
             yText4(44) = &H0
             yText4(45) = &HD
             yText4(46) = &HA
             yText4(47) = &H4A
             yText4(48) = &H0
             yText4(49) = &H1
-            yText4(50) = yPhaseDirectionalOrderAp0
+            yText4(50) = ListBox17Deger
             yText4(51) = &H0
             yText4(52) = &HD
             yText4(53) = &HA
             yText4(54) = &H4B
             yText4(55) = &H0
             yText4(56) = &H1
-            yText4(57) = yPhaseDirectionalFunctionT0
-            yText4(58) = yPhaseDirectionalFunctionC0
+            yText4(57) = NumericUpDown56Alt
+            yText4(58) = NumericUpDown56Ust
             yText4(59) = &HD
             yText4(60) = &HA
             yText4(61) = &H4C 'L
             yText4(62) = &H0
             yText4(63) = &H1
-            yText4(64) = yHarmonicOrderAp1
+            yText4(64) = RadioButton40Deger
             yText4(65) = &H0
             yText4(66) = &HD
             yText4(67) = &HA
             yText4(68) = &H4D 'M
             yText4(69) = &H0
             yText4(70) = &H1
-            yText4(71) = yHarmonicOrderApFunctionT1
+            yText4(71) = NumericUpDown55Deger
             yText4(72) = &H0
             yText4(73) = &HD
             yText4(74) = &HA
             yText4(75) = &H4E 'N
             yText4(76) = &H0
             yText4(77) = &H1
-            yText4(78) = yHarmonicOrderApFunctionC1
+            yText4(78) = NumericUpDown54Deger
             yText4(79) = &H0
             yText4(80) = &HD
             yText4(81) = &HA
             yText4(82) = &H4F 'o
             yText4(83) = &H0
             yText4(84) = &H1
-            yText4(85) = yPhaseDirectionalOrderAp1
+            yText4(85) = ListBox16Deger
             yText4(86) = &H0
             yText4(87) = &HD
             yText4(88) = &HA
             yText4(89) = &H50 'p
             yText4(90) = &H0
             yText4(91) = &H1
-            yText4(92) = yPhaseDirectionalFunctionT1
-            yText4(93) = yPhaseDirectionalFunctionC1
+            yText4(92) = NumericUpDown53Alt
+            yText4(93) = NumericUpDown53Ust
             yText4(94) = &HD
             yText4(95) = &HA
             yText4(96) = &H51 'q
             yText4(97) = &H0
             yText4(98) = &H1
-            yText4(99) = yHarmonicOrderAp2
+            yText4(99) = RadioButton38Deger
             yText4(100) = &H0
             yText4(101) = &HD
             yText4(102) = &HA
             yText4(103) = &H52 'r
             yText4(104) = &H0
             yText4(105) = &H1
-            yText4(106) = yHarmonicOrderApFunctionT2
-            yText4(107) = yHarmonicOrderApFunctionC2
+            yText4(106) = NumericUpDown52Alt
+            yText4(107) = NumericUpDown52Ust
             yText4(108) = &HD
             yText4(109) = &HA
             yText4(110) = &H53 's
             yText4(111) = &H0
             yText4(112) = &H1
-            yText4(113) = yHarmonicOrderApFunctionD2
+            yText4(113) = NumericUpDown51Deger
             yText4(114) = &H0
             yText4(115) = &HD
             yText4(116) = &HA
             yText4(117) = &H55 'u
             yText4(118) = &H0
             yText4(119) = &H1
-            yText4(120) = yHarmonicOrderAp3
+            yText4(120) = RadioButton26Deger
             yText4(121) = &H0
             yText4(122) = &HD
             yText4(123) = &HA
             yText4(124) = &H56 'V
             yText4(125) = &H0
             yText4(126) = &H1
-            yText4(127) = yHarmonicOrderApFunctionT3
+            yText4(127) = NumericUpDown37Deger
             yText4(128) = &H0
             yText4(129) = &HD
             yText4(130) = &HA
             yText4(131) = &H57 'W
             yText4(132) = &H0
             yText4(133) = &H1
-            yText4(134) = yHarmonicOrderApFunctionC3
+            yText4(134) = NumericUpDown36Deger
             yText4(135) = &H0
             yText4(136) = &HD
             yText4(137) = &HA
             yText4(138) = &H58 'X
             yText4(139) = &H0
             yText4(140) = &H1
-            yText4(141) = yPhaseDirectionalOrderAp3
+            yText4(141) = ListBox12Deger
             yText4(142) = &H0
             yText4(143) = &HD
             yText4(144) = &HA
             yText4(145) = &H59 'Y
             yText4(146) = &H0
             yText4(147) = &H1
-            yText4(148) = yPhaseDirectionalFunctionT3
-            yText4(149) = yPhaseDirectionalFunctionC3
+            yText4(148) = NumericUpDown35Alt
+            yText4(149) = NumericUpDown35Ust
             yText4(150) = &HD
             yText4(151) = &HA
             yText4(152) = &H5A 'Z
             yText4(153) = &H0
             yText4(154) = &H1
-            yText4(155) = yHarmonicOrderAp4
+            yText4(155) = RadioButton28Deger
             yText4(156) = &H0
             yText4(157) = &HD
             yText4(158) = &HA
             yText4(159) = &H5B '[
             yText4(160) = &H0
             yText4(161) = &H1
-            yText4(162) = yHarmonicOrderApFunctionT4
+            yText4(162) = NumericUpDown40Deger
             yText4(163) = &H0
             yText4(164) = &HD
             yText4(165) = &HA
             yText4(166) = &H5C
             yText4(167) = &H0
             yText4(168) = &H1
-            yText4(169) = yHarmonicOrderApFunctionC4
+            yText4(169) = NumericUpDown39Deger
             yText4(170) = &H0
             yText4(171) = &HD
             yText4(172) = &HA
             yText4(173) = &H5D ']
             yText4(174) = &H0
             yText4(175) = &H1
-            yText4(176) = yPhaseDirectionalOrderAp4
+            yText4(176) = ListBox13Deger
             yText4(177) = &H0
             yText4(178) = &HD
             yText4(179) = &HA
             yText4(180) = &H5E
             yText4(181) = &H0
             yText4(182) = &H1
-            yText4(183) = yPhaseDirectionalFunctionT4
-            yText4(184) = yPhaseDirectionalFunctionC4
+            yText4(183) = NumericUpDown38Alt
+            yText4(184) = NumericUpDown38Ust
             yText4(185) = &HD
             yText4(186) = &HA
             yText4(187) = &H5F '_
             yText4(188) = &H0
             yText4(189) = &H1
-            yText4(190) = yHarmonicOrderAp5
+            yText4(190) = RadioButton30Deger
             yText4(191) = &H0
             yText4(192) = &HD
             yText4(193) = &HA
             yText4(194) = &H60
             yText4(195) = &H0
             yText4(196) = &H1
-            yText4(197) = yHarmonicOrderApFunctionT5
-            yText4(198) = yHarmonicOrderApFunctionC5
+            yText4(197) = NumericUpDown42Alt
+            yText4(198) = NumericUpDown42Ust
             yText4(199) = &HD
             yText4(200) = &HA
             yText4(201) = &H61
             yText4(202) = &H0
             yText4(203) = &H1
-            yText4(204) = yHarmonicOrderApFunctionD5
+            yText4(204) = NumericUpDown41Deger
             yText4(205) = &H0
             yText4(206) = &HD
             yText4(207) = &HA
@@ -1520,182 +1520,182 @@ Partial Public Class Form1
             yText4(26) = &H47 'G
             yText4(27) = &H0
             yText4(28) = &H1
-            yText4(29) = yHarmonicOrderAp0
+            yText4(29) = RadioButton42Deger
             yText4(30) = &H0
             yText4(31) = &HD
             yText4(32) = &HA
             yText4(33) = &H48 'H
             yText4(34) = &H0
             yText4(35) = &H1
-            yText4(36) = yHarmonicOrderApFunctionT0
+            yText4(36) = NumericUpDown58Deger
             yText4(37) = &H0
             yText4(38) = &HD
             yText4(39) = &HA
             yText4(40) = &H49 'i
             yText4(41) = &H0
             yText4(42) = &H1
-            yText4(43) = yHarmonicOrderApFunctionC0
+            yText4(43) = NumericUpDown57Deger
             yText4(44) = &H0
             yText4(45) = &HD
             yText4(46) = &HA
             yText4(47) = &H4A
             yText4(48) = &H0
             yText4(49) = &H1
-            yText4(50) = yPhaseDirectionalOrderAp0
+            yText4(50) = ListBox17Deger
             yText4(51) = &H0
             yText4(52) = &HD
             yText4(53) = &HA
             yText4(54) = &H4B
             yText4(55) = &H0
             yText4(56) = &H1
-            yText4(57) = yPhaseDirectionalFunctionT0
-            yText4(58) = yPhaseDirectionalFunctionC0
+            yText4(57) = NumericUpDown56Alt
+            yText4(58) = NumericUpDown56Ust
             yText4(59) = &HD
             yText4(60) = &HA
             yText4(61) = &H4C 'L
             yText4(62) = &H0
             yText4(63) = &H1
-            yText4(64) = yHarmonicOrderAp1
+            yText4(64) = RadioButton40Deger
             yText4(65) = &H0
             yText4(66) = &HD
             yText4(67) = &HA
             yText4(68) = &H4D 'M
             yText4(69) = &H0
             yText4(70) = &H1
-            yText4(71) = yHarmonicOrderApFunctionT1
+            yText4(71) = NumericUpDown55Deger
             yText4(72) = &H0
             yText4(73) = &HD
             yText4(74) = &HA
             yText4(75) = &H4E 'N
             yText4(76) = &H0
             yText4(77) = &H1
-            yText4(78) = yHarmonicOrderApFunctionC1
+            yText4(78) = NumericUpDown54Deger
             yText4(79) = &H0
             yText4(80) = &HD
             yText4(81) = &HA
             yText4(82) = &H4F 'o
             yText4(83) = &H0
             yText4(84) = &H1
-            yText4(85) = yPhaseDirectionalOrderAp1
+            yText4(85) = ListBox16Deger
             yText4(86) = &H0
             yText4(87) = &HD
             yText4(88) = &HA
             yText4(89) = &H50 'p
             yText4(90) = &H0
             yText4(91) = &H1
-            yText4(92) = yPhaseDirectionalFunctionT1
-            yText4(93) = yPhaseDirectionalFunctionC1
+            yText4(92) = NumericUpDown53Alt
+            yText4(93) = NumericUpDown53Ust
             yText4(94) = &HD
             yText4(95) = &HA
             yText4(96) = &H51 'q
             yText4(97) = &H0
             yText4(98) = &H1
-            yText4(99) = yHarmonicOrderAp2
+            yText4(99) = RadioButton38Deger
             yText4(100) = &H0
             yText4(101) = &HD
             yText4(102) = &HA
             yText4(103) = &H52 'r
             yText4(104) = &H0
             yText4(105) = &H1
-            yText4(106) = yHarmonicOrderApFunctionT2
-            yText4(107) = yHarmonicOrderApFunctionC2
+            yText4(106) = NumericUpDown52Alt
+            yText4(107) = NumericUpDown52Ust
             yText4(108) = &HD
             yText4(109) = &HA
             yText4(110) = &H53 's
             yText4(111) = &H0
             yText4(112) = &H1
-            yText4(113) = yHarmonicOrderApFunctionD2
+            yText4(113) = NumericUpDown51Deger
             yText4(114) = &H0
             yText4(115) = &HD
             yText4(116) = &HA
             yText4(117) = &H55 'u
             yText4(118) = &H0
             yText4(119) = &H1
-            yText4(120) = yHarmonicOrderAp3
+            yText4(120) = RadioButton26Deger
             yText4(121) = &H0
             yText4(122) = &HD
             yText4(123) = &HA
             yText4(124) = &H56 'V
             yText4(125) = &H0
             yText4(126) = &H1
-            yText4(127) = yHarmonicOrderApFunctionT3
+            yText4(127) = NumericUpDown37Deger
             yText4(128) = &H0
             yText4(129) = &HD
             yText4(130) = &HA
             yText4(131) = &H57 'W
             yText4(132) = &H0
             yText4(133) = &H1
-            yText4(134) = yHarmonicOrderApFunctionC3
+            yText4(134) = NumericUpDown36Deger
             yText4(135) = &H0
             yText4(136) = &HD
             yText4(137) = &HA
             yText4(138) = &H58 'X
             yText4(139) = &H0
             yText4(140) = &H1
-            yText4(141) = yPhaseDirectionalOrderAp3
+            yText4(141) = ListBox12Deger
             yText4(142) = &H0
             yText4(143) = &HD
             yText4(144) = &HA
             yText4(145) = &H59 'Y
             yText4(146) = &H0
             yText4(147) = &H1
-            yText4(148) = yPhaseDirectionalFunctionT3
-            yText4(149) = yPhaseDirectionalFunctionC3
+            yText4(148) = NumericUpDown35Alt
+            yText4(149) = NumericUpDown35Ust
             yText4(150) = &HD
             yText4(151) = &HA
             yText4(152) = &H5A 'Z
             yText4(153) = &H0
             yText4(154) = &H1
-            yText4(155) = yHarmonicOrderAp4
+            yText4(155) = RadioButton28Deger
             yText4(156) = &H0
             yText4(157) = &HD
             yText4(158) = &HA
             yText4(159) = &H5B '[
             yText4(160) = &H0
             yText4(161) = &H1
-            yText4(162) = yHarmonicOrderApFunctionT4
+            yText4(162) = NumericUpDown40Deger
             yText4(163) = &H0
             yText4(164) = &HD
             yText4(165) = &HA
             yText4(166) = &H5C
             yText4(167) = &H0
             yText4(168) = &H1
-            yText4(169) = yHarmonicOrderApFunctionC4
+            yText4(169) = NumericUpDown39Deger
             yText4(170) = &H0
             yText4(171) = &HD
             yText4(172) = &HA
             yText4(173) = &H5D ']
             yText4(174) = &H0
             yText4(175) = &H1
-            yText4(176) = yPhaseDirectionalOrderAp4
+            yText4(176) = ListBox13Deger
             yText4(177) = &H0
             yText4(178) = &HD
             yText4(179) = &HA
             yText4(180) = &H5E
             yText4(181) = &H0
             yText4(182) = &H1
-            yText4(183) = yPhaseDirectionalFunctionT4
-            yText4(184) = yPhaseDirectionalFunctionC4
+            yText4(183) = NumericUpDown38Alt
+            yText4(184) = NumericUpDown38Ust
             yText4(185) = &HD
             yText4(186) = &HA
             yText4(187) = &H5F '_
             yText4(188) = &H0
             yText4(189) = &H1
-            yText4(190) = yHarmonicOrderAp5
+            yText4(190) = RadioButton30Deger
             yText4(191) = &H0
             yText4(192) = &HD
             yText4(193) = &HA
             yText4(194) = &H60
             yText4(195) = &H0
             yText4(196) = &H1
-            yText4(197) = yHarmonicOrderApFunctionT5
-            yText4(198) = yHarmonicOrderApFunctionC5
+            yText4(197) = NumericUpDown42Alt
+            yText4(198) = NumericUpDown42Ust
             yText4(199) = &HD
             yText4(200) = &HA
             yText4(201) = &H61
             yText4(202) = &H0
             yText4(203) = &H1
-            yText4(204) = yHarmonicOrderApFunctionD5
+            yText4(204) = NumericUpDown41Deger
             yText4(205) = &H0
             yText4(206) = &HD
             yText4(207) = &HA
@@ -1714,13 +1714,13 @@ Partial Public Class Form1
 
         ' The second settings telegram gets the same opening short frame and exchange sequence as
         ' the first.
-        Dim RXBuffer22 As Byte() = New Byte(4) {}
-        RXBuffer22(0) = 16
-        RXBuffer22(1) = 64
-        RXBuffer22(2) = 1
-        RXBuffer22(3) = 65
-        RXBuffer22(4) = 22
-        SerialPort.Write(RXBuffer22, 0, RXBuffer22.Length)
+        Dim TXBuffer22 As Byte() = New Byte(4) {}
+        TXBuffer22(0) = 16
+        TXBuffer22(1) = 64
+        TXBuffer22(2) = 1
+        TXBuffer22(3) = 65
+        TXBuffer22(4) = 22
+        SerialPort.Write(TXBuffer22, 0, TXBuffer22.Length)
 
         Dim Buffer45 As Byte() = New Byte(1024) {}
         Try
@@ -1746,13 +1746,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer23 As Byte() = New Byte(4) {}
-        RXBuffer23(0) = 16
-        RXBuffer23(1) = 90
-        RXBuffer23(2) = 1
-        RXBuffer23(3) = 91
-        RXBuffer23(4) = 22
-        SerialPort.Write(RXBuffer23, 0, RXBuffer23.Length)
+        Dim TXBuffer23 As Byte() = New Byte(4) {}
+        TXBuffer23(0) = 16
+        TXBuffer23(1) = 90
+        TXBuffer23(2) = 1
+        TXBuffer23(3) = 91
+        TXBuffer23(4) = 22
+        SerialPort.Write(TXBuffer23, 0, TXBuffer23.Length)
         Dim Buffer47 As Byte() = New Byte(1024) {}
         Try
             While Buffer47(1024) <> -1
@@ -1779,13 +1779,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer24 As Byte() = New Byte(4) {}
-        RXBuffer24(0) = 16
-        RXBuffer24(1) = 90
-        RXBuffer24(2) = 1
-        RXBuffer24(3) = 91
-        RXBuffer24(4) = 22
-        SerialPort.Write(RXBuffer24, 0, RXBuffer24.Length)
+        Dim TXBuffer24 As Byte() = New Byte(4) {}
+        TXBuffer24(0) = 16
+        TXBuffer24(1) = 90
+        TXBuffer24(2) = 1
+        TXBuffer24(3) = 91
+        TXBuffer24(4) = 22
+        SerialPort.Write(TXBuffer24, 0, TXBuffer24.Length)
 
         Dim Buffer49 As Byte() = New Byte(1024) {}
         Try
@@ -1811,13 +1811,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer25 As Byte() = New Byte(4) {}
-        RXBuffer25(0) = 16
-        RXBuffer25(1) = 90
-        RXBuffer25(2) = 1
-        RXBuffer25(3) = 91
-        RXBuffer25(4) = 22
-        SerialPort.Write(RXBuffer25, 0, RXBuffer25.Length)
+        Dim TXBuffer25 As Byte() = New Byte(4) {}
+        TXBuffer25(0) = 16
+        TXBuffer25(1) = 90
+        TXBuffer25(2) = 1
+        TXBuffer25(3) = 91
+        TXBuffer25(4) = 22
+        SerialPort.Write(TXBuffer25, 0, TXBuffer25.Length)
 
         Dim Buffer51 As Byte() = New Byte(1024) {}
         Try
@@ -1860,13 +1860,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer26 As Byte() = New Byte(4) {}
-        RXBuffer26(0) = 16
-        RXBuffer26(1) = 90
-        RXBuffer26(2) = 1
-        RXBuffer26(3) = 91
-        RXBuffer26(4) = 22
-        SerialPort.Write(RXBuffer26, 0, RXBuffer26.Length)
+        Dim TXBuffer26 As Byte() = New Byte(4) {}
+        TXBuffer26(0) = 16
+        TXBuffer26(1) = 90
+        TXBuffer26(2) = 1
+        TXBuffer26(3) = 91
+        TXBuffer26(4) = 22
+        SerialPort.Write(TXBuffer26, 0, TXBuffer26.Length)
 
         Dim Buffer53 As Byte() = New Byte(1024) {}
         Try
@@ -1908,13 +1908,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer27 As Byte() = New Byte(4) {}
-        RXBuffer27(0) = 16
-        RXBuffer27(1) = 90
-        RXBuffer27(2) = 1
-        RXBuffer27(3) = 91
-        RXBuffer27(4) = 22
-        SerialPort.Write(RXBuffer27, 0, RXBuffer27.Length)
+        Dim TXBuffer27 As Byte() = New Byte(4) {}
+        TXBuffer27(0) = 16
+        TXBuffer27(1) = 90
+        TXBuffer27(2) = 1
+        TXBuffer27(3) = 91
+        TXBuffer27(4) = 22
+        SerialPort.Write(TXBuffer27, 0, TXBuffer27.Length)
 
         Dim Buffer55 As Byte() = New Byte(1024) {}
         Try
@@ -1951,13 +1951,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer28 As Byte() = New Byte(4) {}
-        RXBuffer28(0) = 16
-        RXBuffer28(1) = 90
-        RXBuffer28(2) = 1
-        RXBuffer28(3) = 91
-        RXBuffer28(4) = 22
-        SerialPort.Write(RXBuffer28, 0, RXBuffer28.Length)
+        Dim TXBuffer28 As Byte() = New Byte(4) {}
+        TXBuffer28(0) = 16
+        TXBuffer28(1) = 90
+        TXBuffer28(2) = 1
+        TXBuffer28(3) = 91
+        TXBuffer28(4) = 22
+        SerialPort.Write(TXBuffer28, 0, TXBuffer28.Length)
 
         Dim Buffer57 As Byte() = New Byte(1024) {}
         Try
@@ -1983,13 +1983,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer29 As Byte() = New Byte(4) {}
-        RXBuffer29(0) = 16
-        RXBuffer29(1) = 90
-        RXBuffer29(2) = 1
-        RXBuffer29(3) = 91
-        RXBuffer29(4) = 22
-        SerialPort.Write(RXBuffer29, 0, RXBuffer29.Length)
+        Dim TXBuffer29 As Byte() = New Byte(4) {}
+        TXBuffer29(0) = 16
+        TXBuffer29(1) = 90
+        TXBuffer29(2) = 1
+        TXBuffer29(3) = 91
+        TXBuffer29(4) = 22
+        SerialPort.Write(TXBuffer29, 0, TXBuffer29.Length)
 
         Dim Buffer59 As Byte() = New Byte(1024) {}
         Try
@@ -2015,13 +2015,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer30 As Byte() = New Byte(4) {}
-        RXBuffer30(0) = 16
-        RXBuffer30(1) = 90
-        RXBuffer30(2) = 1
-        RXBuffer30(3) = 91
-        RXBuffer30(4) = 22
-        SerialPort.Write(RXBuffer30, 0, RXBuffer30.Length)
+        Dim TXBuffer30 As Byte() = New Byte(4) {}
+        TXBuffer30(0) = 16
+        TXBuffer30(1) = 90
+        TXBuffer30(2) = 1
+        TXBuffer30(3) = 91
+        TXBuffer30(4) = 22
+        SerialPort.Write(TXBuffer30, 0, TXBuffer30.Length)
 
         Dim Buffer61 As Byte() = New Byte(1024) {}
         Try
@@ -2045,13 +2045,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer31 As Byte() = New Byte(4) {}
-        RXBuffer31(0) = 16
-        RXBuffer31(1) = 90
-        RXBuffer31(2) = 1
-        RXBuffer31(3) = 91
-        RXBuffer31(4) = 22
-        SerialPort.Write(RXBuffer31, 0, RXBuffer31.Length)
+        Dim TXBuffer31 As Byte() = New Byte(4) {}
+        TXBuffer31(0) = 16
+        TXBuffer31(1) = 90
+        TXBuffer31(2) = 1
+        TXBuffer31(3) = 91
+        TXBuffer31(4) = 22
+        SerialPort.Write(TXBuffer31, 0, TXBuffer31.Length)
 
         Dim Buffer63 As Byte() = New Byte(1024) {}
         Try
@@ -2075,13 +2075,13 @@ Partial Public Class Form1
             End While
         Catch ex As Exception
         End Try
-        Dim RXBuffer32 As Byte() = New Byte(4) {}
-        RXBuffer32(0) = 16
-        RXBuffer32(1) = 90
-        RXBuffer32(2) = 1
-        RXBuffer32(3) = 91
-        RXBuffer32(4) = 22
-        SerialPort.Write(RXBuffer32, 0, RXBuffer32.Length)
+        Dim TXBuffer32 As Byte() = New Byte(4) {}
+        TXBuffer32(0) = 16
+        TXBuffer32(1) = 90
+        TXBuffer32(2) = 1
+        TXBuffer32(3) = 91
+        TXBuffer32(4) = 22
+        SerialPort.Write(TXBuffer32, 0, TXBuffer32.Length)
 
         Dim Buffer65 As Byte() = New Byte(1024) {}
         Try
@@ -2105,13 +2105,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer33 As Byte() = New Byte(4) {}
-        RXBuffer33(0) = 16
-        RXBuffer33(1) = 90
-        RXBuffer33(2) = 1
-        RXBuffer33(3) = 91
-        RXBuffer33(4) = 22
-        SerialPort.Write(RXBuffer33, 0, RXBuffer33.Length)
+        Dim TXBuffer33 As Byte() = New Byte(4) {}
+        TXBuffer33(0) = 16
+        TXBuffer33(1) = 90
+        TXBuffer33(2) = 1
+        TXBuffer33(3) = 91
+        TXBuffer33(4) = 22
+        SerialPort.Write(TXBuffer33, 0, TXBuffer33.Length)
 
         Dim Buffer67 As Byte() = New Byte(1024) {}
         Try
@@ -2137,13 +2137,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer34 As Byte() = New Byte(4) {}
-        RXBuffer34(0) = 16
-        RXBuffer34(1) = 90
-        RXBuffer34(2) = 1
-        RXBuffer34(3) = 91
-        RXBuffer34(4) = 22
-        SerialPort.Write(RXBuffer34, 0, RXBuffer34.Length)
+        Dim TXBuffer34 As Byte() = New Byte(4) {}
+        TXBuffer34(0) = 16
+        TXBuffer34(1) = 90
+        TXBuffer34(2) = 1
+        TXBuffer34(3) = 91
+        TXBuffer34(4) = 22
+        SerialPort.Write(TXBuffer34, 0, TXBuffer34.Length)
 
         Dim Buffer69 As Byte() = New Byte(1024) {}
         Try
@@ -2169,13 +2169,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer35 As Byte() = New Byte(4) {}
-        RXBuffer35(0) = 16
-        RXBuffer35(1) = 90
-        RXBuffer35(2) = 1
-        RXBuffer35(3) = 91
-        RXBuffer35(4) = 22
-        SerialPort.Write(RXBuffer35, 0, RXBuffer35.Length)
+        Dim TXBuffer35 As Byte() = New Byte(4) {}
+        TXBuffer35(0) = 16
+        TXBuffer35(1) = 90
+        TXBuffer35(2) = 1
+        TXBuffer35(3) = 91
+        TXBuffer35(4) = 22
+        SerialPort.Write(TXBuffer35, 0, TXBuffer35.Length)
 
         Dim Buffer71 As Byte() = New Byte(1024) {}
         Try
@@ -2201,13 +2201,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer36 As Byte() = New Byte(4) {}
-        RXBuffer36(0) = 16
-        RXBuffer36(1) = 90
-        RXBuffer36(2) = 1
-        RXBuffer36(3) = 91
-        RXBuffer36(4) = 22
-        SerialPort.Write(RXBuffer36, 0, RXBuffer36.Length)
+        Dim TXBuffer36 As Byte() = New Byte(4) {}
+        TXBuffer36(0) = 16
+        TXBuffer36(1) = 90
+        TXBuffer36(2) = 1
+        TXBuffer36(3) = 91
+        TXBuffer36(4) = 22
+        SerialPort.Write(TXBuffer36, 0, TXBuffer36.Length)
 
         Dim Buffer73 As Byte() = New Byte(1024) {}
         Try
@@ -2233,13 +2233,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer37 As Byte() = New Byte(4) {}
-        RXBuffer37(0) = 16
-        RXBuffer37(1) = 90
-        RXBuffer37(2) = 1
-        RXBuffer37(3) = 91
-        RXBuffer37(4) = 22
-        SerialPort.Write(RXBuffer37, 0, RXBuffer37.Length)
+        Dim TXBuffer37 As Byte() = New Byte(4) {}
+        TXBuffer37(0) = 16
+        TXBuffer37(1) = 90
+        TXBuffer37(2) = 1
+        TXBuffer37(3) = 91
+        TXBuffer37(4) = 22
+        SerialPort.Write(TXBuffer37, 0, TXBuffer37.Length)
 
         Dim Buffer75 As Byte() = New Byte(1024) {}
         Try
@@ -2265,13 +2265,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer38 As Byte() = New Byte(4) {}
-        RXBuffer38(0) = 16
-        RXBuffer38(1) = 90
-        RXBuffer38(2) = 1
-        RXBuffer38(3) = 91
-        RXBuffer38(4) = 22
-        SerialPort.Write(RXBuffer38, 0, RXBuffer38.Length)
+        Dim TXBuffer38 As Byte() = New Byte(4) {}
+        TXBuffer38(0) = 16
+        TXBuffer38(1) = 90
+        TXBuffer38(2) = 1
+        TXBuffer38(3) = 91
+        TXBuffer38(4) = 22
+        SerialPort.Write(TXBuffer38, 0, TXBuffer38.Length)
 
         Dim Buffer77 As Byte() = New Byte(1024) {}
         Try
@@ -2297,13 +2297,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
         ProgressBar5.Value = ProgressBar5.Value + 1
-        Dim RXBuffer39 As Byte() = New Byte(4) {}
-        RXBuffer39(0) = 16
-        RXBuffer39(1) = 90
-        RXBuffer39(2) = 1
-        RXBuffer39(3) = 91
-        RXBuffer39(4) = 22
-        SerialPort.Write(RXBuffer39, 0, RXBuffer39.Length)
+        Dim TXBuffer39 As Byte() = New Byte(4) {}
+        TXBuffer39(0) = 16
+        TXBuffer39(1) = 90
+        TXBuffer39(2) = 1
+        TXBuffer39(3) = 91
+        TXBuffer39(4) = 22
+        SerialPort.Write(TXBuffer39, 0, TXBuffer39.Length)
 
         Dim Buffer79 As Byte() = New Byte(1024) {}
         Try
@@ -2329,13 +2329,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer40 As Byte() = New Byte(4) {}
-        RXBuffer40(0) = 16
-        RXBuffer40(1) = 90
-        RXBuffer40(2) = 1
-        RXBuffer40(3) = 91
-        RXBuffer40(4) = 22
-        SerialPort.Write(RXBuffer40, 0, RXBuffer40.Length)
+        Dim TXBuffer40 As Byte() = New Byte(4) {}
+        TXBuffer40(0) = 16
+        TXBuffer40(1) = 90
+        TXBuffer40(2) = 1
+        TXBuffer40(3) = 91
+        TXBuffer40(4) = 22
+        SerialPort.Write(TXBuffer40, 0, TXBuffer40.Length)
 
         Dim Buffer81 As Byte() = New Byte(1024) {}
         Try
@@ -2361,13 +2361,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer41 As Byte() = New Byte(4) {}
-        RXBuffer41(0) = 16
-        RXBuffer41(1) = 90
-        RXBuffer41(2) = 1
-        RXBuffer41(3) = 91
-        RXBuffer41(4) = 22
-        SerialPort.Write(RXBuffer41, 0, RXBuffer41.Length)
+        Dim TXBuffer41 As Byte() = New Byte(4) {}
+        TXBuffer41(0) = 16
+        TXBuffer41(1) = 90
+        TXBuffer41(2) = 1
+        TXBuffer41(3) = 91
+        TXBuffer41(4) = 22
+        SerialPort.Write(TXBuffer41, 0, TXBuffer41.Length)
 
         Dim Buffer83 As Byte() = New Byte(1024) {}
         Try
@@ -2393,13 +2393,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
 
-        Dim RXBuffer42 As Byte() = New Byte(4) {}
-        RXBuffer42(0) = 16
-        RXBuffer42(1) = 90
-        RXBuffer42(2) = 1
-        RXBuffer42(3) = 91
-        RXBuffer42(4) = 22
-        SerialPort.Write(RXBuffer42, 0, RXBuffer42.Length)
+        Dim TXBuffer42 As Byte() = New Byte(4) {}
+        TXBuffer42(0) = 16
+        TXBuffer42(1) = 90
+        TXBuffer42(2) = 1
+        TXBuffer42(3) = 91
+        TXBuffer42(4) = 22
+        SerialPort.Write(TXBuffer42, 0, TXBuffer42.Length)
 
         Dim Buffer85 As Byte() = New Byte(1024) {}
         Try
@@ -2425,13 +2425,13 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
         ProgressBar5.Value = ProgressBar5.Value + 1
-        Dim RXBuffer43 As Byte() = New Byte(4) {}
-        RXBuffer43(0) = 16
-        RXBuffer43(1) = 90
-        RXBuffer43(2) = 1
-        RXBuffer43(3) = 91
-        RXBuffer43(4) = 22
-        SerialPort.Write(RXBuffer43, 0, RXBuffer43.Length)
+        Dim TXBuffer43 As Byte() = New Byte(4) {}
+        TXBuffer43(0) = 16
+        TXBuffer43(1) = 90
+        TXBuffer43(2) = 1
+        TXBuffer43(3) = 91
+        TXBuffer43(4) = 22
+        SerialPort.Write(TXBuffer43, 0, TXBuffer43.Length)
 
         Dim Buffer87 As Byte() = New Byte(1024) {}
         Try
@@ -2460,17 +2460,17 @@ Partial Public Class Form1
         ' Start of the fields for the second telegram. byt1 is reset to 0 and adds up every form
         ' value sent in it. Several sayi locals declared for the first telegram are reused from
         ' here on.
-        If RadioButton32.Checked Then yHarmonicOrderAp14 = "&H1" Else yHarmonicOrderAp14 = "&H2"
+        If RadioButton32.Checked Then RadioButton32Deger = "&H1" Else RadioButton32Deger = "&H2"
         Dim sayi33 As Integer = 0
         byt1 = 0
-        toplam9.Text = yHarmonicOrderAp14 : toplam9.Text = toplam9.Text.Remove(0, 2)
+        toplam9.Text = RadioButton32Deger : toplam9.Text = toplam9.Text.Remove(0, 2)
         sayi33 = toplam9.Text : byt1 = byt1 + sayi33
 
         ' Record 0x64, index 36, unscaled, 0 to 255.
         atemp.Text = NumericUpDown45.Value
         atemp1.Text = Hex(atemp.Text)
         atemp2.Text = "&H" & atemp1.Text
-        yHarmonicOrderApFunctionT14 = atemp2.Text
+        NumericUpDown45Deger = atemp2.Text
         Dim sayi32 As Integer = atemp.Text : byt1 = byt1 + sayi32
 
         ' Record 0x65, index 43, scaled by 100, 0 to 2.55.
@@ -2478,17 +2478,17 @@ Partial Public Class Form1
         atemp1.Text = 100 * NumericUpDown44.Value
         atemp2.Text = Hex(atemp1.Text)
         atemp3.Text = "&H" & atemp2.Text
-        yHarmonicOrderApFunctionC14 = atemp3.Text
+        NumericUpDown44Deger = atemp3.Text
         Dim sayi31 As Integer = atemp1.Text : byt1 = byt1 + sayi31
         ' Record 0x66, index 50. The same TopIndex rule applies: rows 0 to 5 map to 1 to 6, and
         ' any other row makes the Remove below throw.
-        If ListBox14.TopIndex = 0 Then yPhaseDirectionalOrderAp14 = "&H1"
-        If ListBox14.TopIndex = 1 Then yPhaseDirectionalOrderAp14 = "&H2"
-        If ListBox14.TopIndex = 2 Then yPhaseDirectionalOrderAp14 = "&H3"
-        If ListBox14.TopIndex = 3 Then yPhaseDirectionalOrderAp14 = "&H4"
-        If ListBox14.TopIndex = 4 Then yPhaseDirectionalOrderAp14 = "&H5"
-        If ListBox14.TopIndex = 5 Then yPhaseDirectionalOrderAp14 = "&H6"
-        toplam9.Text = yPhaseDirectionalOrderAp14 : toplam9.Text = toplam9.Text.Remove(0, 2)
+        If ListBox14.TopIndex = 0 Then ListBox14Deger = "&H1"
+        If ListBox14.TopIndex = 1 Then ListBox14Deger = "&H2"
+        If ListBox14.TopIndex = 2 Then ListBox14Deger = "&H3"
+        If ListBox14.TopIndex = 3 Then ListBox14Deger = "&H4"
+        If ListBox14.TopIndex = 4 Then ListBox14Deger = "&H5"
+        If ListBox14.TopIndex = 5 Then ListBox14Deger = "&H6"
+        toplam9.Text = ListBox14Deger : toplam9.Text = toplam9.Text.Remove(0, 2)
         Dim sayi30 As Integer = toplam9.Text : byt1 = byt1 + sayi30
 
         ' Record 0x67 takes this value times 100 split across indexes 57 and 58.
@@ -2496,52 +2496,52 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT14 = atemp2.Text
+            NumericUpDown43Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC14 = "&H0"
+            NumericUpDown43Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC14 = atemp3.Text
+            NumericUpDown43Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT14 = atemp5.Text
+                NumericUpDown43Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT14 = atemp5.Text
+            NumericUpDown43Alt = atemp5.Text
         End If
 
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC14 = atemp3.Text
+            NumericUpDown43Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT14 = atemp5.Text
+                NumericUpDown43Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT14 = atemp5.Text
+            NumericUpDown43Alt = atemp5.Text
         End If
         Dim sayi29 As Integer = atemp.Text : byt1 = byt1 + sayi29
 
         ' Record 0x68, index 64.
-        If RadioButton34.Checked Then yHarmonicOrderAp15 = "&H1" Else yHarmonicOrderAp15 = "&H2"
-        toplam9.Text = yHarmonicOrderAp15 : toplam9.Text = toplam9.Text.Remove(0, 2)
+        If RadioButton34.Checked Then RadioButton34Deger = "&H1" Else RadioButton34Deger = "&H2"
+        toplam9.Text = RadioButton34Deger : toplam9.Text = toplam9.Text.Remove(0, 2)
         Dim sayi28 As Integer = toplam9.Text : byt1 = byt1 + sayi28
 
         ' Record 0x69, index 71, unscaled.
         atemp.Text = NumericUpDown48.Value
         atemp1.Text = Hex(atemp.Text)
         atemp2.Text = "&H" & atemp1.Text
-        yHarmonicOrderApFunctionT15 = atemp2.Text
+        NumericUpDown48Deger = atemp2.Text
         Dim sayi27 As Integer = atemp.Text : byt1 = byt1 + sayi27
 
         ' Record 0x6A, index 78, scaled by 100.
@@ -2549,16 +2549,16 @@ Partial Public Class Form1
         atemp1.Text = 100 * NumericUpDown47.Value
         atemp2.Text = Hex(atemp1.Text)
         atemp3.Text = "&H" & atemp2.Text
-        yHarmonicOrderApFunctionC15 = atemp3.Text
+        NumericUpDown47Deger = atemp3.Text
         Dim sayi26 As Integer = atemp1.Text : byt1 = byt1 + sayi26
         ' Record 0x6B, index 85.
-        If ListBox15.TopIndex = 0 Then yPhaseDirectionalOrderAp15 = "&H1"
-        If ListBox15.TopIndex = 1 Then yPhaseDirectionalOrderAp15 = "&H2"
-        If ListBox15.TopIndex = 2 Then yPhaseDirectionalOrderAp15 = "&H3"
-        If ListBox15.TopIndex = 3 Then yPhaseDirectionalOrderAp15 = "&H4"
-        If ListBox15.TopIndex = 4 Then yPhaseDirectionalOrderAp15 = "&H5"
-        If ListBox15.TopIndex = 5 Then yPhaseDirectionalOrderAp15 = "&H6"
-        toplam9.Text = yPhaseDirectionalOrderAp15 : toplam9.Text = toplam9.Text.Remove(0, 2)
+        If ListBox15.TopIndex = 0 Then ListBox15Deger = "&H1"
+        If ListBox15.TopIndex = 1 Then ListBox15Deger = "&H2"
+        If ListBox15.TopIndex = 2 Then ListBox15Deger = "&H3"
+        If ListBox15.TopIndex = 3 Then ListBox15Deger = "&H4"
+        If ListBox15.TopIndex = 4 Then ListBox15Deger = "&H5"
+        If ListBox15.TopIndex = 5 Then ListBox15Deger = "&H6"
+        toplam9.Text = ListBox15Deger : toplam9.Text = toplam9.Text.Remove(0, 2)
         sayi25 = toplam9.Text : byt1 = byt1 + sayi25
 
         ' Record 0x6C takes this value times 100 split across indexes 92 and 93.
@@ -2566,45 +2566,45 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT15 = atemp2.Text
+            NumericUpDown46Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC15 = "&H0"
+            NumericUpDown46Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC15 = atemp3.Text
+            NumericUpDown46Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT15 = atemp5.Text
+                NumericUpDown46Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT15 = atemp5.Text
+            NumericUpDown46Alt = atemp5.Text
         End If
 
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC15 = atemp3.Text
+            NumericUpDown46Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT15 = atemp5.Text
+                NumericUpDown46Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT15 = atemp5.Text
+            NumericUpDown46Alt = atemp5.Text
         End If
         sayi24 = atemp.Text : byt1 = byt1 + sayi24
 
         ' Record 0x6D, index 99.
-        If RadioButton36.Checked Then yHarmonicOrderAp16 = "&H1" Else yHarmonicOrderAp16 = "&H2"
-        toplam9.Text = yHarmonicOrderAp16 : toplam9.Text = toplam9.Text.Remove(0, 2)
+        If RadioButton36.Checked Then RadioButton36Deger = "&H1" Else RadioButton36Deger = "&H2"
+        toplam9.Text = RadioButton36Deger : toplam9.Text = toplam9.Text.Remove(0, 2)
         sayi23 = toplam9.Text : byt1 = byt1 + sayi23
 
         ' Record 0x6E, indexes 106 and 107. The value is split without scaling, up to 0xFFF.
@@ -2612,24 +2612,24 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yHarmonicOrderApFunctionT16 = atemp2.Text
+            NumericUpDown50Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yHarmonicOrderApFunctionC16 = "&H0"
+            NumericUpDown50Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yHarmonicOrderApFunctionC16 = atemp3.Text
+            NumericUpDown50Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yHarmonicOrderApFunctionT16 = atemp5.Text
+                NumericUpDown50Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yHarmonicOrderApFunctionT16 = atemp5.Text
+            NumericUpDown50Alt = atemp5.Text
         End If
         sayi22 = atemp.Text : byt1 = byt1 + sayi22
 
@@ -2638,20 +2638,20 @@ Partial Public Class Form1
         atemp1.Text = 100 * atemp.Text
         atemp2.Text = Hex(atemp1.Text)
         atemp3.Text = "&H" & atemp2.Text
-        yHarmonicOrderApFunctionD16 = atemp3.Text
+        NumericUpDown49Deger = atemp3.Text
         sayi21 = atemp1.Text : byt1 = byt1 + sayi21
         ' Record 0x7A, index 127.
-        If RadioButton5.Checked Then yHarmonicOrderAp17 = "&H1" Else yHarmonicOrderAp17 = "&H2"
-        toplam9.Text = yHarmonicOrderAp17 : toplam9.Text = toplam9.Text.Remove(0, 2)
+        If RadioButton5.Checked Then RadioButton5Deger = "&H1" Else RadioButton5Deger = "&H2"
+        toplam9.Text = RadioButton5Deger : toplam9.Text = toplam9.Text.Remove(0, 2)
         sayi21 = toplam9.Text : byt1 = byt1 + sayi21
         ' Record 0x7B, index 134. Values 0 to 4 map straight through. Any other value leaves the
         ' variable as Nothing, and then the Remove below throws.
-        If NumericUpDown5.Value = 0 Then yPhaseDirectionalOrderAp17 = "&H0"
-        If NumericUpDown5.Value = 1 Then yPhaseDirectionalOrderAp17 = "&H1"
-        If NumericUpDown5.Value = 2 Then yPhaseDirectionalOrderAp17 = "&H2"
-        If NumericUpDown5.Value = 3 Then yPhaseDirectionalOrderAp17 = "&H3"
-        If NumericUpDown5.Value = 4 Then yPhaseDirectionalOrderAp17 = "&H4"
-        toplam9.Text = yPhaseDirectionalOrderAp17 : toplam9.Text = toplam9.Text.Remove(0, 2)
+        If NumericUpDown5.Value = 0 Then NumericUpDown5Deger = "&H0"
+        If NumericUpDown5.Value = 1 Then NumericUpDown5Deger = "&H1"
+        If NumericUpDown5.Value = 2 Then NumericUpDown5Deger = "&H2"
+        If NumericUpDown5.Value = 3 Then NumericUpDown5Deger = "&H3"
+        If NumericUpDown5.Value = 4 Then NumericUpDown5Deger = "&H4"
+        toplam9.Text = NumericUpDown5Deger : toplam9.Text = toplam9.Text.Remove(0, 2)
         sayi20 = toplam9.Text : byt1 = byt1 + sayi20
 
         ' Record 0x7C takes this value times 100 split across indexes 141 and 142.
@@ -2659,39 +2659,39 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT17 = atemp2.Text
+            NumericUpDown6Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC17 = "&H0"
+            NumericUpDown6Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC17 = atemp3.Text
+            NumericUpDown6Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT17 = atemp5.Text
+                NumericUpDown6Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT17 = atemp5.Text
+            NumericUpDown6Alt = atemp5.Text
         End If
 
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC17 = atemp3.Text
+            NumericUpDown6Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT17 = atemp5.Text
+                NumericUpDown6Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT17 = atemp5.Text
+            NumericUpDown6Alt = atemp5.Text
         End If
         sayi18 = atemp.Text : byt1 = byt1 + sayi18
 
@@ -2700,39 +2700,39 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT18 = atemp2.Text
+            NumericUpDown10Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC18 = "&H0"
+            NumericUpDown10Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC18 = atemp3.Text
+            NumericUpDown10Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT18 = atemp5.Text
+                NumericUpDown10Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT18 = atemp5.Text
+            NumericUpDown10Alt = atemp5.Text
         End If
 
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC18 = atemp3.Text
+            NumericUpDown10Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT18 = atemp5.Text
+                NumericUpDown10Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT18 = atemp5.Text
+            NumericUpDown10Alt = atemp5.Text
         End If
         sayi17 = atemp.Text : byt1 = byt1 + sayi17
 
@@ -2741,39 +2741,39 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT19 = atemp2.Text
+            NumericUpDown9Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC19 = "&H0"
+            NumericUpDown9Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC19 = atemp3.Text
+            NumericUpDown9Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT19 = atemp5.Text
+                NumericUpDown9Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT19 = atemp5.Text
+            NumericUpDown9Alt = atemp5.Text
         End If
 
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC19 = atemp3.Text
+            NumericUpDown9Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT19 = atemp5.Text
+                NumericUpDown9Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT19 = atemp5.Text
+            NumericUpDown9Alt = atemp5.Text
         End If
         sayi16 = atemp.Text : byt1 = byt1 + sayi16
 
@@ -2782,39 +2782,39 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT20 = atemp2.Text
+            NumericUpDown8Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC20 = "&H0"
+            NumericUpDown8Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC20 = atemp3.Text
+            NumericUpDown8Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT20 = atemp5.Text
+                NumericUpDown8Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT20 = atemp5.Text
+            NumericUpDown8Alt = atemp5.Text
         End If
 
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC20 = atemp3.Text
+            NumericUpDown8Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT20 = atemp5.Text
+                NumericUpDown8Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT20 = atemp5.Text
+            NumericUpDown8Alt = atemp5.Text
         End If
         sayi15 = atemp.Text : byt1 = byt1 + sayi15
 
@@ -2824,39 +2824,39 @@ Partial Public Class Form1
         atemp1.Text = Hex(atemp.Text)
         If atemp1.Text.Length <= 2 Then
             atemp2.Text = "&H" & atemp1.Text
-            yPhaseDirectionalFunctionT21 = atemp2.Text
+            NumericUpDown7Alt = atemp2.Text
             atemp3.Text = "&H0"
-            yPhaseDirectionalFunctionC21 = "&H0"
+            NumericUpDown7Ust = "&H0"
         End If
 
         If atemp1.Text.Length = 3 Then
             atemp2.Text = atemp1.Text.Substring(0, 1)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC21 = atemp3.Text
+            NumericUpDown7Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(1, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT21 = atemp5.Text
+                NumericUpDown7Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT21 = atemp5.Text
+            NumericUpDown7Alt = atemp5.Text
         End If
 
         If atemp1.Text.Length = 4 Then
             atemp2.Text = atemp1.Text.Substring(0, 2)
             atemp3.Text = "&H" & atemp2.Text
-            yPhaseDirectionalFunctionC21 = atemp3.Text
+            NumericUpDown7Ust = atemp3.Text
 
             atemp4.Text = atemp1.Text.Substring(2, 2)
             If atemp4.Text.Substring(0, 1) = "0" Then
                 atemp4.Text = atemp4.Text.Remove(0, 1)
                 atemp5.Text = "&H" & atemp4.Text
-                yPhaseDirectionalFunctionT21 = atemp5.Text
+                NumericUpDown7Alt = atemp5.Text
             End If
             atemp5.Text = "&H" & atemp4.Text
-            yPhaseDirectionalFunctionT21 = atemp5.Text
+            NumericUpDown7Alt = atemp5.Text
         End If
         sayi14 = atemp.Text : byt1 = byt1 + sayi14
 
@@ -2919,91 +2919,91 @@ Partial Public Class Form1
             yText5(26) = &H63
             yText5(27) = &H0
             yText5(28) = &H1
-            yText5(29) = yHarmonicOrderAp14
+            yText5(29) = RadioButton32Deger
             yText5(30) = &H0
             yText5(31) = &HD
             yText5(32) = &HA
             yText5(33) = &H64
             yText5(34) = &H0
             yText5(35) = &H1
-            yText5(36) = yHarmonicOrderApFunctionT14
+            yText5(36) = NumericUpDown45Deger
             yText5(37) = &H0
             yText5(38) = &HD
             yText5(39) = &HA
             yText5(40) = &H65
             yText5(41) = &H0
             yText5(42) = &H1
-            yText5(43) = yHarmonicOrderApFunctionC14
+            yText5(43) = NumericUpDown44Deger
             yText5(44) = &H0
             yText5(45) = &HD
             yText5(46) = &HA
             yText5(47) = &H66
             yText5(48) = &H0
             yText5(49) = &H1
-            yText5(50) = yPhaseDirectionalOrderAp14
+            yText5(50) = ListBox14Deger
             yText5(51) = &H0
             yText5(52) = &HD
             yText5(53) = &HA
             yText5(54) = &H67
             yText5(55) = &H0
             yText5(56) = &H1
-            yText5(57) = yPhaseDirectionalFunctionT14
-            yText5(58) = yPhaseDirectionalFunctionC14
+            yText5(57) = NumericUpDown43Alt
+            yText5(58) = NumericUpDown43Ust
             yText5(59) = &HD
             yText5(60) = &HA
             yText5(61) = &H68
             yText5(62) = &H0
             yText5(63) = &H1
-            yText5(64) = yHarmonicOrderAp15
+            yText5(64) = RadioButton34Deger
             yText5(65) = &H0
             yText5(66) = &HD
             yText5(67) = &HA
             yText5(68) = &H69
             yText5(69) = &H0
             yText5(70) = &H1
-            yText5(71) = yHarmonicOrderApFunctionT15
+            yText5(71) = NumericUpDown48Deger
             yText5(72) = &H0
             yText5(73) = &HD
             yText5(74) = &HA
             yText5(75) = &H6A
             yText5(76) = &H0
             yText5(77) = &H1
-            yText5(78) = yHarmonicOrderApFunctionC15
+            yText5(78) = NumericUpDown47Deger
             yText5(79) = &H0
             yText5(80) = &HD
             yText5(81) = &HA
             yText5(82) = &H6B
             yText5(83) = &H0
             yText5(84) = &H1
-            yText5(85) = yPhaseDirectionalOrderAp15
+            yText5(85) = ListBox15Deger
             yText5(86) = &H0
             yText5(87) = &HD
             yText5(88) = &HA
             yText5(89) = &H6C
             yText5(90) = &H0
             yText5(91) = &H1
-            yText5(92) = yPhaseDirectionalFunctionT15
-            yText5(93) = yPhaseDirectionalFunctionC15
+            yText5(92) = NumericUpDown46Alt
+            yText5(93) = NumericUpDown46Ust
             yText5(94) = &HD
             yText5(95) = &HA
             yText5(96) = &H6D
             yText5(97) = &H0
             yText5(98) = &H1
-            yText5(99) = yHarmonicOrderAp16
+            yText5(99) = RadioButton36Deger
             yText5(100) = &H0
             yText5(101) = &HD
             yText5(102) = &HA
             yText5(103) = &H6E
             yText5(104) = &H0
             yText5(105) = &H1
-            yText5(106) = yHarmonicOrderApFunctionT16
-            yText5(107) = yHarmonicOrderApFunctionC16
+            yText5(106) = NumericUpDown50Alt
+            yText5(107) = NumericUpDown50Ust
             yText5(108) = &HD
             yText5(109) = &HA
             yText5(110) = &H6F
             yText5(111) = &H0
             yText5(112) = &H1
-            yText5(113) = yHarmonicOrderApFunctionD16
+            yText5(113) = NumericUpDown49Deger
             yText5(114) = &H0
             yText5(115) = &HD
             yText5(116) = &HA
@@ -3018,50 +3018,50 @@ Partial Public Class Form1
             yText5(124) = &H7A
             yText5(125) = &H0
             yText5(126) = &H1
-            yText5(127) = yHarmonicOrderAp17
+            yText5(127) = RadioButton5Deger
             yText5(128) = &H0
             yText5(129) = &HD
             yText5(130) = &HA
             yText5(131) = &H7B
             yText5(132) = &H0
             yText5(133) = &H1
-            yText5(134) = yPhaseDirectionalOrderAp17
+            yText5(134) = NumericUpDown5Deger
             yText5(135) = &H0
             yText5(136) = &HD
             yText5(137) = &HA
             yText5(138) = &H7C
             yText5(139) = &H0
             yText5(140) = &H1
-            yText5(141) = yPhaseDirectionalFunctionT17
-            yText5(142) = yPhaseDirectionalFunctionC17
+            yText5(141) = NumericUpDown6Alt
+            yText5(142) = NumericUpDown6Ust
             yText5(143) = &HD
             yText5(144) = &HA
             yText5(145) = &H7D
             yText5(146) = &H0
             yText5(147) = &H1
-            yText5(148) = yPhaseDirectionalFunctionT18
-            yText5(149) = yPhaseDirectionalFunctionC18
+            yText5(148) = NumericUpDown10Alt
+            yText5(149) = NumericUpDown10Ust
             yText5(150) = &HD
             yText5(151) = &HA
             yText5(152) = &H7E
             yText5(153) = &H0
             yText5(154) = &H1
-            yText5(155) = yPhaseDirectionalFunctionT19
-            yText5(156) = yPhaseDirectionalFunctionC19
+            yText5(155) = NumericUpDown9Alt
+            yText5(156) = NumericUpDown9Ust
             yText5(157) = &HD
             yText5(158) = &HA
             yText5(159) = &H7F
             yText5(160) = &H0
             yText5(161) = &H1
-            yText5(162) = yPhaseDirectionalFunctionT20
-            yText5(163) = yPhaseDirectionalFunctionC20
+            yText5(162) = NumericUpDown8Alt
+            yText5(163) = NumericUpDown8Ust
             yText5(164) = &HD
             yText5(165) = &HA
             yText5(166) = &H80
             yText5(167) = &H0
             yText5(168) = &H1
-            yText5(169) = yPhaseDirectionalFunctionT21
-            yText5(170) = yPhaseDirectionalFunctionC21
+            yText5(169) = NumericUpDown7Alt
+            yText5(170) = NumericUpDown7Ust
             yText5(171) = &HD
             yText5(172) = &HA
             ' The candidate checksum string converts to a byte here. It is always within 0 to
@@ -3118,91 +3118,91 @@ Partial Public Class Form1
             yText5(26) = &H63
             yText5(27) = &H0
             yText5(28) = &H1
-            yText5(29) = yHarmonicOrderAp14
+            yText5(29) = RadioButton32Deger
             yText5(30) = &H0
             yText5(31) = &HD
             yText5(32) = &HA
             yText5(33) = &H64
             yText5(34) = &H0
             yText5(35) = &H1
-            yText5(36) = yHarmonicOrderApFunctionT14
+            yText5(36) = NumericUpDown45Deger
             yText5(37) = &H0
             yText5(38) = &HD
             yText5(39) = &HA
             yText5(40) = &H65
             yText5(41) = &H0
             yText5(42) = &H1
-            yText5(43) = yHarmonicOrderApFunctionC14
+            yText5(43) = NumericUpDown44Deger
             yText5(44) = &H0
             yText5(45) = &HD
             yText5(46) = &HA
             yText5(47) = &H66
             yText5(48) = &H0
             yText5(49) = &H1
-            yText5(50) = yPhaseDirectionalOrderAp14
+            yText5(50) = ListBox14Deger
             yText5(51) = &H0
             yText5(52) = &HD
             yText5(53) = &HA
             yText5(54) = &H67
             yText5(55) = &H0
             yText5(56) = &H1
-            yText5(57) = yPhaseDirectionalFunctionT14
-            yText5(58) = yPhaseDirectionalFunctionC14
+            yText5(57) = NumericUpDown43Alt
+            yText5(58) = NumericUpDown43Ust
             yText5(59) = &HD
             yText5(60) = &HA
             yText5(61) = &H68
             yText5(62) = &H0
             yText5(63) = &H1
-            yText5(64) = yHarmonicOrderAp15
+            yText5(64) = RadioButton34Deger
             yText5(65) = &H0
             yText5(66) = &HD
             yText5(67) = &HA
             yText5(68) = &H69
             yText5(69) = &H0
             yText5(70) = &H1
-            yText5(71) = yHarmonicOrderApFunctionT15
+            yText5(71) = NumericUpDown48Deger
             yText5(72) = &H0
             yText5(73) = &HD
             yText5(74) = &HA
             yText5(75) = &H6A
             yText5(76) = &H0
             yText5(77) = &H1
-            yText5(78) = yHarmonicOrderApFunctionC15
+            yText5(78) = NumericUpDown47Deger
             yText5(79) = &H0
             yText5(80) = &HD
             yText5(81) = &HA
             yText5(82) = &H6B
             yText5(83) = &H0
             yText5(84) = &H1
-            yText5(85) = yPhaseDirectionalOrderAp15
+            yText5(85) = ListBox15Deger
             yText5(86) = &H0
             yText5(87) = &HD
             yText5(88) = &HA
             yText5(89) = &H6C
             yText5(90) = &H0
             yText5(91) = &H1
-            yText5(92) = yPhaseDirectionalFunctionT15
-            yText5(93) = yPhaseDirectionalFunctionC15
+            yText5(92) = NumericUpDown46Alt
+            yText5(93) = NumericUpDown46Ust
             yText5(94) = &HD
             yText5(95) = &HA
             yText5(96) = &H6D
             yText5(97) = &H0
             yText5(98) = &H1
-            yText5(99) = yHarmonicOrderAp16
+            yText5(99) = RadioButton36Deger
             yText5(100) = &H0
             yText5(101) = &HD
             yText5(102) = &HA
             yText5(103) = &H6E
             yText5(104) = &H0
             yText5(105) = &H1
-            yText5(106) = yHarmonicOrderApFunctionT16
-            yText5(107) = yHarmonicOrderApFunctionC16
+            yText5(106) = NumericUpDown50Alt
+            yText5(107) = NumericUpDown50Ust
             yText5(108) = &HD
             yText5(109) = &HA
             yText5(110) = &H6F
             yText5(111) = &H0
             yText5(112) = &H1
-            yText5(113) = yHarmonicOrderApFunctionD16
+            yText5(113) = NumericUpDown49Deger
             yText5(114) = &H0
             yText5(115) = &HD
             yText5(116) = &HA
@@ -3216,50 +3216,50 @@ Partial Public Class Form1
             yText5(124) = &H7A
             yText5(125) = &H0
             yText5(126) = &H1
-            yText5(127) = yHarmonicOrderAp17
+            yText5(127) = RadioButton5Deger
             yText5(128) = &H0
             yText5(129) = &HD
             yText5(130) = &HA
             yText5(131) = &H7B
             yText5(132) = &H0
             yText5(133) = &H1
-            yText5(134) = yPhaseDirectionalOrderAp17
+            yText5(134) = NumericUpDown5Deger
             yText5(135) = &H0
             yText5(136) = &HD
             yText5(137) = &HA
             yText5(138) = &H7C
             yText5(139) = &H0
             yText5(140) = &H1
-            yText5(141) = yPhaseDirectionalFunctionT17
-            yText5(142) = yPhaseDirectionalFunctionC17
+            yText5(141) = NumericUpDown6Alt
+            yText5(142) = NumericUpDown6Ust
             yText5(143) = &HD
             yText5(144) = &HA
             yText5(145) = &H7D
             yText5(146) = &H0
             yText5(147) = &H1
-            yText5(148) = yPhaseDirectionalFunctionT18
-            yText5(149) = yPhaseDirectionalFunctionC18
+            yText5(148) = NumericUpDown10Alt
+            yText5(149) = NumericUpDown10Ust
             yText5(150) = &HD
             yText5(151) = &HA
             yText5(152) = &H7E
             yText5(153) = &H0
             yText5(154) = &H1
-            yText5(155) = yPhaseDirectionalFunctionT19
-            yText5(156) = yPhaseDirectionalFunctionC19
+            yText5(155) = NumericUpDown9Alt
+            yText5(156) = NumericUpDown9Ust
             yText5(157) = &HD
             yText5(158) = &HA
             yText5(159) = &H7F
             yText5(160) = &H0
             yText5(161) = &H1
-            yText5(162) = yPhaseDirectionalFunctionT20
-            yText5(163) = yPhaseDirectionalFunctionC20
+            yText5(162) = NumericUpDown8Alt
+            yText5(163) = NumericUpDown8Ust
             yText5(164) = &HD
             yText5(165) = &HA
             yText5(166) = &H80
             yText5(167) = &H0
             yText5(168) = &H1
-            yText5(169) = yPhaseDirectionalFunctionT21
-            yText5(170) = yPhaseDirectionalFunctionC21
+            yText5(169) = NumericUpDown7Alt
+            yText5(170) = NumericUpDown7Ust
             yText5(171) = &HD
             yText5(172) = &HA
             yText5(173) = toplam10aa1
