@@ -258,73 +258,73 @@ Partial Public Class Form1
             ' Two-step cut. First everything from the label up to the first "1;99;126;" is taken,
             ' and then the range text is searched inside that slice only. Searching the whole text
             ' would find zamani1's identical range text first, giving a negative or wrong length.
-            Dim c10x1007 As String = ekran.Text.Substring(ekran.Text.IndexOf("OTK zamani2;") + "OTK zamani2;".Length, (ekran.Text.IndexOf("1;99;126;") - (ekran.Text.IndexOf("OTK zamani2;") + "OTK zamani2;".Length)))
+            Dim NumericUpDown10Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("OTK zamani2;") + "OTK zamani2;".Length, (ekran.Text.IndexOf("1;99;126;") - (ekran.Text.IndexOf("OTK zamani2;") + "OTK zamani2;".Length)))
             ' IndexOf here counts from the start of the slice, so Substring(0, …) keeps just the
             ' number. For example, "2.50;S;Aralik 0.10-180.00S;…" gives "2.50". The String is then
             ' converted to Decimal by VB's implicit conversion, which follows the current
             ' culture's number format.
-            NumericUpDown10.Value = c10x1007.Substring(0, (c10x1007.IndexOf(";S;Aralik 0.10-180.00S")))
+            NumericUpDown10.Value = NumericUpDown10Kaydi.Substring(0, (NumericUpDown10Kaydi.IndexOf(";S;Aralik 0.10-180.00S")))
 
             ' This is the same two-step cut for zamani3, ending the slice at "1;100;127;". The
             ' range text is identical to zamani1's, so it must be searched inside the slice.
-            Dim c10x1008 As String = ekran.Text.Substring(ekran.Text.IndexOf("OTK zamani3;") + "OTK zamani3;".Length, (ekran.Text.IndexOf("1;100;127;") - (ekran.Text.IndexOf("OTK zamani3;") + "OTK zamani3;".Length)))
-            NumericUpDown9.Value = c10x1008.Substring(0, (c10x1008.IndexOf(";S;Aralik 0.10-180.00S")))
+            Dim NumericUpDown9Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("OTK zamani3;") + "OTK zamani3;".Length, (ekran.Text.IndexOf("1;100;127;") - (ekran.Text.IndexOf("OTK zamani3;") + "OTK zamani3;".Length)))
+            NumericUpDown9.Value = NumericUpDown9Kaydi.Substring(0, (NumericUpDown9Kaydi.IndexOf(";S;Aralik 0.10-180.00S")))
             ' The same applies for zamani4, with the slice ending at "1;101;128;".
-            Dim c10x1009 As String = ekran.Text.Substring(ekran.Text.IndexOf("OTK zamani4;") + "OTK zamani4;".Length, (ekran.Text.IndexOf("1;101;128;") - (ekran.Text.IndexOf("OTK zamani4;") + "OTK zamani4;".Length)))
-            NumericUpDown8.Value = c10x1009.Substring(0, (c10x1009.IndexOf(";S;Aralik 0.10-180.00S")))
+            Dim NumericUpDown8Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("OTK zamani4;") + "OTK zamani4;".Length, (ekran.Text.IndexOf("1;101;128;") - (ekran.Text.IndexOf("OTK zamani4;") + "OTK zamani4;".Length)))
+            NumericUpDown8.Value = NumericUpDown8Kaydi.Substring(0, (NumericUpDown8Kaydi.IndexOf(";S;Aralik 0.10-180.00S")))
 
             ' The same two-step cut is used for the group-1 IP> threshold. The slice runs from
             ' "1;2;21;IP>;" to "1;3;22;", and the number is then cut before the percent range
             ' text. That range text repeats for every stage, so the slice is what makes the search
             ' land on this stage.
-            Dim c11x1009 As String = ekran.Text.Substring(ekran.Text.IndexOf("1;2;21;IP>;") + "1;2;21;IP>;".Length, (ekran.Text.IndexOf("1;3;22;") - (ekran.Text.IndexOf("1;2;21;IP>;") + "1;2;21;IP>;".Length)))
+            Dim NumericUpDown11Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("1;2;21;IP>;") + "1;2;21;IP>;".Length, (ekran.Text.IndexOf("1;3;22;") - (ekran.Text.IndexOf("1;2;21;IP>;") + "1;2;21;IP>;".Length)))
             ' The padding between "Aralik" and the range differs between the IP, IE and 3Io keys.
             ' Each must stay as written to be found inside its slice, and a mismatch makes IndexOf
             ' return -1 so Substring(0, -1) throws.
-            NumericUpDown11.Value = c11x1009.Substring(0, (c11x1009.IndexOf(";%;{10-200}; Aralik    10%-200%")))
-            Dim c11x1010 As String = ekran.Text.Substring(ekran.Text.IndexOf("22;IP>TZC;") + "22;IP>TZC;".Length, (ekran.Text.IndexOf("1;4;23") - (ekran.Text.IndexOf("22;IP>TZC;") + "22;IP>TZC;".Length)))
+            NumericUpDown11.Value = NumericUpDown11Kaydi.Substring(0, (NumericUpDown11Kaydi.IndexOf(";%;{10-200}; Aralik    10%-200%")))
+            Dim NumericUpDown12Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("22;IP>TZC;") + "22;IP>TZC;".Length, (ekran.Text.IndexOf("1;4;23") - (ekran.Text.IndexOf("22;IP>TZC;") + "22;IP>TZC;".Length)))
             ' The TZC range text is padded differently here than in the 3Io TZC keys further down,
             ' so the two cannot be swapped.
-            NumericUpDown12.Value = c11x1010.Substring(0, (c11x1010.IndexOf(";;Aralik  x0.02-x1.00")))
-            Dim c10x1010 As String = ekran.Text.Substring(ekran.Text.IndexOf("24;IP>E6 S.zmn;") + "24;IP>E6 S.zmn;".Length, (ekran.Text.IndexOf("1;6;25") - (ekran.Text.IndexOf("24;IP>E6 S.zmn;") + "24;IP>E6 S.zmn;".Length)))
+            NumericUpDown12.Value = NumericUpDown12Kaydi.Substring(0, (NumericUpDown12Kaydi.IndexOf(";;Aralik  x0.02-x1.00")))
+            Dim NumericUpDown13Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("24;IP>E6 S.zmn;") + "24;IP>E6 S.zmn;".Length, (ekran.Text.IndexOf("1;6;25") - (ekran.Text.IndexOf("24;IP>E6 S.zmn;") + "24;IP>E6 S.zmn;".Length)))
             ' The E6 time fields of the first and second stages end at ";S;Aralik    0-99.90S",
             ' while the third stages use ";S;Aralik      0-2.00S". Using the wrong one returns -1
             ' and throws.
-            NumericUpDown13.Value = c10x1010.Substring(0, (c10x1010.IndexOf(";S;Aralik    0-99.90S")))
-            Dim c11x1011 As String = ekran.Text.Substring(ekran.Text.IndexOf("26;IP>>;") + "26;IP>>;".Length, (ekran.Text.IndexOf("1;8;27") - (ekran.Text.IndexOf("26;IP>>;") + "26;IP>>;".Length)))
-            NumericUpDown16.Value = c11x1011.Substring(0, (c11x1011.IndexOf(";%;{10-200}; Aralik    10%-200%")))
-            Dim c11x1012 As String = ekran.Text.Substring(ekran.Text.IndexOf("27;IP>>TZC;") + "27;IP>>TZC;".Length, (ekran.Text.IndexOf("1;9;28") - (ekran.Text.IndexOf("27;IP>>TZC;") + "27;IP>>TZC;".Length)))
-            NumericUpDown15.Value = c11x1012.Substring(0, (c11x1012.IndexOf(";;Aralik  x0.02-x1.00")))
-            Dim c10x1012 As String = ekran.Text.Substring(ekran.Text.IndexOf("29;IP>>E6 S.zmn;") + "29;IP>>E6 S.zmn;".Length, (ekran.Text.IndexOf("1;11;30") - (ekran.Text.IndexOf("29;IP>>E6 S.zmn;") + "29;IP>>E6 S.zmn;".Length)))
-            NumericUpDown21.Value = c10x1012.Substring(0, (c10x1012.IndexOf(";S;Aralik    0-99.90S")))
-            Dim c11x1013 As String = ekran.Text.Substring(ekran.Text.IndexOf("31;IP>>>;") + "31;IP>>>;".Length, (ekran.Text.IndexOf("1;13;32") - (ekran.Text.IndexOf("31;IP>>>;") + "31;IP>>>;".Length)))
+            NumericUpDown13.Value = NumericUpDown13Kaydi.Substring(0, (NumericUpDown13Kaydi.IndexOf(";S;Aralik    0-99.90S")))
+            Dim NumericUpDown16Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("26;IP>>;") + "26;IP>>;".Length, (ekran.Text.IndexOf("1;8;27") - (ekran.Text.IndexOf("26;IP>>;") + "26;IP>>;".Length)))
+            NumericUpDown16.Value = NumericUpDown16Kaydi.Substring(0, (NumericUpDown16Kaydi.IndexOf(";%;{10-200}; Aralik    10%-200%")))
+            Dim NumericUpDown15Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("27;IP>>TZC;") + "27;IP>>TZC;".Length, (ekran.Text.IndexOf("1;9;28") - (ekran.Text.IndexOf("27;IP>>TZC;") + "27;IP>>TZC;".Length)))
+            NumericUpDown15.Value = NumericUpDown15Kaydi.Substring(0, (NumericUpDown15Kaydi.IndexOf(";;Aralik  x0.02-x1.00")))
+            Dim NumericUpDown21Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("29;IP>>E6 S.zmn;") + "29;IP>>E6 S.zmn;".Length, (ekran.Text.IndexOf("1;11;30") - (ekran.Text.IndexOf("29;IP>>E6 S.zmn;") + "29;IP>>E6 S.zmn;".Length)))
+            NumericUpDown21.Value = NumericUpDown21Kaydi.Substring(0, (NumericUpDown21Kaydi.IndexOf(";S;Aralik    0-99.90S")))
+            Dim NumericUpDown19Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("31;IP>>>;") + "31;IP>>>;".Length, (ekran.Text.IndexOf("1;13;32") - (ekran.Text.IndexOf("31;IP>>>;") + "31;IP>>>;".Length)))
             ' Third-stage thresholds use the {50-2000} range text, so the {10-200} text used for
             ' the other stages would not be found inside this slice.
-            NumericUpDown19.Value = c11x1013.Substring(0, (c11x1013.IndexOf(";%;{50-2000}; Aralik    50%-2000%")))
-            Dim c10x1013 As String = ekran.Text.Substring(ekran.Text.IndexOf("32;IP>>>E6 S.zmn;") + "32;IP>>>E6 S.zmn;".Length, (ekran.Text.IndexOf("1;14;34") - (ekran.Text.IndexOf("32;IP>>>E6 S.zmn;") + "32;IP>>>E6 S.zmn;".Length)))
-            NumericUpDown17.Value = c10x1013.Substring(0, (c10x1013.IndexOf(";S;Aralik      0-2.00S")))
+            NumericUpDown19.Value = NumericUpDown19Kaydi.Substring(0, (NumericUpDown19Kaydi.IndexOf(";%;{50-2000}; Aralik    50%-2000%")))
+            Dim NumericUpDown17Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("32;IP>>>E6 S.zmn;") + "32;IP>>>E6 S.zmn;".Length, (ekran.Text.IndexOf("1;14;34") - (ekran.Text.IndexOf("32;IP>>>E6 S.zmn;") + "32;IP>>>E6 S.zmn;".Length)))
+            NumericUpDown17.Value = NumericUpDown17Kaydi.Substring(0, (NumericUpDown17Kaydi.IndexOf(";S;Aralik      0-2.00S")))
             ' The IE and 3Io labels carry two numeric fields before the name, for example
             ' "15;35;IE>;". These fields are part of the key and keep it from matching another
             ' stage with the same name.
-            Dim c11x1014 As String = ekran.Text.Substring(ekran.Text.IndexOf("15;35;IE>;") + "15;35;IE>;".Length, (ekran.Text.IndexOf("1;16;36") - (ekran.Text.IndexOf("15;35;IE>;") + "15;35;IE>;".Length)))
-            NumericUpDown26.Value = c11x1014.Substring(0, (c11x1014.IndexOf(";%;{10-200}; Aralik   10%-200%")))
-            Dim c11x1015 As String = ekran.Text.Substring(ekran.Text.IndexOf("36;IE>TZC;") + "36;IE>TZC;".Length, (ekran.Text.IndexOf("1;17;37") - (ekran.Text.IndexOf("36;IE>TZC;") + "36;IE>TZC;".Length)))
-            NumericUpDown25.Value = c11x1015.Substring(0, (c11x1015.IndexOf(";;Aralik  x0.02-x1.00")))
-            Dim c10x1015 As String = ekran.Text.Substring(ekran.Text.IndexOf("38;IE>E6 S.Zmn;") + "38;IE>E6 S.Zmn;".Length, (ekran.Text.IndexOf("1;19;39") - (ekran.Text.IndexOf("38;IE>E6 S.Zmn;") + "38;IE>E6 S.Zmn;".Length)))
-            NumericUpDown14.Value = c10x1015.Substring(0, (c10x1015.IndexOf(";S;Aralik    0-99.90S")))
-            Dim c11x1016 As String = ekran.Text.Substring(ekran.Text.IndexOf("20;40;IE>>;") + "20;40;IE>>;".Length, (ekran.Text.IndexOf("1;21;41") - (ekran.Text.IndexOf("20;40;IE>>;") + "20;40;IE>>;".Length)))
-            NumericUpDown23.Value = c11x1016.Substring(0, (c11x1016.IndexOf(";%;{10-200}; Aralik   10%-200%")))
-            Dim c11x1017 As String = ekran.Text.Substring(ekran.Text.IndexOf("41;IE>>TZC;") + "41;IE>>TZC;".Length, (ekran.Text.IndexOf("1;22;42") - (ekran.Text.IndexOf("41;IE>>TZC;") + "41;IE>>TZC;".Length)))
-            NumericUpDown22.Value = c11x1017.Substring(0, (c11x1017.IndexOf(";;Aralik  x0.02-x1.00")))
-            Dim c10x1017 As String = ekran.Text.Substring(ekran.Text.IndexOf("43;IE>>E6 S.zmn;") + "43;IE>>E6 S.zmn;".Length, (ekran.Text.IndexOf("1;24;44") - (ekran.Text.IndexOf("43;IE>>E6 S.zmn;") + "43;IE>>E6 S.zmn;".Length)))
-            NumericUpDown24.Value = c10x1017.Substring(0, (c10x1017.IndexOf(";S;Aralik    0-99.90S")))
-            Dim c11x1018 As String = ekran.Text.Substring(ekran.Text.IndexOf("25;45;IE>>>;") + "25;45;IE>>>;".Length, (ekran.Text.IndexOf("1;26;46") - (ekran.Text.IndexOf("25;45;IE>>>;") + "25;45;IE>>>;".Length)))
-            NumericUpDown20.Value = c11x1018.Substring(0, (c11x1018.IndexOf(";%;{50-2000}; Aralik    50%-2000%")))
-            Dim c10x1018 As String = ekran.Text.Substring(ekran.Text.IndexOf("26;46;IE>>>E6 S.zmn;") + "26;46;IE>>>E6 S.zmn;".Length, (ekran.Text.IndexOf("1;27;48") - (ekran.Text.IndexOf("26;46;IE>>>E6 S.zmn;") + "26;46;IE>>>E6 S.zmn;".Length)))
-            NumericUpDown18.Value = c10x1018.Substring(0, (c10x1018.IndexOf(";S;Aralik      0-2.00S")))
-            Dim c11x1019 As String = ekran.Text.Substring(ekran.Text.IndexOf("28;49;3Io>;") + "28;49;3Io>;".Length, (ekran.Text.IndexOf("1;29;50") - (ekran.Text.IndexOf("28;49;3Io>;") + "28;49;3Io>;".Length)))
-            NumericUpDown29.Value = c11x1019.Substring(0, (c11x1019.IndexOf(";%;{10-200}; Aralik     10%-200%")))
-            ' This is the same two-step cut as the c10x/c11x lines above, written inline. The
+            Dim NumericUpDown26Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("15;35;IE>;") + "15;35;IE>;".Length, (ekran.Text.IndexOf("1;16;36") - (ekran.Text.IndexOf("15;35;IE>;") + "15;35;IE>;".Length)))
+            NumericUpDown26.Value = NumericUpDown26Kaydi.Substring(0, (NumericUpDown26Kaydi.IndexOf(";%;{10-200}; Aralik   10%-200%")))
+            Dim NumericUpDown25Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("36;IE>TZC;") + "36;IE>TZC;".Length, (ekran.Text.IndexOf("1;17;37") - (ekran.Text.IndexOf("36;IE>TZC;") + "36;IE>TZC;".Length)))
+            NumericUpDown25.Value = NumericUpDown25Kaydi.Substring(0, (NumericUpDown25Kaydi.IndexOf(";;Aralik  x0.02-x1.00")))
+            Dim NumericUpDown14Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("38;IE>E6 S.Zmn;") + "38;IE>E6 S.Zmn;".Length, (ekran.Text.IndexOf("1;19;39") - (ekran.Text.IndexOf("38;IE>E6 S.Zmn;") + "38;IE>E6 S.Zmn;".Length)))
+            NumericUpDown14.Value = NumericUpDown14Kaydi.Substring(0, (NumericUpDown14Kaydi.IndexOf(";S;Aralik    0-99.90S")))
+            Dim NumericUpDown23Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("20;40;IE>>;") + "20;40;IE>>;".Length, (ekran.Text.IndexOf("1;21;41") - (ekran.Text.IndexOf("20;40;IE>>;") + "20;40;IE>>;".Length)))
+            NumericUpDown23.Value = NumericUpDown23Kaydi.Substring(0, (NumericUpDown23Kaydi.IndexOf(";%;{10-200}; Aralik   10%-200%")))
+            Dim NumericUpDown22Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("41;IE>>TZC;") + "41;IE>>TZC;".Length, (ekran.Text.IndexOf("1;22;42") - (ekran.Text.IndexOf("41;IE>>TZC;") + "41;IE>>TZC;".Length)))
+            NumericUpDown22.Value = NumericUpDown22Kaydi.Substring(0, (NumericUpDown22Kaydi.IndexOf(";;Aralik  x0.02-x1.00")))
+            Dim NumericUpDown24Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("43;IE>>E6 S.zmn;") + "43;IE>>E6 S.zmn;".Length, (ekran.Text.IndexOf("1;24;44") - (ekran.Text.IndexOf("43;IE>>E6 S.zmn;") + "43;IE>>E6 S.zmn;".Length)))
+            NumericUpDown24.Value = NumericUpDown24Kaydi.Substring(0, (NumericUpDown24Kaydi.IndexOf(";S;Aralik    0-99.90S")))
+            Dim NumericUpDown20Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("25;45;IE>>>;") + "25;45;IE>>>;".Length, (ekran.Text.IndexOf("1;26;46") - (ekran.Text.IndexOf("25;45;IE>>>;") + "25;45;IE>>>;".Length)))
+            NumericUpDown20.Value = NumericUpDown20Kaydi.Substring(0, (NumericUpDown20Kaydi.IndexOf(";%;{50-2000}; Aralik    50%-2000%")))
+            Dim NumericUpDown18Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("26;46;IE>>>E6 S.zmn;") + "26;46;IE>>>E6 S.zmn;".Length, (ekran.Text.IndexOf("1;27;48") - (ekran.Text.IndexOf("26;46;IE>>>E6 S.zmn;") + "26;46;IE>>>E6 S.zmn;".Length)))
+            NumericUpDown18.Value = NumericUpDown18Kaydi.Substring(0, (NumericUpDown18Kaydi.IndexOf(";S;Aralik      0-2.00S")))
+            Dim NumericUpDown29Kaydi As String = ekran.Text.Substring(ekran.Text.IndexOf("28;49;3Io>;") + "28;49;3Io>;".Length, (ekran.Text.IndexOf("1;29;50") - (ekran.Text.IndexOf("28;49;3Io>;") + "28;49;3Io>;".Length)))
+            NumericUpDown29.Value = NumericUpDown29Kaydi.Substring(0, (NumericUpDown29Kaydi.IndexOf(";%;{10-200}; Aralik     10%-200%")))
+            ' This is the same two-step cut as the ...Kaydi lines above, written inline. The
             ' outer slice is spelled out twice, once for the value and once inside the IndexOf. A
             ' changed label or end marker must therefore be changed in both copies, or the two
             ' slices will disagree.
