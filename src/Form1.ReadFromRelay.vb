@@ -68,8 +68,7 @@ Partial Public Class Form1
             ' 37.
             myData(18) = 37 'CheckSum
             myData(19) = 22
-            Dim tmparray = myData
-            SerialPort.Write(tmparray, 0, tmparray.Length) 'ASCII Command
+            SerialPort.Write(myData, 0, myData.Length) 'ASCII Command
             ' The 200 ms wait gives the relay time to reply before reading. It runs on the UI
             ' thread, so the form does not respond during each wait.
             Threading.Thread.Sleep(200)
@@ -94,8 +93,7 @@ Partial Public Class Form1
             ' 123.
             myData2(3) = 123 'CheckSum
             myData2(4) = 22
-            Dim tmparray2 = myData2
-            SerialPort.Write(tmparray2, 0, tmparray2.Length)
+            SerialPort.Write(myData2, 0, myData2.Length)
             Threading.Thread.Sleep(200)
             ProgressBar1.Value = ProgressBar1.Value + 1
 
@@ -114,8 +112,7 @@ Partial Public Class Form1
             ' The same rule with control byte 90 gives 90 + 1 = 91.
             myData4(3) = 91 'CheckSum
             myData4(4) = 22
-            Dim tmparray4 = myData4
-            SerialPort.Write(tmparray4, 0, tmparray4.Length)
+            SerialPort.Write(myData4, 0, myData4.Length)
             Threading.Thread.Sleep(200)
 
             ProgressBar1.Value = ProgressBar1.Value + 1
@@ -134,8 +131,7 @@ Partial Public Class Form1
             myData6(2) = 1
             myData6(3) = 123 'CheckSum
             myData6(4) = 22
-            Dim tmparray6 = myData6
-            SerialPort.Write(tmparray6, 0, tmparray6.Length)
+            SerialPort.Write(myData6, 0, myData6.Length)
             Threading.Thread.Sleep(200)
 
             Dim myResult6(150) As Byte
@@ -152,8 +148,7 @@ Partial Public Class Form1
             myData8(2) = 1
             myData8(3) = 91 'CheckSum
             myData8(4) = 22
-            Dim tmparray8 = myData8
-            SerialPort.Write(tmparray8, 0, tmparray8.Length)
+            SerialPort.Write(myData8, 0, myData8.Length)
             Threading.Thread.Sleep(200)
 
             Dim myResult8(150) As Byte
@@ -171,8 +166,7 @@ Partial Public Class Form1
             myData10(2) = 1
             myData10(3) = 123 'CheckSum
             myData10(4) = 22
-            Dim tmparray10 = myData10
-            SerialPort.Write(tmparray10, 0, tmparray10.Length)
+            SerialPort.Write(myData10, 0, myData10.Length)
             Threading.Thread.Sleep(200)
 
             Dim myResult10(150) As Byte
@@ -189,8 +183,7 @@ Partial Public Class Form1
             myData12(2) = 1
             myData12(3) = 91 'CheckSum
             myData12(4) = 22
-            Dim tmparray12 = myData12
-            SerialPort.Write(tmparray12, 0, tmparray12.Length)
+            SerialPort.Write(myData12, 0, myData12.Length)
             Threading.Thread.Sleep(200)
             ProgressBar1.Value = ProgressBar1.Value + 1
 
@@ -208,8 +201,7 @@ Partial Public Class Form1
             myData14(2) = 1
             myData14(3) = 123 'CheckSum
             myData14(4) = 22
-            Dim tmparray14 = myData14
-            SerialPort.Write(tmparray14, 0, tmparray14.Length)
+            SerialPort.Write(myData14, 0, myData14.Length)
             Threading.Thread.Sleep(200)
 
             Dim myResult14(150) As Byte
@@ -227,8 +219,7 @@ Partial Public Class Form1
             myData16(2) = 1
             myData16(3) = 91 'CheckSum
             myData16(4) = 22
-            Dim tmparray16 = myData16
-            SerialPort.Write(tmparray16, 0, tmparray16.Length)
+            SerialPort.Write(myData16, 0, myData16.Length)
             Threading.Thread.Sleep(200)
 
             Dim myResult16(150) As Byte
@@ -245,8 +236,7 @@ Partial Public Class Form1
             myData18(2) = 1
             myData18(3) = 123 'CheckSum
             myData18(4) = 22
-            Dim tmparray18 = myData18
-            SerialPort.Write(tmparray18, 0, tmparray18.Length)
+            SerialPort.Write(myData18, 0, myData18.Length)
             Threading.Thread.Sleep(200)
 
             Dim myResult18(150) As Byte
@@ -264,8 +254,7 @@ Partial Public Class Form1
             myData20(2) = 1
             myData20(3) = 91 'CheckSum
             myData20(4) = 22
-            Dim tmparray20 = myData20
-            SerialPort.Write(tmparray20, 0, tmparray20.Length)
+            SerialPort.Write(myData20, 0, myData20.Length)
             Threading.Thread.Sleep(200)
 
             Dim myResult20(150) As Byte
@@ -284,8 +273,7 @@ Partial Public Class Form1
             myData26(2) = 1
             myData26(3) = 123 'CheckSum
             myData26(4) = 22
-            Dim tmparray26 = myData26
-            SerialPort.Write(tmparray26, 0, tmparray26.Length)
+            SerialPort.Write(myData26, 0, myData26.Length)
             Threading.Thread.Sleep(200)
 
             ' This last reply gets a 221-byte buffer, larger than the 151 bytes used for the
