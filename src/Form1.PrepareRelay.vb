@@ -470,10 +470,7 @@ Partial Public Class Form1
         ' own. The port is closed, Button6 and Button8 stay disabled, and Timer1 is not
         ' re-enabled. The message therefore asks the user to restart the program, and
         ' GroupBox47 is shown.
-        Try
-            If SerialPort.IsOpen Then SerialPort.Close()
-        Catch closeEx As Exception
-        End Try
+        ClosePortAfterFailure()
         ProgressBar2.Visible = False
         ProgressBar2.Value = 0
         Button6.Enabled = False

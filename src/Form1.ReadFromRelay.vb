@@ -363,10 +363,7 @@ Partial Public Class Form1
             ' link drops, or when the last read fails other than by a timeout. The port is
             ' closed, Button4 and Button6 are disabled and GroupBox47 is shown, and the message
             ' asks the operator to restart the program.
-            Try
-                If SerialPort.IsOpen Then SerialPort.Close()
-            Catch closeEx As Exception
-            End Try
+            ClosePortAfterFailure()
             ProgressBar1.Visible = False
             ProgressBar1.Value = 0
             Button6.Enabled = False

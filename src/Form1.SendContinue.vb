@@ -866,19 +866,7 @@ Partial Public Class Form1
                 ' The pause gives the reply time to start arriving before the drain loop,
                 ' which then waits until a Read throws.
                 Thread.Sleep(200)
-                Dim Konum As Integer = 0
-
-                Try
-                    ' A Byte is never -1, so this loop ends when Read throws, for example
-                    ' a TimeoutException once ReadTimeout passes with no data, or when the
-                    ' buffer is full. The empty Catch treats that as the end of the reply.
-                    ' Each Read writes after the bytes already read in this try, so byte 0
-                    ' holds the first byte of the whole reply.
-                    Do Until AyarCevap1(1024) = -1 Or Konum = AyarCevap1.Length
-                        Konum = Konum + SerialPort.Read(AyarCevap1, Konum, AyarCevap1.Length - Konum)
-                    Loop
-                Catch ex As Exception
-                End Try
+                ReadReply(AyarCevap1)
             Loop
             ProgressBar4.Value = ProgressBar4.Value + 1
 
@@ -930,14 +918,7 @@ Partial Public Class Form1
                     CByte(CrcDeger1), &H16}
                 SerialPort.Write(Ayarlar, 0, Ayarlar.Length)
                 Thread.Sleep(200)
-                Dim Konum As Integer = 0
-
-                Try
-                    Do Until AyarCevap1(1024) = -1 Or Konum = AyarCevap1.Length
-                        Konum = Konum + SerialPort.Read(AyarCevap1, Konum, AyarCevap1.Length - Konum)
-                    Loop
-                Catch ex As Exception
-                End Try
+                ReadReply(AyarCevap1)
             Loop
 
             '######################################################################################
@@ -2003,16 +1984,7 @@ Partial Public Class Form1
                 SerialPort.Write(Ayarlar1, 0, Ayarlar1.Length)
 
                 Thread.Sleep(200)
-                Dim Konum As Integer = 0
-
-                Try
-                    Do Until AyarCevap2(1024) = -1 Or Konum = AyarCevap2.Length
-                        Konum = Konum + SerialPort.Read(AyarCevap2, Konum, AyarCevap2.Length - Konum)
-                    Loop
-                Catch ex As Exception
-
-                End Try
-
+                ReadReply(AyarCevap2)
             Loop
 
             Sayac = 0
@@ -2065,16 +2037,7 @@ Partial Public Class Form1
                 SerialPort.Write(Ayarlar1, 0, Ayarlar1.Length)
 
                 Thread.Sleep(200)
-                Dim Konum As Integer = 0
-
-                Try
-                    Do Until AyarCevap2(1024) = -1 Or Konum = AyarCevap2.Length
-                        Konum = Konum + SerialPort.Read(AyarCevap2, Konum, AyarCevap2.Length - Konum)
-                    Loop
-                Catch ex As Exception
-
-                End Try
-
+                ReadReply(AyarCevap2)
             Loop
             ' On the normal end the progress bar is hidden and reset, the port is closed, and
             ' Timer1 restarts. Button9 is enabled only here, and Button7 stays disabled after
@@ -2095,10 +2058,7 @@ Partial Public Class Form1
             ' Any exception after the port opened lands here. That includes CByte overflows
             ' and Remove errors caused by out-of-range settings, not only a lost link. Unlike
             ' the normal end, this path does not re-enable Timer1.
-            Try
-                If SerialPort.IsOpen Then SerialPort.Close()
-            Catch closeEx As Exception
-            End Try
+            ClosePortAfterFailure()
             ProgressBar4.Visible = False
             ProgressBar4.Value = 0
             Button7.Enabled = False

@@ -1466,13 +1466,7 @@ Partial Public Class Form1
             SerialPort.Write(yText4, 0, yText4.Length)
             ' Waits 200 ms after sending the full telegram before the drain starts.
             System.Threading.Thread.Sleep(200)
-            Dim nRead As Integer = 0
-            Try
-                While Buffer106(1024) <> -1 And nRead < Buffer106.Length
-                    nRead = nRead + SerialPort.Read(Buffer106, nRead, Buffer106.Length - nRead)
-                End While
-            Catch ex As Exception
-            End Try
+            ReadReply(Buffer106)
         End While
 
 
@@ -1703,13 +1697,7 @@ Partial Public Class Form1
             yText4(209) = &H16 'END
             SerialPort.Write(yText4, 0, yText4.Length)
             System.Threading.Thread.Sleep(200)
-            Dim nRead As Integer = 0
-            Try
-                While Buffer106(1024) <> -1 And nRead < Buffer106.Length
-                    nRead = nRead + SerialPort.Read(Buffer106, nRead, Buffer106.Length - nRead)
-                End While
-            Catch ex As Exception
-            End Try
+            ReadReply(Buffer106)
         End While
 
         ' The second settings telegram gets the same opening short frame and exchange sequence as
@@ -3070,13 +3058,7 @@ Partial Public Class Form1
             yText5(174) = &H16 'END
             SerialPort.Write(yText5, 0, yText5.Length)
             System.Threading.Thread.Sleep(200)
-            Dim nRead As Integer = 0
-            Try
-                While Buffer244(1024) <> -1 And nRead < Buffer244.Length
-                    nRead = nRead + SerialPort.Read(Buffer244, nRead, Buffer244.Length - nRead)
-                End While
-            Catch ex As Exception
-            End Try
+            ReadReply(Buffer244)
         End While
         ' Upward half of the second search: byt2+5 up to byt2+140.
         hh = 0
@@ -3266,13 +3248,7 @@ Partial Public Class Form1
             yText5(174) = &H16 'END
             SerialPort.Write(yText5, 0, yText5.Length)
             System.Threading.Thread.Sleep(200)
-            Dim nRead As Integer = 0
-            Try
-                While Buffer244(1024) <> -1 And nRead < Buffer244.Length
-                    nRead = nRead + SerialPort.Read(Buffer244, nRead, Buffer244.Length - nRead)
-                End While
-            Catch ex As Exception
-            End Try
+            ReadReply(Buffer244)
         End While
         ' Both searches end either on a 0x10 reply or after 136 passes, and this path runs in both
         ' cases.
@@ -3286,10 +3262,7 @@ Partial Public Class Form1
             MsgBox("Röle ayarları onaylamadı. Ayarlar gönderilemedi.", MsgBoxStyle.OkOnly, "SYBERA Enerji")
         End If
     Catch ex As Exception
-        Try
-            If SerialPort.IsOpen Then SerialPort.Close()
-        Catch closeEx As Exception
-        End Try
+        ClosePortAfterFailure()
         ProgressBar5.Visible = False
         ProgressBar5.Value = 0
         Button9.Enabled = False

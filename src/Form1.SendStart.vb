@@ -1234,16 +1234,9 @@ Partial Public Class Form1
                 ' Pauses 200 ms between sending a try and reading its reply. This blocks the
                 ' form, which does not handle input until the scan ends.
                 Threading.Thread.Sleep(200)
-                Dim Konum As Integer = 0
-                Try
-                    ' bellek100 is shared by every try in both passes. Each Read writes after
-                    ' the bytes already read in this try, so bellek100(0) holds the first byte
-                    ' of the reply, and that byte is what both loop conditions test.
-                    Do While bellek100(1024) <> -1 And Konum < bellek100.Length
-                        Konum = Konum + SerialPort.Read(bellek100, Konum, bellek100.Length - Konum)
-                    Loop
-                Catch ex As Exception
-                End Try
+                ' bellek100 is shared by every try in both passes. Its byte 0, the first byte of
+                ' the reply, is what both loop conditions test.
+                ReadReply(bellek100)
             Loop
             'READ KOMUTLARI
             i = 0
@@ -1262,13 +1255,7 @@ Partial Public Class Form1
                 sifirlakomut = sifirlakomut100
                 SerialPort.Write(sifirlakomut, 0, sifirlakomut.Length)
                 Threading.Thread.Sleep(200)
-                Dim Konum As Integer = 0
-                Try
-                    Do While bellek100(1024) <> -1 And Konum < bellek100.Length
-                        Konum = Konum + SerialPort.Read(bellek100, Konum, bellek100.Length - Konum)
-                    Loop
-                Catch ex As Exception
-                End Try
+                ReadReply(bellek100)
             Loop
             ProgressBar3.Value += 1
             ' komut is still the five-element array from the last ReDim. The two scan loops
@@ -1909,10 +1896,7 @@ Partial Public Class Form1
             ' ProgressBar3.Value passing its Maximum. This path leaves Timer1 off and Button6
             ' and Button8 disabled, so the form stays locked until it is restarted, as the
             ' message tells the user.
-            Try
-                If SerialPort.IsOpen Then SerialPort.Close()
-            Catch closeEx As Exception
-            End Try
+            ClosePortAfterFailure()
             ProgressBar3.Visible = False
             ProgressBar3.Value = 0
             Button6.Enabled = False

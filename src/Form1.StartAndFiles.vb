@@ -77,6 +77,31 @@ Partial Public Class Form1
             TextBox1.Text &= vbCrLf
         End If
     End Sub
+    ''' <summary>
+    ''' Drains the relay's reply to a settings telegram into buffer. Each Read writes after the
+    ''' bytes already read, so byte 0 holds the first byte of the reply even when it arrives in
+    ''' pieces. The drain ends when Read throws, usually once ReadTimeout passes with no data, or
+    ''' when the buffer is full.
+    ''' </summary>
+    Private Sub ReadReply(ByVal buffer As Byte())
+        Dim position As Integer = 0
+        Try
+            Do While position < buffer.Length
+                position = position + SerialPort.Read(buffer, position, buffer.Length - position)
+            Loop
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Closes the port when an exchange with the relay fails, so that it is not left open; a
+    ''' port that cannot be closed is left as it is.
+    ''' </summary>
+    Private Sub ClosePortAfterFailure()
+        Try
+            If SerialPort.IsOpen Then SerialPort.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
     Public Function StringToHex(ByVal str As String) As String
         Dim sTemp As String = ""
         For i As Integer = 0 To str.Length - 1
