@@ -74,17 +74,9 @@ Partial Public Class Form1
             Threading.Thread.Sleep(200)
 
             Dim myResult1(150) As Byte
-            Try
-                ' A Byte holds only 0 to 255, so this test never ends the loop. Reading stops only
-                ' when Read throws, for example a TimeoutException once no bytes arrive within
-                ' ReadTimeout, and the empty Catch swallows that. Each Read writes from index 0,
-                ' so a later chunk overwrites an earlier one. Draining the port here keeps this
-                ' reply out of the next read.
-                Do While Not myResult1(150) = -1
-                    SerialPort.Read(myResult1, 0, myResult1.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ' Each reply is read whole into its own buffer, even when it arrives in pieces. Draining
+            ' the port here keeps this reply out of the next read.
+            ReadReply(myResult1)
             Dim myData2(4) As Byte 'Data
             myData2(0) = 16
             myData2(1) = 122
@@ -98,12 +90,7 @@ Partial Public Class Form1
             ProgressBar1.Value = ProgressBar1.Value + 1
 
             Dim myResult2(150) As Byte
-            Try
-                Do While Not myResult2(150) = -1
-                    SerialPort.Read(myResult2, 0, myResult2.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ReadReply(myResult2)
 
             Dim myData4(4) As Byte 'Data
             myData4(0) = 16
@@ -118,12 +105,7 @@ Partial Public Class Form1
             ProgressBar1.Value = ProgressBar1.Value + 1
 
             Dim myResult4(150) As Byte
-            Try
-                Do While Not myResult4(150) = -1
-                    SerialPort.Read(myResult4, 0, myResult4.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ReadReply(myResult4)
 
             Dim myData6(4) As Byte 'Data
             myData6(0) = 16
@@ -135,12 +117,7 @@ Partial Public Class Form1
             Threading.Thread.Sleep(200)
 
             Dim myResult6(150) As Byte
-            Try
-                Do While Not myResult6(150) = -1
-                    SerialPort.Read(myResult6, 0, myResult6.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ReadReply(myResult6)
 
             Dim myData8(4) As Byte 'Data
             myData8(0) = 16
@@ -152,12 +129,7 @@ Partial Public Class Form1
             Threading.Thread.Sleep(200)
 
             Dim myResult8(150) As Byte
-            Try
-                Do While Not myResult8(150) = -1
-                    SerialPort.Read(myResult8, 0, myResult8.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ReadReply(myResult8)
             ProgressBar1.Value = ProgressBar1.Value + 1
 
             Dim myData10(4) As Byte 'Data
@@ -170,12 +142,7 @@ Partial Public Class Form1
             Threading.Thread.Sleep(200)
 
             Dim myResult10(150) As Byte
-            Try
-                Do While Not myResult10(150) = -1
-                    SerialPort.Read(myResult10, 0, myResult10.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ReadReply(myResult10)
 
             Dim myData12(4) As Byte 'Data
             myData12(0) = 16
@@ -188,12 +155,7 @@ Partial Public Class Form1
             ProgressBar1.Value = ProgressBar1.Value + 1
 
             Dim myResult12(150) As Byte
-            Try
-                Do While Not myResult12(150) = -1
-                    SerialPort.Read(myResult12, 0, myResult12.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ReadReply(myResult12)
 
             Dim myData14(4) As Byte 'Data
             myData14(0) = 16
@@ -205,12 +167,7 @@ Partial Public Class Form1
             Threading.Thread.Sleep(200)
 
             Dim myResult14(150) As Byte
-            Try
-                Do While Not myResult14(150) = -1
-                    SerialPort.Read(myResult14, 0, myResult14.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ReadReply(myResult14)
             ProgressBar1.Value = ProgressBar1.Value + 1
 
             Dim myData16(4) As Byte 'Data
@@ -223,12 +180,7 @@ Partial Public Class Form1
             Threading.Thread.Sleep(200)
 
             Dim myResult16(150) As Byte
-            Try
-                Do While Not myResult16(150) = -1
-                    SerialPort.Read(myResult16, 0, myResult16.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ReadReply(myResult16)
 
             Dim myData18(4) As Byte 'Data
             myData18(0) = 16
@@ -240,12 +192,7 @@ Partial Public Class Form1
             Threading.Thread.Sleep(200)
 
             Dim myResult18(150) As Byte
-            Try
-                Do While Not myResult18(150) = -1
-                    SerialPort.Read(myResult18, 0, myResult18.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ReadReply(myResult18)
             ProgressBar1.Value = ProgressBar1.Value + 1
 
             Dim myData20(4) As Byte 'Data
@@ -258,12 +205,7 @@ Partial Public Class Form1
             Threading.Thread.Sleep(200)
 
             Dim myResult20(150) As Byte
-            Try
-                Do While Not myResult20(150) = -1
-                    SerialPort.Read(myResult20, 0, myResult20.Length)
-                Loop
-            Catch ex As Exception
-            End Try
+            ReadReply(myResult20)
 
             ProgressBar1.Value = ProgressBar1.Value + 1
 
@@ -279,9 +221,10 @@ Partial Public Class Form1
             ' This last reply gets a 221-byte buffer, larger than the 151 bytes used for the
             ' others.
             Dim myResult26(220) As Byte
+            Dim position As Integer = 0
             Try
-                Do While Not myResult26(220) = -1
-                    SerialPort.Read(myResult26, 0, myResult26.Length)
+                Do While position < myResult26.Length
+                    position = position + SerialPort.Read(myResult26, position, myResult26.Length - position)
                 Loop
             Catch ex As TimeoutException
             End Try

@@ -78,7 +78,7 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Drains the relay's reply to a settings telegram into buffer. Each Read writes after the
+    ''' Drains the relay's reply to a frame into buffer. Each Read writes after the
     ''' bytes already read, so byte 0 holds the first byte of the reply even when it arrives in
     ''' pieces. The drain ends when Read throws, usually once ReadTimeout passes with no data, or
     ''' when the buffer is full.

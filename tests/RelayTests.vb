@@ -1,11 +1,16 @@
 ''' <summary>
-''' The relay jobs against the stand-in relay (stubs/Relay), which the tests start on COM1 in the
-''' working folder through socat, as the README's start command does.
+''' The relay jobs against the stand-in relay (stubs/Relay), which the first test starts on COM1
+''' in the working folder: socat makes the pty, as the README's start command does, and the test
+''' hands the bytes on between it and the relay, the relay's replies in pieces.
 ''' </summary>
 Public Class RelayTests
     <Fact>
     Public Sub SendsTheOptionsToTheRelayAndReadsThemBack()
-        Dim relay = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=COM1,ignoreeof ""EXEC:mono stubs/Relay.exe""") With {.UseShellExecute = False})
+        ' The relay's replies reach COM1 in pieces, 300 ms apart, as over a slow line.
+        Dim line = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=COM1,ignoreeof STDIO") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        Dim relay = Process.Start(New ProcessStartInfo("mono", "stubs/Relay.exe") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        HandOn(line.StandardOutput.BaseStream, relay.StandardInput.BaseStream, 4096, 0)
+        HandOn(relay.StandardOutput.BaseStream, line.StandardInput.BaseStream, 64, 300)
         Try
             Assert.True(FormDriver.WaitFor(Function() IO.File.Exists("COM1"), 5000))
             Using form As New WindowsApplication.Form1()
@@ -44,10 +49,34 @@ Public Class RelayTests
                 Assert.Equal(2, form.ListBox6.TopIndex)
             End Using
         Finally
-            relay.Kill()
-            relay.WaitForExit()
+            For Each process In {line, relay}
+                process.Kill()
+                process.WaitForExit()
+            Next
             IO.File.Delete("COM1")
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Hands on what source gives to target, at most size bytes at a time and pause milliseconds
+    ''' apart, until either end closes.
+    ''' </summary>
+    Private Shared Sub HandOn(source As IO.Stream, target As IO.Stream, size As Integer, pause As Integer)
+        Dim thread As New Threading.Thread(
+            Sub()
+                Dim piece(size - 1) As Byte
+                Try
+                    Do
+                        Dim count = source.Read(piece, 0, size)
+                        If count = 0 Then Exit Do
+                        target.Write(piece, 0, count)
+                        target.Flush()
+                        Threading.Thread.Sleep(pause)
+                    Loop
+                Catch ex As IO.IOException
+                End Try
+            End Sub) With {.IsBackground = True}
+        thread.Start()
     End Sub
 
     <Fact>
